@@ -1,0 +1,200 @@
+Imports MediaInfoNET
+Imports System.IO
+Imports System.Runtime.InteropServices
+Imports Microsoft.VisualBasic.FileIO
+Imports WMPLib
+
+Public Class Backdrop_Selector
+
+    Public api, sizes
+    Dim myPictureBox(10) As PictureBox
+    Private Sub Backdrop_Selector_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        api = New WatTmdb.V3.Tmdb("YOUR_TMDB_API_KEY", "en")
+        ' The configuration lists the image sizes used to build each download URL below.
+        sizes = api.GetConfiguration
+        Dim MoviePath As String = Directory.GetCurrentDirectory & "\Movie Contents\Backdrops"
+        Dim posterPath = MoviePath & "\" & Movie_Details.titleLabel.Text & ".jpg"
+
+        fetchBackdrops()
+    End Sub
+    ''' <summary>
+    ''' Downloads every backdrop for the first search hit into Temp and lays them out as thumbnails.
+    ''' </summary>
+    Private Sub fetchBackdrops()
+        Dim newMoviePosterpath As String = Directory.GetCurrentDirectory & "\Movie Contents\Temp"
+
+        ' File.Exists is false for a folder, so CreateDirectory always runs. It does nothing when
+        ' the folder already exists.
+        If File.Exists(newMoviePosterpath) Then
+        Else
+            IO.Directory.CreateDirectory(newMoviePosterpath)
+        End If
+
+
+        Dim client As New System.Net.WebClient
+        Dim downloadedFilePath As String
+        Dim searchText As String
+
+        downloadedFilePath = newMoviePosterpath & "\" & Movie_Details.titleLabel.Text & ".jpg"
+        searchText = Movie_Details.titleLabel.Text
+
+        ''The "SearchMovie" method of the "TMDB" object 
+        ''returns a result, at which we set the name "tmpResults".
+        Dim tempResults = api.SearchMovie(searchText, 1)
+        ''From "tmpResults", we obtain the first result, index = 0.
+        Dim tempID = tempResults.results(0).id
+
+        ''This finds all the backdrops listed for the movie chosen.
+        Dim tempDetails = api.GetMovieImages(tempID, "en")
+
+        Dim backdropPath As Object
+        ''Holds the path of each backdrop downloaded.
+
+        ReDim myPictureBox(tempDetails.backdrops.count - 1)
+        Dim w = 10
+        Dim h = 10
+        Dim generalFunctions As New General_Functions
+        Dim filename = generalFunctions.removeSpecialCharacters(searchText)
+
+        Dim k = 0
+        ' With no backdrops the array was just resized to zero entries, so the close loop has
+        ' nothing to dispose.
+        If tempDetails.backdrops.count = 0 Then
+            noBackdropsPictureBox.Visible = True
+            Exit Sub
+        End If
+
+        Do While k < tempDetails.backdrops.count
+            ' Tries the configured sizes from the last entry back to the first and stops at the
+            ' first download that does not throw. If every size fails, no file is written for this
+            ' k.
+            For sizeIndex As Integer = sizes.images.poster_sizes.Count - 1 To 0 Step -1
+                Try
+                    backdropPath = "http://cf2.imgobject.com/t/p/" + sizes.images.poster_sizes(sizeIndex) + tempDetails.backdrops(k).file_path
+
+                    client.DownloadFile(backdropPath, newMoviePosterpath + "\" + filename + "b" + k.ToString + ".jpg")
+                    client.Dispose()
+                Catch ex As Exception
+                    Continue For
+                End Try
+                Exit For
+            Next
+
+            myPictureBox(k) = New PictureBox
+            myPictureBox(k).Size = New Size(230, 135)
+            myPictureBox(k).Name = "b" & k.ToString
+            myPictureBox(k).BorderStyle = BorderStyle.FixedSingle
+
+            myPictureBox(k).Location = New Point(w, h)
+
+            myPictureBox(k).SizeMode = PictureBoxSizeMode.StretchImage
+
+            Dim boxpath = newMoviePosterpath + "\" + filename + "b" + k.ToString + ".jpg"
+            ' The stream is closed when this block ends, so no handle is left open on the temp
+            ' file.
+            Using imageStream As New System.IO.FileStream(boxpath, IO.FileMode.Open, IO.FileAccess.Read)
+                myPictureBox(k).Image = Image.FromStream(imageStream)
+            End Using
+
+            ' All thumbnails share these handlers, and the sender tells which box was clicked.
+            AddHandler myPictureBox(k).Click, AddressOf poster_Clicked
+            AddHandler myPictureBox(k).MouseEnter, AddressOf poster_MouseEnter
+            AddHandler myPictureBox(k).MouseLeave, AddressOf poster_MouseLeave
+            backdropPanel.Controls.Add(myPictureBox(k))
+
+            ' Each thumbnail is 230 wide, so stepping 242 leaves a 12 pixel gap. The third box (k
+            ' = 2) starts at x = 494, all in one row at y = 10.
+            w += 242
+            k += 1
+        Loop
+        noBackdropsPictureBox.Hide()
+
+    End Sub
+
+    ''' <summary>
+    ''' Copies the clicked thumbnail's file into Backdrops and shows it on the details panel.
+    ''' </summary>
+    Private Sub poster_Clicked(sender As Object, e As EventArgs)
+        Me.Cursor = Cursors.WaitCursor
+        Dim tmpFilename
+        Dim newMoviePosterpath As String = Directory.GetCurrentDirectory & "\Movie Contents\Temp\"
+        ''Seems like a pretentious name for the temp folder in the application's current directory,
+        ''but I'm going with that.
+
+        Dim backdropsMovieContents = Directory.GetCurrentDirectory & "\Movie Contents\Backdrops\"
+        'backdrop data SHOULD be set in the same place as all other movie contents. the backdrops folder inside the movie contents folder
+        Dim setCover As PictureBox = CType(sender, PictureBox)
+
+        Dim generalFunctions As New General_Functions
+        'instance for calling the function removeSpecialCharacters
+        tmpFilename = generalFunctions.removeSpecialCharacters(Movie_Details.titleLabel.Text + setCover.Name.Substring(0, setCover.Name.Length - 2))
+
+        ''I think this code will be the cleanest way of deleting found instances of the image
+        ''apart from them overwriting, which they do.
+        Try
+            Movie_Details.movieDetailsPanel.BackgroundImage.Dispose()
+            Try
+                If File.Exists(IO.Path.Combine(backdropsMovieContents, Movie_Details.titleLabel.Text + ".jpg")) Then
+                    IO.File.Delete(IO.Path.Combine(backdropsMovieContents, tmpFilename + ".jpg"))
+                End If
+            Catch exfile As Exception
+
+            End Try
+
+            ' Overwrite is on, so an existing backdrop with this name is replaced.
+            File.Copy(IO.Path.Combine(newMoviePosterpath, tmpFilename + setCover.Name + ".jpg"), IO.Path.Combine(backdropsMovieContents, tmpFilename + ".jpg"), True)
+            Dim h = backdropsMovieContents + tmpFilename + ".jpg"
+
+            Try
+                Using imageStream As New System.IO.FileStream(h, IO.FileMode.Open, IO.FileAccess.Read)
+                    Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(imageStream)
+                End Using
+            Catch eximage As Exception
+
+            End Try
+        Catch ex As Exception
+
+        End Try
+
+        Me.Cursor = Cursors.Default
+
+    End Sub
+
+    Private Sub poster_MouseEnter(sender As Object, e As EventArgs)
+        Me.Cursor = Cursors.Hand
+    End Sub
+
+    Private Sub poster_MouseLeave(sender As Object, e As EventArgs)
+        Me.Cursor = Cursors.Default
+    End Sub
+    Private Sub browsePictureBox_MouseEnter(sender As Object, e As EventArgs) Handles browsePictureBox.MouseEnter
+    End Sub
+
+    Private Sub browsePictureBox_MouseLeave(sender As Object, e As EventArgs) Handles browsePictureBox.MouseLeave
+    End Sub
+
+    Private Sub closeLabel_click(sender As Object, e As EventArgs) Handles closeLabel.Click
+        Dim arraycount As Integer = myPictureBox.Count
+        Dim i As Integer = 0
+
+        Do While i < arraycount
+            ' Stops at the first empty slot, so only boxes created before it are disposed.
+            If myPictureBox(i) Is Nothing Then Exit Do
+            myPictureBox(i).Dispose()
+
+            i = i + 1
+        Loop
+
+        Me.Close()
+    End Sub
+
+    Private Sub closeLabel_mouseEnter(sender As Object, e As EventArgs) Handles closeLabel.MouseEnter
+        Me.Cursor = Cursors.Hand
+        closeLabel.ForeColor = SystemColors.Highlight
+    End Sub
+    Private Sub closeLabel_mouseLeave(sender As Object, e As EventArgs) Handles closeLabel.MouseLeave
+        Me.Cursor = Cursors.Default
+        closeLabel.ForeColor = SystemColors.ControlDark
+    End Sub
+End Class

@@ -1,0 +1,205 @@
+Imports System.IO
+
+''' <summary>
+''' Helpers shared by the screens. They act on the default form instances (Collection_Browser,
+''' Movie_Details and so on), not on new copies.
+''' </summary>
+Public Class General_Functions
+
+    ''' <summary>
+    ''' Drops each character in the list, then turns periods into spaces. For example, "Alien:
+    ''' 3.mp4" becomes "Alien 3 mp4".
+    ''' </summary>
+    Public Function removeSpecialCharacters(ByVal inputString As String)
+        Dim specialCharacters() As Char = "!@#$%^&*(){}[]""_+<>?/:".ToCharArray()
+        Dim specialCharsFree As New System.Text.StringBuilder
+
+        'Loop through string and append allow characters to our StringBuilder
+        For Each character In inputString
+            If Array.IndexOf(specialCharacters, character) = -1 Then
+                specialCharsFree.Append(character)
+            End If
+        Next
+        ' The period is not in the removal list, so it survives the loop and is only changed to a
+        ' space here.
+        Dim noPeriod As System.Text.StringBuilder = specialCharsFree.Replace(".", " ")
+
+        Return noPeriod.ToString
+    End Function
+
+    ''' <summary>
+    ''' Asks once, then works through every path in Collection_Browser.Dirs. It returns 0 whether or
+    ''' not the user agrees.
+    ''' </summary>
+    Function renameDirectories()
+        Dim result As DialogResult = MessageBox.Show("Tidy up directory names?", "Rename Folders", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        If result = DialogResult.Yes Then
+            Dim i As Integer = 0
+            Dim folderCount As Integer = Collection_Browser.Dirs.Count
+            'Renames folder by trimming file location and moved specified movies to new file.
+            While i < Collection_Browser.Dirs.Count
+                Dim foldernames As String = Collection_Browser.Dirs(i)
+                Dim split() As String
+                ' Only the last path element is cleaned. A path ending in a backslash gives an
+                ' empty name, so no check below matches.
+                split = foldernames.Split("\")
+
+                Dim organizeFolders As String = split(split.Count - 1)
+                Dim j As Integer = 0
+                Dim revised As String
+                ' Dots, dashes and underscores become spaces before any search. For example,
+                ' "Heat.1995-DVDRip_x" becomes "Heat 1995 DVDRip x".
+                Dim replace As String = organizeFolders.Replace(".", " ")
+                Dim replaceDash As String = replace.Replace("-", " ")
+                Dim replaceUnderscore As String = replaceDash.Replace("_", " ")
+
+                'Remove everything after [ character as it usually contains information aobut the movie format
+                If replaceUnderscore.Contains("[") Then
+                    Try
+                        ' Keeps only the text before the first "[". For example, "Heat [HD]"
+                        ' becomes "Heat ". The name passed to the rename is not trimmed; only the
+                        ' next checks see the trimmed text.
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("["), replaceUnderscore.Length - replaceUnderscore.IndexOf("["))
+                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        ' If the rename throws, this line is skipped and the next check works on
+                        ' the longer, uncut name.
+                        replaceUnderscore = revised.Trim
+                    Catch ex As Exception
+
+                    End Try
+                End If
+                'Remove everything after ( character as it usually contains information aobut the movie format
+                If replaceUnderscore.ToLower.Contains("(") Then
+                    Try
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("("), replaceUnderscore.Length - replaceUnderscore.IndexOf("("))
+                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        replaceUnderscore = revised.Trim
+                    Catch ex As Exception
+
+                    End Try
+                End If
+                'Remove everything from 20 including year as imdb.com does not recognise movie names in this format
+                If replaceUnderscore.ToLower.Contains("20") Then
+                    Try
+                        ' Cuts from the first "20" onward. For example, "Inception 2010 720p"
+                        ' becomes "Inception ".
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("20"), replaceUnderscore.Length - replaceUnderscore.IndexOf("20"))
+                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        replaceUnderscore = revised.Trim
+                    Catch ex As Exception
+
+                    End Try
+                End If
+                'Remove everything from .19 including year as imdb.com does not recognise movie names in this format
+                If replaceUnderscore.ToLower.Contains("19") Then
+                    Try
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(".19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(".19"))
+                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        replaceUnderscore = revised.Trim
+                    Catch ex As Exception
+
+                    End Try
+                End If
+
+                ' List of terms that are common to most foldernames and not relevant to moviename
+                Dim nameExtensions As String() = New String() {"axxo", "dvdrip", "brrip", "hdrip", "720p", "1080p", "x264", " eng ", "750mb", "350mb", " ts ", "xvid", "dual audio", "hd rip", "br rip", "dvd rip", " subs ", " limited ", " extended ", "ac3", "dvdscreener", "ts scr", "new source", "publichd", "hardsubs", "hindi", "mkv", " hq ", " nl ", " dts ", " ger ", " pal ", " ntsc ", "dd5.1", "512x384", "25fps", "921kbs", "multisub", "collectors", "edition", "512x288", "24fps", "674kbs", "v7mp3"}
+                Dim word As String
+
+                ' Matching is case-sensitive. Terms padded with spaces only match as separate
+                ' words inside the name. Each match becomes a space, and the folder is renamed
+                ' once per matching term.
+                For Each word In nameExtensions
+                    If replaceUnderscore.Contains(word) Then
+                        replaceUnderscore = replaceUnderscore.Replace(word, " ")
+                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore)
+                    End If
+                Next
+
+                'i is used to check each foldername untill all foldernames have been visited.
+                i = i + 1
+            End While
+        Else
+            Return 0
+        End If
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Only files directly in folderPath are checked, and nothing is asked if there are none. Each
+    ''' file goes into a new folder named after it without its extension. An error on one file is
+    ''' swallowed, so the remaining files are still moved.
+    ''' </summary>
+    Sub addMoviesToFolders(ByVal folderPath)
+
+        Dim moviesnotinfolders As New DirectoryInfo(folderPath)
+        Dim singleMovie As FileInfo
+        Dim moviesarraynotorganised As FileInfo() = moviesnotinfolders.GetFiles()
+        If moviesarraynotorganised.Count <> 0 Then
+            Dim result3 As DialogResult = MessageBox.Show("Movies not in correct folder structure. Add Now?", "Incorrect Structure", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            If result3 = DialogResult.Yes Then
+                For Each singleMovie In moviesarraynotorganised
+                    Try
+
+                        Dim fileExtension As String = IO.Path.GetExtension(singleMovie.ToString)
+                        Dim newFolder = folderPath + "\" + singleMovie.ToString.Replace(fileExtension, "")
+                        System.IO.Directory.CreateDirectory(newFolder)
+                        System.IO.File.Move(folderPath + "\" + singleMovie.ToString, newFolder + "\" + singleMovie.ToString)
+                    Catch ex As Exception
+
+                    End Try
+                Next
+            End If
+        End If
+    End Sub
+
+    Sub navigation(ByVal previousForm)
+        Select Case previousForm
+            Case "Actors"
+                Try
+                    Movie_Details.MovieName = Movie_Details.previousMovieName
+                    Movie_Details.Show()
+
+                    ' ShowDialog blocks until Actors closes, so BringToFront runs only after that.
+                    Actors.ShowDialog()
+                    Actors.BringToFront()
+                Catch ex As Exception
+                    'Navigating back from an archived folder
+                End Try
+            Case "Collection Browser"
+                Collection_Browser.Show()
+                Collection_Browser.SplitContainer1.Panel1.Show()
+                ' Collapsing the second panel opens the browser with only the list panel visible.
+                Collection_Browser.SplitContainer1.Panel2Collapsed = True
+                Collection_Browser.BringToFront()
+            ' "Find Movie" and any unknown name do nothing.
+            Case "Find Movie"
+            Case "Homepage"
+                Homepage.Show()
+                Homepage.BringToFront()
+            Case "Movie Details"
+                Movie_Details.Show()
+                Movie_Details.BringToFront()
+            Case "Search Movies"
+                Search_Movies.Show()
+                Search_Movies.BringToFront()
+            Case Else
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Call this after hideMovieIcons changes; the four icons are shown or hidden together.
+    ''' </summary>
+    Sub movieOptionIcons()
+        If Homepage.hideMovieIcons = True Then
+            Movie_Details.trailerPictureBox2.Hide()
+            Movie_Details.playPictureBox.Hide()
+            Movie_Details.posterViewerPictureBox.Hide()
+            Movie_Details.backdropViewerPictureBox.Hide()
+        Else
+            Movie_Details.trailerPictureBox2.Show()
+            Movie_Details.playPictureBox.Show()
+            Movie_Details.posterViewerPictureBox.Show()
+            Movie_Details.backdropViewerPictureBox.Show()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,680 @@
+Imports System.IO
+Imports System.Xml
+
+''' <summary>
+''' Reads and writes the per-movie metadata XML under Movie Contents\MetaData. All paths hang off
+''' the process's current directory, so anything that changes that directory moves where files are
+''' read and written.
+''' </summary>
+Public Class Xml
+    ''' <summary>
+    ''' This sub procedure is used to load the existing MetaData XML file and save the updated information.
+    ''' The movie directory is then renamed to the new movie name.
+    ''' </summary>
+    Sub SaveXmlData(ByVal movieDirectory)
+        ' Loads the metadata file named after the edited title, overwrites every field from the
+        ' edit form, saves it under that same name, then renames the movie folder to the new
+        ' title.
+        Dim rootPathMetaData As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "MetaData\"
+        Dim movieName As String = Edit_Movie.movieNameTextbox.Text
+        Dim tagline As String = Edit_Movie.tagLineTextBox.Text
+        Dim StarRating As Integer = Edit_Movie.StarRating.Value
+        Dim releaseDate As String = Edit_Movie.releaseDateTextBox.Text
+        Dim genre As String = Edit_Movie.genreTextBox.Text
+        Dim runtime As String = Edit_Movie.runtimeTextBox.Text
+        Dim budget As String = Edit_Movie.budgetTextBox.Text
+        Dim revenue As String = Edit_Movie.revenueTextBox.Text
+        Dim popularity As String = Edit_Movie.popularityTextBox.Text
+        Dim overview1 As String = Edit_Movie.overview1TextBox.Text
+        Dim adult As String = Edit_Movie.adultTextBox.Text
+        Dim homepageLink As String = Movie_Details.homepageURL
+        Dim rating As Integer = Edit_Movie.StarRating.Value
+        Dim TrailerId As String = Movie_Details.trailerID
+        Dim watched As CheckState = Edit_Movie.watchedCheckBox.CheckState
+        Dim certificationPath = Nothing
+        Dim productionCompanyPath = Nothing
+        Try
+            ' The image Tag is expected to hold the image's file path; ReadXmlData later opens
+            ' that value directly as a path. With no image in the box the lookup throws and the
+            ' path stays Nothing.
+            certificationPath = Edit_Movie.certificationPictureBox.Image.Tag
+        Catch ex As Exception
+        End Try
+        Try
+            productionCompanyPath = Edit_Movie.productionCompanyPictureBox.Image.Tag
+        Catch ex As Exception
+        End Try
+        Dim Actor1 As String = Edit_Movie.actorNameTextBox1.Text
+        Dim Actor2 As String = Edit_Movie.actorNameTextBox2.Text
+        Dim Actor3 As String = Edit_Movie.actorNameTextBox3.Text
+        Dim Actor4 As String = Edit_Movie.actorNameTextBox4.Text
+        Dim Actor5 As String = Edit_Movie.actorNameTextBox5.Text
+        Dim Actor6 As String = Edit_Movie.actorNameTextBox6.Text
+        Dim Actor7 As String = Edit_Movie.actorNameTextBox7.Text
+        Dim Actor8 As String = Edit_Movie.actorNameTextBox8.Text
+        Dim Actor9 As String = Edit_Movie.actorNameTextBox9.Text
+        Dim Crew1 As String = Edit_Movie.characterTextBox1.Text
+        Dim Crew2 As String = Edit_Movie.characterTextBox2.Text
+        Dim Crew3 As String = Edit_Movie.characterTextBox3.Text
+        Dim Crew4 As String = Edit_Movie.characterTextBox4.Text
+        Dim Crew5 As String = Edit_Movie.characterTextBox5.Text
+        Dim Crew6 As String = Edit_Movie.characterTextBox6.Text
+        Dim Crew7 As String = Edit_Movie.characterTextBox7.Text
+        Dim Crew8 As String = Edit_Movie.characterTextBox8.Text
+        Dim Crew9 As String = Edit_Movie.characterTextBox9.Text
+        If movieName = "" Then
+            movieName = " "
+        End If
+        If tagline = "" Then
+            tagline = " " ' If the file doesn't have a tagline add the required amount of whitespace
+        End If
+        If StarRating = 0 Then
+            StarRating = 0
+        End If
+        If releaseDate = "" Then
+            releaseDate = " "
+        End If
+        If genre = "" Then
+            genre = " "
+        End If
+        If runtime = "" Then
+            runtime = " 0 mins "
+        End If
+        If budget = "" Then
+            budget = " " ' If the file doesn't have a budget add the required amount of whitespace. 
+        End If
+        If revenue = "" Then
+            revenue = " "
+        End If
+        If popularity = "" Then
+            popularity = " "
+        End If
+        If overview1 = "" Then
+            overview1 = " "
+        End If
+        If adult = "" Then
+            adult = " "
+        End If
+        If homepageLink = "" Then
+            homepageLink = " "
+        End If
+        If rating.ToString = "" Then
+            rating = " "
+        End If
+        If TrailerId = "" Then
+            TrailerId = " "
+        End If
+        If Actor1 = "" Then
+            Actor1 = " "
+        End If
+        If Actor2 = "" Then
+            Actor2 = " "
+        End If
+        If Actor3 = "" Then
+            Actor3 = " "
+        End If
+        If Actor4 = "" Then
+            Actor4 = " "
+        End If
+        If Actor5 = "" Then
+            Actor5 = " "
+        End If
+        If Actor6 = "" Then
+            Actor6 = " "
+        End If
+        If Actor7 = "" Then
+            Actor7 = " "
+        End If
+        If Actor8 = "" Then
+            Actor8 = " "
+        End If
+        If Actor9 = "" Then
+            Actor9 = " "
+        End If
+        If Crew1 = "" Then
+            Crew1 = " "
+        End If
+        If Crew2 = "" Then
+            Crew2 = " "
+        End If
+        If Crew3 = "" Then
+            Crew3 = " "
+        End If
+        If Crew4 = "" Then
+            Crew4 = " "
+        End If
+        If Crew5 = "" Then
+            Crew5 = " "
+        End If
+        If Crew6 = "" Then
+            Crew6 = " "
+        End If
+        If Crew7 = "" Then
+            Crew7 = " "
+        End If
+        If Crew8 = "" Then
+            Crew8 = " "
+        End If
+        If Crew9 = "" Then
+            Crew9 = " "
+        End If
+        ' The file is opened under the title now in the edit box, so a file with that name must
+        ' already exist. An empty box gives the name " .xml". A missing or unreadable file throws
+        ' from here, before the save and the rename.
+        Dim xmlDoc As XDocument = XDocument.Load(rootPathMetaData & movieName & ".xml")
+        Dim query = From p In xmlDoc.Descendants("MovieInfo") Select movieNameValue = p.Element("movieName").Value.ToString, taglineValue = p.Element("tagline").Value.ToString, StarRatingValue = p.Element("StarRating").Value.ToString, releaseDateValue = p.Element("releaseDate").Value.ToString, genreValue = p.Element("genre").Value.ToString, runtimeValue = p.Element("runtime").Value.ToString, budgetValue = p.Element("budget").Value.ToString, revenueValue = p.Element("revenue").Value.ToString, popularityValue = p.Element("popularity").Value.ToString, overview = p.Element("overview").Value.ToString, adultValue = p.Element("adult").Value.ToString, homepage = p.Element("homepage").Value.ToString, ratingValue = p.Element("rating").Value.ToString, trailerIDValue = p.Element("trailerID").Value.ToString, watchedValue = p.Element("watched").Value.ToString, certification = p.Element("certification").Value.ToString, productionCompany = p.Element("productionCompany").Value.ToString
+        Try
+            ' Single needs each tag to appear exactly once. Any missing or repeated tag throws,
+            ' the catch swallows it, and nothing is written because the Save call comes last in
+            ' this block.
+            Dim comment = xmlDoc.Root.Elements("MovieInfo").Elements("movieName").Single
+            comment.Value = Edit_Movie.movieNameTextbox.Text
+            Dim comment2 = xmlDoc.Root.Elements("MovieInfo").Elements("tagline").Single
+            comment2.Value = Edit_Movie.tagLineTextBox.Text
+            Dim comment14 = xmlDoc.Root.Elements("MovieInfo").Elements("StarRating").Single
+            ' StarRating and rating both receive the same slider value, so after a save the two
+            ' tags always match.
+            comment14.Value = Edit_Movie.StarRating.Value
+            Dim comment3 = xmlDoc.Root.Elements("MovieInfo").Elements("releaseDate").Single
+            comment3.Value = Edit_Movie.releaseDateTextBox.Text
+            Dim comment4 = xmlDoc.Root.Elements("MovieInfo").Elements("genre").Single
+            comment4.Value = Edit_Movie.genreTextBox.Text
+            Dim comment13 = xmlDoc.Root.Elements("MovieInfo").Elements("runtime").Single
+            comment13.Value = Edit_Movie.runtimeTextBox.Text
+            Dim comment5 = xmlDoc.Root.Elements("MovieInfo").Elements("budget").Single
+            comment5.Value = Edit_Movie.budgetTextBox.Text
+            Dim comment6 = xmlDoc.Root.Elements("MovieInfo").Elements("revenue").Single
+            comment6.Value = Edit_Movie.revenueTextBox.Text
+            Dim comment7 = xmlDoc.Root.Elements("MovieInfo").Elements("popularity").Single
+            comment7.Value = Edit_Movie.popularityTextBox.Text
+            Dim comment8 = xmlDoc.Root.Elements("MovieInfo").Elements("overview").Single
+            comment8.Value = Edit_Movie.overview1TextBox.Text
+            Dim comment9 = xmlDoc.Root.Elements("MovieInfo").Elements("adult").Single
+            comment9.Value = Edit_Movie.adultTextBox.Text
+            Dim comment10 = xmlDoc.Root.Elements("MovieInfo").Elements("homepage").Single
+            ' homepage and trailerID come from the details screen, not the edit form, so they keep
+            ' whatever ReadXmlData last loaded there.
+            comment10.Value = Movie_Details.homepageURL
+            Dim comment12 = xmlDoc.Root.Elements("MovieInfo").Elements("rating").Single
+            comment12.Value = Edit_Movie.StarRating.Value
+            Dim comment11 = xmlDoc.Root.Elements("MovieInfo").Elements("trailerID").Single
+            comment11.Value = Movie_Details.trailerID
+            Dim comment17 = xmlDoc.Root.Elements("MovieInfo").Elements("certification").Single
+            comment17.Value = certificationPath
+            Dim comment16 = xmlDoc.Root.Elements("MovieInfo").Elements("productionCompany").Single
+            comment16.Value = productionCompanyPath
+            Dim comment15 = xmlDoc.Root.Elements("MovieInfo").Elements("watched").Single
+            ' The CheckState enum converts to its number, so watched is stored as 0 (unchecked), 1
+            ' (checked) or 2 (indeterminate).
+            comment15.Value = watched
+            Dim comment18 = xmlDoc.Root.Elements("Actors").Elements("actor1").Single
+            comment18.Value = Edit_Movie.actorNameTextBox1.Text
+            Dim comment19 = xmlDoc.Root.Elements("Actors").Elements("actor2").Single
+            comment19.Value = Edit_Movie.actorNameTextBox2.Text
+            Dim comment20 = xmlDoc.Root.Elements("Actors").Elements("actor3").Single
+            comment20.Value = Edit_Movie.actorNameTextBox3.Text
+            Dim comment21 = xmlDoc.Root.Elements("Actors").Elements("actor4").Single
+            comment21.Value = Edit_Movie.actorNameTextBox4.Text
+            Dim comment22 = xmlDoc.Root.Elements("Actors").Elements("actor5").Single
+            comment22.Value = Edit_Movie.actorNameTextBox5.Text
+            Dim comment23 = xmlDoc.Root.Elements("Actors").Elements("actor6").Single
+            comment23.Value = Edit_Movie.actorNameTextBox6.Text
+            Dim comment24 = xmlDoc.Root.Elements("Actors").Elements("actor7").Single
+            comment24.Value = Edit_Movie.actorNameTextBox7.Text
+            Dim comment25 = xmlDoc.Root.Elements("Actors").Elements("actor8").Single
+            comment25.Value = Edit_Movie.actorNameTextBox8.Text
+            Dim comment30 = xmlDoc.Root.Elements("Actors").Elements("actor9").Single
+            comment30.Value = Edit_Movie.actorNameTextBox9.Text
+            Dim comment26 = xmlDoc.Root.Elements("Crew").Elements("crewMember1").Single
+            comment26.Value = Edit_Movie.characterTextBox1.Text
+            Dim comment27 = xmlDoc.Root.Elements("Crew").Elements("crewMember2").Single
+            comment27.Value = Edit_Movie.characterTextBox2.Text
+            Dim comment28 = xmlDoc.Root.Elements("Crew").Elements("crewMember3").Single
+            comment28.Value = Edit_Movie.characterTextBox3.Text
+            Dim comment29 = xmlDoc.Root.Elements("Crew").Elements("crewMember4").Single
+            comment29.Value = Edit_Movie.characterTextBox4.Text
+            Dim comment31 = xmlDoc.Root.Elements("Crew").Elements("crewMember5").Single
+            comment31.Value = Edit_Movie.characterTextBox5.Text
+            Dim comment32 = xmlDoc.Root.Elements("Crew").Elements("crewMember6").Single
+            comment32.Value = Edit_Movie.characterTextBox6.Text
+            Dim comment33 = xmlDoc.Root.Elements("Crew").Elements("crewMember7").Single
+            comment33.Value = Edit_Movie.characterTextBox7.Text
+            Dim comment34 = xmlDoc.Root.Elements("Crew").Elements("crewMember8").Single
+            comment34.Value = Edit_Movie.characterTextBox8.Text
+            Dim comment35 = xmlDoc.Root.Elements("Crew").Elements("crewMember9").Single
+            comment35.Value = Edit_Movie.characterTextBox9.Text
+
+            ' The file is written back to the same path it was loaded from.
+            xmlDoc.Save(rootPathMetaData & movieName & ".xml")
+        Catch ex As Exception
+        End Try
+        ' The metadata is saved before the folder is renamed. A failed rename, for example because
+        ' a folder of that name already exists, is ignored. The file then carries the new title
+        ' while the folder keeps its old name.
+        Try
+            FileIO.FileSystem.RenameDirectory(movieDirectory, Edit_Movie.movieNameTextbox.Text)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Sub WriteXmlData()
+        Dim movieName As String = Edit_Movie.movieNameTextbox.Text
+        Dim tagline As String = Edit_Movie.tagLineTextBox.Text
+        Dim StarRating As Integer = Edit_Movie.StarRating.Value
+        Dim releaseDate As String = Edit_Movie.releaseDateTextBox.Text
+        Dim genre As String = Edit_Movie.genreTextBox.Text
+        Dim runtime As String = Edit_Movie.runtimeTextBox.Text
+        Dim budget As String = Edit_Movie.budgetTextBox.Text
+        Dim revenue As String = Edit_Movie.revenueTextBox.Text
+        Dim popularity As String = Edit_Movie.popularityTextBox.Text
+        Dim overview1 As String = Edit_Movie.overview1TextBox.Text
+        Dim adult As String = Edit_Movie.adultTextBox.Text
+        Dim homepageLink As String = Movie_Details.homepageURL
+        Dim rating As Integer = Edit_Movie.StarRating.Value
+        Dim TrailerId As String = Movie_Details.trailerID
+        Dim watched As CheckState = Edit_Movie.watchedCheckBox.CheckState
+        Dim certificationPath = Nothing
+        Dim productionCompanyPath = Nothing
+        ' Both tags are read in one Try, so if the certification box has no image,
+        ' productionCompanyPath also stays Nothing even when that box has one.
+        Try
+            certificationPath = Edit_Movie.certificationPictureBox.Image.Tag
+            productionCompanyPath = Edit_Movie.productionCompanyPictureBox.Image.Tag
+
+        Catch ex As Exception
+        End Try
+        Dim Actor1 As String = Edit_Movie.actorNameTextBox1.Text
+        Dim Actor2 As String = Edit_Movie.actorNameTextBox2.Text
+        Dim Actor3 As String = Edit_Movie.actorNameTextBox3.Text
+        Dim Actor4 As String = Edit_Movie.actorNameTextBox4.Text
+        Dim Actor5 As String = Edit_Movie.actorNameTextBox5.Text
+        Dim Actor6 As String = Edit_Movie.actorNameTextBox6.Text
+        Dim Actor7 As String = Edit_Movie.actorNameTextBox7.Text
+        Dim Actor8 As String = Edit_Movie.actorNameTextBox8.Text
+        Dim Actor9 As String = Edit_Movie.actorNameTextBox9.Text
+        Dim Crew1 As String = Edit_Movie.characterTextBox1.Text
+        Dim Crew2 As String = Edit_Movie.characterTextBox2.Text
+        Dim Crew3 As String = Edit_Movie.characterTextBox3.Text
+        Dim Crew4 As String = Edit_Movie.characterTextBox4.Text
+        Dim Crew5 As String = Edit_Movie.characterTextBox5.Text
+        Dim Crew6 As String = Edit_Movie.characterTextBox6.Text
+        Dim Crew7 As String = Edit_Movie.characterTextBox7.Text
+        Dim Crew8 As String = Edit_Movie.characterTextBox8.Text
+        Dim Crew9 As String = Edit_Movie.characterTextBox9.Text
+        ' Empty fields are written as a single space, and an empty runtime as " 0 mins ", so no
+        ' element is left without text.
+        If movieName = "" Then
+            movieName = " "
+        End If
+        If tagline = "" Then
+            tagline = " " ' If the file doesn't have a tagline add the required amount of whitespace
+        End If
+        If StarRating = 0 Then
+            StarRating = 0
+        End If
+        If releaseDate = "" Then
+            releaseDate = " "
+        End If
+        If genre = "" Then
+            genre = " "
+        End If
+        If runtime = "" Then
+            runtime = " 0 mins "
+        End If
+        If budget = "" Then
+            budget = " " ' If the file doesn't have a budget add the required amount of whitespace. 
+        End If
+        If revenue = "" Then
+            revenue = " "
+        End If
+        If popularity = "" Then
+            popularity = " "
+        End If
+        If overview1 = "" Then
+            overview1 = " "
+        End If
+        If adult = "" Then
+            adult = " "
+        End If
+        If homepageLink = "" Then
+            homepageLink = " "
+        End If
+        If rating.ToString = "" Then
+            rating = " "
+        End If
+        If TrailerId = "" Then
+            TrailerId = " "
+        End If
+        If Actor1 = "" Then
+            Actor1 = " "
+        End If
+        If Actor2 = "" Then
+            Actor2 = " "
+        End If
+        If Actor3 = "" Then
+            Actor3 = " "
+        End If
+        If Actor4 = "" Then
+            Actor4 = " "
+        End If
+        If Actor5 = "" Then
+            Actor5 = " "
+        End If
+        If Actor6 = "" Then
+            Actor6 = " "
+        End If
+        If Actor7 = "" Then
+            Actor7 = " "
+        End If
+        If Actor8 = "" Then
+            Actor8 = " "
+        End If
+        If Actor9 = "" Then
+            Actor9 = " "
+        End If
+        If Crew1 = "" Then
+            Crew1 = " "
+        End If
+        If Crew2 = "" Then
+            Crew2 = " "
+        End If
+        If Crew3 = "" Then
+            Crew3 = " "
+        End If
+        If Crew4 = "" Then
+            Crew4 = " "
+        End If
+        If Crew5 = "" Then
+            Crew5 = " "
+        End If
+        If Crew6 = "" Then
+            Crew6 = " "
+        End If
+        If Crew7 = "" Then
+            Crew7 = " "
+        End If
+        If Crew8 = "" Then
+            Crew8 = " "
+        End If
+        If Crew9 = "" Then
+            Crew9 = " "
+        End If
+        Try
+            Dim rootPathMetaData As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "MetaData\"
+            If Directory.Exists(rootPathMetaData) Then
+
+            Else
+                ' CreateDirectory also creates Movie Contents if it is missing.
+                Directory.CreateDirectory(rootPathMetaData)
+            End If
+            Dim xmlWriterSetting As New XmlWriterSettings
+            xmlWriterSetting.Indent = True
+            ' Create new XmlWriter object with specified file name
+            Dim metaDataWriter As XmlWriter = XmlWriter.Create(rootPathMetaData + movieName + ".xml", xmlWriterSetting)
+            With metaDataWriter
+                ' Write first element 
+                .WriteStartDocument()
+                ' The layout is a MovieData root holding MovieInfo, Actors and Crew. SaveXmlData
+                ' and ReadXmlData look these elements up by exactly these names.
+                .WriteStartElement("MovieData")
+                .WriteStartElement("MovieInfo")
+                metaDataWriter.WriteElementString("movieName", movieName)
+                metaDataWriter.WriteElementString("tagline", tagline)
+                metaDataWriter.WriteElementString("StarRating", StarRating)
+                metaDataWriter.WriteElementString("releaseDate", releaseDate)
+                metaDataWriter.WriteElementString("genre", genre)
+                metaDataWriter.WriteElementString("runtime", runtime)
+                metaDataWriter.WriteElementString("budget", budget)
+                metaDataWriter.WriteElementString("revenue", revenue)
+                metaDataWriter.WriteElementString("popularity", popularity)
+                metaDataWriter.WriteElementString("overview", overview1)
+                metaDataWriter.WriteElementString("adult", adult)
+                metaDataWriter.WriteElementString("homepage", homepageLink)
+                metaDataWriter.WriteElementString("rating", rating)
+                metaDataWriter.WriteElementString("trailerID", TrailerId)
+                ' watched is written as its CheckState number, the same form SaveXmlData stores.
+                metaDataWriter.WriteElementString("watched", watched)
+                metaDataWriter.WriteElementString("certification", certificationPath)
+                metaDataWriter.WriteElementString("productionCompany", productionCompanyPath)
+                .WriteEndElement()
+
+                ' Write Actors Data
+                .WriteStartElement("Actors")
+                metaDataWriter.WriteElementString("actor1", Actor1.ToString)
+                metaDataWriter.WriteElementString("actor2", Actor2.ToString)
+                metaDataWriter.WriteElementString("actor3", Actor3.ToString)
+                metaDataWriter.WriteElementString("actor4", Actor4.ToString)
+                metaDataWriter.WriteElementString("actor5", Actor5.ToString)
+                metaDataWriter.WriteElementString("actor6", Actor6.ToString)
+                metaDataWriter.WriteElementString("actor7", Actor7.ToString)
+                metaDataWriter.WriteElementString("actor8", Actor8.ToString)
+                metaDataWriter.WriteElementString("actor9", Actor9.ToString)
+                .WriteEndElement()
+
+                ' Write Crew Data
+                .WriteStartElement("Crew")
+                metaDataWriter.WriteElementString("crewMember1", Crew1.ToString)
+                metaDataWriter.WriteElementString("crewMember2", Crew2.ToString)
+                metaDataWriter.WriteElementString("crewMember3", Crew3.ToString)
+                metaDataWriter.WriteElementString("crewMember4", Crew4.ToString)
+                metaDataWriter.WriteElementString("crewMember5", Crew5.ToString)
+                metaDataWriter.WriteElementString("crewMember6", Crew6.ToString)
+                metaDataWriter.WriteElementString("crewMember7", Crew7.ToString)
+                metaDataWriter.WriteElementString("crewMember8", Crew8.ToString)
+                metaDataWriter.WriteElementString("crewMember9", Crew9.ToString)
+                .WriteEndElement()
+                ' This closes the MovieData root opened at the start.
+                .WriteEndElement()
+
+                ' Write the Document
+                .WriteEndDocument()
+                ' Write To the file And close it
+                .Close()
+
+            End With
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Besides reporting whether the file exists, this fills the details screen as a side effect.
+    ''' Exceptions from ReadXmlData pass straight to the caller.
+    ''' </summary>
+    Function CheckForExistingFile()
+        Dim fileExists As Boolean = False
+        Dim rootPathMovieData As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "MetaData\"
+        Dim movieFileLocation As String = rootPathMovieData & Homepage.movieName & ".xml"
+        If IO.File.Exists(movieFileLocation) Then
+            ReadXmlData(movieFileLocation)
+            fileExists = True
+        Else
+            fileExists = False
+        End If
+
+        Return fileExists
+    End Function
+
+    ''' <summary>
+    ''' Fills the details screen from one metadata file. Load and the Single lookups are not
+    ''' guarded, so a malformed file or a MovieInfo element that is missing or repeated throws to
+    ''' the caller.
+    ''' </summary>
+    Sub ReadXmlData(ByVal docFilePath As String)
+        Dim xmlDoc As XDocument = XDocument.Load(docFilePath)
+        Dim counter As Integer
+        Dim query1 = From p In xmlDoc.Descendants("MovieInfo") Select movieNameValue = p.Element("movieName").Value.ToString, tagline = p.Element("tagline").Value.ToString, StarRating = p.Element("StarRating").Value.ToString, releaseDate = p.Element("releaseDate").Value.ToString, genre = p.Element("genre").Value.ToString, runtime = p.Element("runtime").Value.ToString, budget = p.Element("budget").Value.ToString, revenue = p.Element("revenue").Value.ToString, popularity = p.Element("popularity").Value.ToString, overview = p.Element("overview").Value.ToString, adult = p.Element("adult").Value.ToString, homepage = p.Element("homepage").Value.ToString, ratingValue = p.Element("rating").Value.ToString, trailerID = p.Element("trailerID").Value.ToString, certification = p.Element("certification").Value.ToString, productionCompany = p.Element("productionCompany").Value.ToString
+        Movie_Details.titleLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("movieName").Value
+        Movie_Details.taglineLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("tagline").Value
+        Movie_Details.releaseDateLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("releaseDate").Value
+        Movie_Details.genreLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("genre").Value
+        Movie_Details.runtimeLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("runtime").Value
+        Movie_Details.budgetLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("budget").Value
+        Movie_Details.revenueLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("revenue").Value
+        Movie_Details.popularityLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("popularity").Value
+        Movie_Details.overviewTextBox.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("overview").Value
+        Movie_Details.adultLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("adult").Value
+        Movie_Details.homepageURL = xmlDoc.Root.Elements("MovieInfo").Single.Element("homepage").Value
+        Dim rating = xmlDoc.Root.Elements("MovieInfo").Single.Element("rating").Value
+        ' The stored rating must be numeric text because it is converted implicitly to the
+        ' control's value. A stored 7 shows as "7 / 10".
+        Movie_Details.StarRate1.Value = rating
+        Movie_Details.ratingLabel2.Text = rating.ToString & " / 10"
+        Movie_Details.trailerID = xmlDoc.Root.Elements("MovieInfo").Single.Element("trailerID").Value
+        Dim actorImageDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
+        ' Actor is the fixed x of each row's picture, with the labels 20 pixels to its right at x
+        ' = 30. Character is the running y of the current row.
+        Dim Actor As Integer = 10
+        Dim Character As Integer = 10
+        For counter = 1 To 10
+            If counter = 11 Then
+                Exit For
+            End If
+            ' Only the first pass finds castTextBox empty; the AppendText(" ") in this branch
+            ' makes it non-empty, so every later pass takes the Else branch and stacks rows
+            ' downward.
+            If Movie_Details.castTextBox.Text = "" Then
+                Dim CharacterLabel As New LinkLabel
+                Dim ActorLabel As New LinkLabel
+                Dim ActorPicture As New PictureBox
+
+                ActorPicture.Height = 15
+                ActorPicture.Width = 15
+                ActorPicture.SizeMode = PictureBoxSizeMode.StretchImage
+                ActorPicture.Name = "actor" + counter.ToString
+                Try
+                    Dim Rootpath As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
+                    Dim ImageName As String = xmlDoc.Root.Elements("Actors").Elements("actor" + counter.ToString).Value
+                    ' Actor pictures are looked up as the actor's name plus ".jpg". A missing file
+                    ' is caught and leaves the picture blank.
+                    Dim FileLocation = Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + counter.ToString).Value & ".jpg"
+                    Using fs As New FileStream(FileLocation, FileMode.Open, FileAccess.Read)
+                        ActorPicture.Image = Image.FromStream(fs)
+                    End Using
+                Catch ex As Exception
+                End Try
+
+
+                ActorLabel.LinkBehavior = LinkBehavior.NeverUnderline
+                ActorLabel.BackColor = Color.FromArgb(10, 10, 10)
+                ActorLabel.LinkColor = SystemColors.ControlDark
+                ActorLabel.VisitedLinkColor = SystemColors.ControlDark
+                ActorLabel.ActiveLinkColor = SystemColors.Highlight
+                ' Value on a sequence of elements gives the first match's text, or Nothing when
+                ' there is none, so a missing actorN or crewMemberN tag yields a blank label
+                ' instead of an exception.
+                ActorLabel.Text = xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value
+                ActorLabel.AutoSize = True
+                ActorLabel.Location = New System.Drawing.Point((Actor + 20), Character)
+                ActorLabel.Name = "crewLabel" + counter.ToString
+
+                Movie_Details.castTextBox.Controls.Add(ActorPicture)
+                Movie_Details.castTextBox.Controls.Add(ActorLabel)
+                Movie_Details.castTextBox.AppendText(" ")
+
+                CharacterLabel.LinkBehavior = LinkBehavior.NeverUnderline
+                CharacterLabel.BackColor = Color.FromArgb(10, 10, 10)
+                CharacterLabel.LinkColor = SystemColors.ControlDark
+                CharacterLabel.VisitedLinkColor = SystemColors.ControlDark
+                CharacterLabel.ActiveLinkColor = SystemColors.Highlight
+                CharacterLabel.Text = xmlDoc.Root.Elements("Crew").Elements("crewMember" + (counter + 1).ToString).Value
+                CharacterLabel.AutoSize = True
+
+                ' This is the position just past the last character of characterTextBox; in an
+                ' empty box that is its start.
+                CharacterLabel.Location = Movie_Details.characterTextBox.GetPositionFromCharIndex(Movie_Details.characterTextBox.TextLength)
+                CharacterLabel.Name = "characterLabel" + counter.ToString
+                Movie_Details.characterTextBox.Controls.Add(CharacterLabel)
+            Else
+                Dim CharacterLabel As New LinkLabel
+                Dim ActorLabel As New LinkLabel
+                Dim ActorPicture As New PictureBox
+                ActorPicture.SizeMode = PictureBoxSizeMode.StretchImage
+                ActorPicture.Height = 15
+                ActorPicture.Width = 15
+
+                ActorPicture.Name = "actor" + counter.ToString
+                ' The row offset grows before anything is placed, so the first Else row sits at y
+                ' = 33 and later ones at 56, 79 and so on, below the row at y = 10 from the first
+                ' pass.
+                Character = Character + 23
+                ActorPicture.Location = New System.Drawing.Point(Actor, Character)
+                Try
+                    Dim Rootpath As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
+                    ' Here the picture, like both labels, reads entry counter + 1.
+                    Using fs As New FileStream(Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value & ".jpg", FileMode.Open, FileAccess.Read)
+                        ActorPicture.Image = Image.FromStream(fs)
+                    End Using
+                Catch ex As Exception
+                End Try
+
+                ActorLabel.LinkBehavior = LinkBehavior.NeverUnderline
+                ActorLabel.BackColor = Color.FromArgb(10, 10, 10)
+                ActorLabel.LinkColor = SystemColors.ControlDark
+                ActorLabel.VisitedLinkColor = SystemColors.ControlDark
+                ActorLabel.ActiveLinkColor = SystemColors.Highlight
+                ActorLabel.Text = xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value
+                ActorLabel.AutoSize = True
+                ActorLabel.Location = New System.Drawing.Point((Actor + 20), Character)
+                ActorLabel.Name = "crewLabel" + counter.ToString
+
+                Movie_Details.castTextBox.Controls.Add(ActorPicture)
+                Movie_Details.castTextBox.Controls.Add(ActorLabel)
+
+                CharacterLabel.LinkBehavior = LinkBehavior.NeverUnderline
+                CharacterLabel.BackColor = Color.FromArgb(10, 10, 10)
+                CharacterLabel.LinkColor = SystemColors.ControlDark
+                CharacterLabel.VisitedLinkColor = SystemColors.ControlDark
+                CharacterLabel.ActiveLinkColor = SystemColors.Highlight
+                CharacterLabel.Text = xmlDoc.Root.Elements("Crew").Elements("crewMember" + (counter + 1).ToString).Value
+                CharacterLabel.AutoSize = True
+                CharacterLabel.Location = New System.Drawing.Point(Actor, Character)
+                CharacterLabel.Name = "characterLabel" + counter.ToString
+                Movie_Details.characterTextBox.Controls.Add(CharacterLabel)
+                ' This keeps the picture on top of the z-order inside castTextBox.
+                ActorPicture.BringToFront()
+
+            End If
+
+        Next
+        Dim PosterDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Posters"
+        Dim MovieName = xmlDoc.Root.Elements("MovieInfo").Single.Element("movieName").Value
+        Dim PosterPathName As String
+        PosterPathName = (PosterDirectory & "\" & MovieName & ".jpg")
+        ' A missing poster leaves whatever image the box already shows. A file that exists but is
+        ' not a valid image throws out of this method, since this block has no catch.
+        If System.IO.File.Exists(PosterPathName) Then
+            Using fs As New FileStream(PosterPathName, FileMode.Open, FileAccess.Read)
+                Movie_Details.posterPictureBox2.Image = Image.FromStream(fs)
+            End Using
+        End If
+
+        Dim BackdropDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Backdrops"
+        ' PosterPathName is reused here to hold the backdrop path.
+        PosterPathName = (BackdropDirectory & "\" & MovieName & ".jpg")
+        If System.IO.File.Exists(PosterPathName) Then
+            Using fs As New FileStream(PosterPathName, FileMode.Open, FileAccess.Read)
+                Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(fs)
+            End Using
+
+        End If
+        Try
+            ' The stored value is used as a complete file path. An empty or stale path is caught
+            ' and leaves the previous image in place.
+            Dim certification = xmlDoc.Root.Elements("MovieInfo").Single.Element("certification").Value
+            Using fs As New FileStream(certification, FileMode.Open, FileAccess.Read)
+                Movie_Details.certificationPictureBox.Image = Image.FromStream(fs)
+            End Using
+
+
+        Catch ex As Exception
+        End Try
+        Try
+            Dim productionCompany = xmlDoc.Root.Elements("MovieInfo").Single.Element("productionCompany").Value
+            Using fs As New FileStream(productionCompany, FileMode.Open, FileAccess.Read)
+                Movie_Details.productionCompanyPictureBox2.Image = Image.FromStream(fs)
+            End Using
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+End Class
