@@ -208,7 +208,7 @@ Public Class Now_Playing
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
                 End Try
-                NowPlayingfolderLocation(i) = "No Poster"
+                NowPlayingPosterPaths(i) = "No Poster"
             Next i
         Catch ex As Exception
         End Try

@@ -145,7 +145,7 @@ Public Class Popular
                 End Try
 
 
-                PopularfolderLocation(i) = "No Poster"
+                popularPosterPaths(i) = "No Poster"
 
             Next
         Catch ex As Exception
