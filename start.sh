@@ -8,8 +8,8 @@ dotnet build stubs/TmdbService/TmdbService.vbproj -nologo -v q
 port=${TMDB_SERVICE_PORT:-18080}
 mono stubs/TmdbService/bin/Debug/net48/TmdbService.exe "$port" & service=$!
 trap 'kill $service' EXIT
-sleep 1
+for i in $(seq 100); do (echo >/dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
 mkdir -p "run/Movie Contents"
 cd run
-http_proxy=http://127.0.0.1:$port MONO_IOMAP=all USERNAME=${USERNAME:-${USER:-$(whoami)}} \
+FONTCONFIG_FILE=$PWD/../fonts.conf http_proxy=http://127.0.0.1:$port MONO_IOMAP=all USERNAME=${USERNAME:-${USER:-$(whoami)}} \
   mono ../src/bin/Debug/net48/SolviRa.exe

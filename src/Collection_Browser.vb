@@ -55,6 +55,7 @@ Public Class Collection_Browser
             myPictureBox(i) = New PictureBox
             myPictureBox(i).Size = New Size(77, 110)
             myPictureBox(i).SizeMode = PictureBoxSizeMode.StretchImage
+            myPictureBox(i).BorderStyle = BorderStyle.FixedSingle
             myPictureBox(i).Location = New Point(25 + (i Mod 8) * 100, 10 + (i \ 8) * 130)
             myPictureBox(i).Tag = dirs(i)
             Dim poster As String = Directory.GetCurrentDirectory & "\Movie Contents\Posters\" & g.removeSpecialCharacters(name) & ".jpg"

@@ -45,6 +45,8 @@ Public Class General_Functions
                 split = foldernames.Split("\")
 
                 Dim organizeFolders As String = split(split.Count - 1)
+                ' Each rename starts from the folder's current path, so Dirs(i) follows every rename.
+                Dim parentFolder As String = foldernames.Remove(foldernames.Length - organizeFolders.Length)
                 Dim j As Integer = 0
                 Dim revised As String
                 ' Dots, dashes and underscores become spaces before any search. For example,
@@ -61,6 +63,7 @@ Public Class General_Functions
                         ' next checks see the trimmed text.
                         revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("["), replaceUnderscore.Length - replaceUnderscore.IndexOf("["))
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        Collection_Browser.Dirs(i) = parentFolder & revised
                         ' If the rename throws, this line is skipped and the next check works on
                         ' the longer, uncut name.
                         replaceUnderscore = revised.Trim
@@ -73,6 +76,7 @@ Public Class General_Functions
                     Try
                         revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("("), replaceUnderscore.Length - replaceUnderscore.IndexOf("("))
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
                     Catch ex As Exception
 
@@ -85,6 +89,7 @@ Public Class General_Functions
                         ' becomes "Inception ".
                         revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("20"), replaceUnderscore.Length - replaceUnderscore.IndexOf("20"))
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
                     Catch ex As Exception
 
@@ -95,6 +100,7 @@ Public Class General_Functions
                     Try
                         revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(".19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(".19"))
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
+                        Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
                     Catch ex As Exception
 
@@ -107,11 +113,12 @@ Public Class General_Functions
 
                 ' Matching is case-sensitive. Terms padded with spaces only match as separate
                 ' words inside the name. Each match becomes a space, and the folder is renamed
-                ' once per matching term.
+                ' once per matching term, each time from its current name.
                 For Each word In nameExtensions
                     If replaceUnderscore.Contains(word) Then
                         replaceUnderscore = replaceUnderscore.Replace(word, " ")
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore)
+                        Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore
                     End If
                 Next
 
@@ -140,10 +147,10 @@ Public Class General_Functions
                 For Each singleMovie In moviesarraynotorganised
                     Try
 
-                        Dim fileExtension As String = IO.Path.GetExtension(singleMovie.ToString)
-                        Dim newFolder = folderPath + "\" + singleMovie.ToString.Replace(fileExtension, "")
+                        Dim fileExtension As String = IO.Path.GetExtension(singleMovie.Name)
+                        Dim newFolder = folderPath + "\" + singleMovie.Name.Replace(fileExtension, "")
                         System.IO.Directory.CreateDirectory(newFolder)
-                        System.IO.File.Move(folderPath + "\" + singleMovie.ToString, newFolder + "\" + singleMovie.ToString)
+                        System.IO.File.Move(folderPath + "\" + singleMovie.Name, newFolder + "\" + singleMovie.Name)
                     Catch ex As Exception
 
                     End Try

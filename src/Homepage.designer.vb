@@ -444,7 +444,7 @@ Partial Class Homepage
         Me.settingPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.settingPictureBox.TabIndex = 1
         Me.settingPictureBox.TabStop = False
-        Me.settingPictureBox.Visible = False
+        Me.settingPictureBox.Visible = True
         '
         'searchButton
         '

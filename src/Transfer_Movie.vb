@@ -80,7 +80,12 @@ Public Class Transfer_Movie
 
     End Sub
 
+    ''' <summary>
+    ''' Copies the movie's folder, Homepage.movieLocation, onto the drive that was double-clicked.
+    ''' </summary>
     Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick
-
+        Dim movieFolder As String = Homepage.movieLocation.Split("\").Last
+        CopyDirectory(Homepage.movieLocation, IO.Path.Combine(ListView1.SelectedItems(0).Text, movieFolder))
+        Me.Close()
     End Sub
 End Class
