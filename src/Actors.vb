@@ -144,7 +144,8 @@ Public Class Actors
         Dim senderPicBox As PictureBox = sender
         Dim movieName = senderPicBox.Name
         Homepage.movieName = movieName
-        Movie_Details.Close()
+        ' Disposed, not closed: Mono does not close a form while this dialog is open over it.
+        Movie_Details.Dispose()
         Homepage.previousForm = "Actors"
         Homepage.hideMovieIcons = True
         Movie_Details.Show()

@@ -255,8 +255,17 @@ Public Class Find_Movie
 
     End Sub
 
+    ''' <summary>
+    ''' Makes the clicked result the film shown on the details screen, as Search_Movies.picClicked
+    ''' does: the details are disposed (Mono does not close a form while this dialog is open over
+    ''' it) and opened again for its title.
+    ''' </summary>
     Private Sub poster_clicked(sender As Object, e As EventArgs)
         Dim pic As PictureBox = CType(sender, PictureBox)
+        Homepage.movieName = pic.Name
+        Me.Close()
+        Movie_Details.Dispose()
+        Movie_Details.Show()
     End Sub
 
     Private Sub searchPictureBox_Click(sender As Object, e As EventArgs) Handles searchPictureBox.Click

@@ -280,11 +280,11 @@ Partial Public Class Movie_Details
             DirectoryArray = Directory.GetDirectories(GetCertificationDirectory)
             For CertificationCounter As Integer = 0 To (DirectoryArray.Count - 1)
                 Dim fullFileName As String = DirectoryArray(CertificationCounter)
-                Dim splitNameIntoArray() As String = fullFileName.Split("\"c)
+                Dim splitNameIntoArray() As String = fullFileName.Split("\"c, "/"c)
                 Dim fileNameWithOutExtension = splitNameIntoArray(splitNameIntoArray.Count - 1)
                 ' The folder name must equal the code exactly, including case.
                 If fileNameWithOutExtension = (certification) Then
-                    certificationPictureBox.Image = Image.FromFile(GetCertificationDirectory + "\" + fileNameWithOutExtension + "\folder.png") ''The overall directory plus the name without extension plus folder.png
+                    certificationPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GetCertificationDirectory + "\" + fileNameWithOutExtension + "\folder.png"))) ''The overall directory plus the name without extension plus folder.png
                     CertificationIcon = GetCertificationDirectory + "\" + fileNameWithOutExtension + "\folder.png" ''The overall directory plus the name without extension plus folder.png
 
                     Exit For

@@ -206,10 +206,10 @@ Partial Public Class Movie_Details
         Dim imagePath As String = path + "\" + nameOfMovie + ".jpg"
 
         If IO.File.Exists(imagePath) = True Then
-            posterPictureBox2.Image = Image.FromFile(imagePath)
+            posterPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
             ' A separate Bitmap is read only for its dimensions and disposed at once so it does
             ' not hold the file open.
-            Dim getImageResolution As New Bitmap(imagePath)
+            Dim getImageResolution As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
             imgResolutionLabel.Text = getImageResolution.Width.ToString() & " x " & getImageResolution.Height.ToString()
             getImageResolution.Dispose()
         Else
@@ -230,8 +230,8 @@ Partial Public Class Movie_Details
             ' If no size downloaded, the failure is swallowed and the picture and resolution label
             ' keep their previous values.
             Try
-                posterPictureBox2.Image = Image.FromFile(imagePath)
-                Dim getImageResolution As New Bitmap(imagePath)
+                posterPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
+                Dim getImageResolution As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
                 imgResolutionLabel.Text = getImageResolution.Width.ToString() & " x " & getImageResolution.Height.ToString()
             Catch ex As Exception
 

@@ -26,9 +26,9 @@ Partial Public Class Movie_Details
         ' A cached file always wins, so a better backdrop is only fetched after the cached file is
         ' deleted.
         If (IO.File.Exists(backdropPath)) Then
-            ' Image.FromFile keeps the file open while the image is in use, so the cached file
-            ' cannot be replaced or deleted while it is shown.
-            movieDetailsPanel.BackgroundImage = Image.FromFile(backdropPath)
+            ' The image is read from a copy in memory, so the cached file is not held open while
+            ' it is shown.
+            movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(backdropPath)))
         Else
             Try
                 ' posterPath is appended as is and must start with "/", e.g. "/abc.jpg" gives
@@ -73,7 +73,7 @@ Partial Public Class Movie_Details
             ' Throws when every download failed; the error is ignored and the background is left
             ' unchanged.
             Try
-                movieDetailsPanel.BackgroundImage = Image.FromFile(backdropPath)
+                movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(backdropPath)))
             Catch ex As Exception
             End Try
         End If

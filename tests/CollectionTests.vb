@@ -69,6 +69,7 @@ Public Class CollectionTests
                    Ui.Forms.Movie_Details.Close()
                    browser.Close()
                End Sub)
+        File.Delete(Path.Combine(posters, "Saltwind.jpg"))
     End Sub
 
     <Fact>

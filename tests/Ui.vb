@@ -12,6 +12,10 @@ Friend Module Ui
     Private ReadOnly answers As New List(Of System.Windows.Forms.Timer)
     Private handlerFailure As Exception
     Friend WorkFolder As String
+    ''' <summary>
+    ''' The project's folder, four up from the tests' build output.
+    ''' </summary>
+    Friend ReadOnly Repository As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Ui).Assembly.Location), "..", "..", "..", ".."))
 
     Friend ReadOnly Property Forms As SolviRa.My.MyProject.MyForms
         Get
@@ -84,6 +88,31 @@ Friend Module Ui
         timer.Start()
     End Sub
 
+    ''' <summary>
+    ''' Runs the action shortly (once ready, when that is given), on the forms' thread, inside the
+    ''' dialog the program is about to open with ShowDialog; if it fails, the open dialogs are
+    ''' closed so the test goes on.
+    ''' </summary>
+    Friend Sub Later(action As Action, Optional ready As Func(Of Boolean) = Nothing)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 500}
+        Dim ticks = 0
+        AddHandler timer.Tick, Sub()
+                                   ticks += 1
+                                   If ready IsNot Nothing AndAlso Not ready() AndAlso ticks < 60 Then Return
+                                   timer.Stop()
+                                   Try
+                                       action()
+                                   Catch ex As Exception
+                                       handlerFailure = ex
+                                       For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                           dialog.Close()
+                                       Next
+                                   End Try
+                               End Sub
+        answers.Add(timer)
+        timer.Start()
+    End Sub
+
     Private Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
@@ -100,7 +129,13 @@ Friend Module Ui
 
     Private Sub Start()
         WorkFolder = Path.Combine(Path.GetTempPath(), "solvira-tests-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(WorkFolder, "Movie Contents"))
+        ' The art the program ships beside its start folder.
+        Dim art = Path.Combine(Repository, "run", "Movie Contents", "Resources")
+        For Each file In Directory.GetFiles(art, "*", SearchOption.AllDirectories)
+            Dim copy = Path.Combine(WorkFolder, "Movie Contents", "Resources", file.Substring(art.Length + 1))
+            Directory.CreateDirectory(Path.GetDirectoryName(copy))
+            IO.File.Copy(file, copy)
+        Next
         Directory.SetCurrentDirectory(WorkFolder)
         ' A failure inside an event handler comes back to the test instead of opening a dialog.
         Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
