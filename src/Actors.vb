@@ -75,7 +75,7 @@ Public Class Actors
         Dim horizontalSpace As Integer = 10
         Dim verticalSpace As Integer = 10
         Dim picBoxArray(creditCount) As PictureBox
-        noOfMoviesLabel.Text = creditCount
+        noOfMoviesLabel.Text = creditCount + 1
 
         Dim Counter As Integer
         Dim FilePath

@@ -284,6 +284,7 @@ Partial Class Movie_Details
         '
         'editMoviePictureBox
         '
+        Me.editMoviePictureBox.Image = My.Resources.Resources.Edit_Icon
         Me.editMoviePictureBox.Location = New System.Drawing.Point(0, 23)
         Me.editMoviePictureBox.Name = "editMoviePictureBox"
         Me.editMoviePictureBox.Size = New System.Drawing.Size(27, 24)
@@ -292,10 +293,11 @@ Partial Class Movie_Details
         Me.editMoviePictureBox.TabStop = False
         Me.editMoviePictureBox.Tag = "Edit Contents"
         Me.moEdit.SetToolTip(Me.editMoviePictureBox, "Edits the contents of this movie and save locally")
-        Me.editMoviePictureBox.Visible = False
+        Me.editMoviePictureBox.Visible = True
         '
         'UpdateMoviePictureBox
         '
+        Me.UpdateMoviePictureBox.Image = My.Resources.Resources.Update_Icon
         Me.UpdateMoviePictureBox.Location = New System.Drawing.Point(0, 3)
         Me.UpdateMoviePictureBox.Name = "UpdateMoviePictureBox"
         Me.UpdateMoviePictureBox.Size = New System.Drawing.Size(27, 23)
@@ -304,7 +306,7 @@ Partial Class Movie_Details
         Me.UpdateMoviePictureBox.TabStop = False
         Me.UpdateMoviePictureBox.Tag = "Not the right movie?"
         Me.moUpdate.SetToolTip(Me.UpdateMoviePictureBox, "Not the right movie, try our quick update")
-        Me.UpdateMoviePictureBox.Visible = False
+        Me.UpdateMoviePictureBox.Visible = True
         '
         'posterViewerPictureBox
         '

@@ -104,6 +104,7 @@ Public Class DetailsTests
                                 Assert.NotNull(card.mugshotPictureBox.Image)
                                 Dim posters = card.Transparent_Panel2.Controls.OfType(Of PictureBox).ToList()
                                 Assert.Equal(films.Count, posters.Count)
+                                Assert.Equal(CStr(films.Count), card.noOfMoviesLabel.Text)
                                 Ui.Raise(posters.First(Function(p) p.Name = other), "Click", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                             End Sub, Function() Ui.Forms.Actors.Transparent_Panel2.Controls.OfType(Of PictureBox).Any())
                    Ui.Raise(label, "LinkClicked", New LinkLabelLinkClickedEventArgs(label.Links(0)))
