@@ -524,7 +524,7 @@ Public Class Xml
         ' = 30. Character is the running y of the current row.
         Dim Actor As Integer = 10
         Dim Character As Integer = 10
-        For counter = 1 To 10
+        For counter = 0 To 8
             If counter = 11 Then
                 Exit For
             End If
@@ -542,10 +542,10 @@ Public Class Xml
                 ActorPicture.Name = "actor" + counter.ToString
                 Try
                     Dim Rootpath As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
-                    Dim ImageName As String = xmlDoc.Root.Elements("Actors").Elements("actor" + counter.ToString).Value
+                    Dim ImageName As String = xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value
                     ' Actor pictures are looked up as the actor's name plus ".jpg". A missing file
                     ' is caught and leaves the picture blank.
-                    Dim FileLocation = Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + counter.ToString).Value & ".jpg"
+                    Dim FileLocation = Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value & ".jpg"
                     Using fs As New FileStream(FileLocation, FileMode.Open, FileAccess.Read)
                         ActorPicture.Image = Image.FromStream(fs)
                     End Using
