@@ -35,8 +35,8 @@ Public Class Xml
         Dim productionCompanyPath = Nothing
         Try
             ' The image Tag is expected to hold the image's file path; ReadXmlData later opens
-            ' that value directly as a path. With no image in the box the lookup throws and the
-            ' path stays Nothing.
+            ' that value directly as a path. With no image in the box the lookup throws, the
+            ' path stays Nothing and the tag is saved empty.
             certificationPath = Edit_Movie.certificationPictureBox.Image.Tag
         Catch ex As Exception
         End Try
@@ -200,9 +200,9 @@ Public Class Xml
             Dim comment11 = xmlDoc.Root.Elements("MovieInfo").Elements("trailerID").Single
             comment11.Value = Movie_Details.trailerID
             Dim comment17 = xmlDoc.Root.Elements("MovieInfo").Elements("certification").Single
-            comment17.Value = certificationPath
+            comment17.Value = If(certificationPath, "")
             Dim comment16 = xmlDoc.Root.Elements("MovieInfo").Elements("productionCompany").Single
-            comment16.Value = productionCompanyPath
+            comment16.Value = If(productionCompanyPath, "")
             Dim comment15 = xmlDoc.Root.Elements("MovieInfo").Elements("watched").Single
             ' The CheckState enum converts to its number, so watched is stored as 0 (unchecked), 1
             ' (checked) or 2 (indeterminate).
