@@ -503,7 +503,8 @@ Public Class Xml
         Dim counter As Integer
         Dim query1 = From p In xmlDoc.Descendants("MovieInfo") Select movieNameValue = p.Element("movieName").Value.ToString, tagline = p.Element("tagline").Value.ToString, StarRating = p.Element("StarRating").Value.ToString, releaseDate = p.Element("releaseDate").Value.ToString, genre = p.Element("genre").Value.ToString, runtime = p.Element("runtime").Value.ToString, budget = p.Element("budget").Value.ToString, revenue = p.Element("revenue").Value.ToString, popularity = p.Element("popularity").Value.ToString, overview = p.Element("overview").Value.ToString, adult = p.Element("adult").Value.ToString, homepage = p.Element("homepage").Value.ToString, ratingValue = p.Element("rating").Value.ToString, trailerID = p.Element("trailerID").Value.ToString, certification = p.Element("certification").Value.ToString, productionCompany = p.Element("productionCompany").Value.ToString
         Movie_Details.titleLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("movieName").Value
-        Movie_Details.taglineLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("tagline").Value
+        ' Shown as fetchData shows it, after two spaces in capitals; Edit_Movie takes those off again.
+        Movie_Details.taglineLabel.Text = "  " + xmlDoc.Root.Elements("MovieInfo").Single.Element("tagline").Value.ToUpper
         Movie_Details.releaseDateLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("releaseDate").Value
         Movie_Details.genreLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("genre").Value
         Movie_Details.runtimeLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("runtime").Value
