@@ -523,7 +523,7 @@ Public Class Edit_Movie
 
             'Loop through folders
             For i = 0 To DirArray.Count - 1
-                Dim splitter() As String = DirArray(i).Split("\")
+                Dim splitter() As String = DirArray(i).Split({"\"c, "/"c})
                 Dim awardNOMINATION As String = splitter(splitter.Count - 1)
 
                 ' Exact, case-sensitive match against the last segment of the folder path; the
@@ -769,10 +769,8 @@ Public Class Edit_Movie
 
                     File.Copy(filePath, DirectoryPath, True)
 
-                    ' Image.FromFile keeps folder.png locked for as long as this image lives. The
-                    ' Dispose calls at the top of this handler release it before the next
-                    ' overwrite.
-                    productionCompanyPictureBox.Image = Image.FromFile(DirectoryPath)
+                    ' Read through memory, so folder.png is not held open by this image.
+                    productionCompanyPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
 
                     productionCompanyPictureBox.Image.Tag = DirectoryPath
                 Catch ex As Exception
@@ -818,9 +816,8 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    ' Image.FromFile keeps this file locked while the image lives. The Dispose at
-                    ' the top of the handler releases it before the next copy onto the same path.
-                    actorPictureBox1.Image = Image.FromFile(DirectoryPath)
+                    ' Read through memory, so the file is not held open by this image.
+                    actorPictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -860,7 +857,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox2.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -900,7 +897,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox3.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox3.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -940,7 +937,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox4.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox4.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -980,7 +977,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox5.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox5.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1020,7 +1017,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox6.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox6.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
                 End Try
 
@@ -1059,7 +1056,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox7.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox7.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1099,7 +1096,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox8.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox8.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1139,7 +1136,7 @@ Public Class Edit_Movie
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox9.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox9.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1234,7 +1231,7 @@ Public Class Edit_Movie
 
                 Try
                     File.Copy(posterSaveLocation, path, True)
-                    posterPictureBox.Image = Image.FromFile(path)
+                    posterPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
                 Catch ex As Exception
 
                 End Try
@@ -1250,7 +1247,7 @@ Public Class Edit_Movie
 
                 Try
                     File.Copy(backdropSaveLocation, path, True)
-                    backdropPictureBox.Image = Image.FromFile(path)
+                    backdropPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
                 Catch ex As Exception
 
                 End Try
