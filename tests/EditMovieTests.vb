@@ -1,0 +1,159 @@
+''' <summary>
+''' Job 15: editing a movie from its details, kept as metadata (Edit_Movie and Xml).
+''' </summary>
+Public Class EditMovieTests
+
+    <Fact>
+    Public Sub EditSavesRenamesTheFolderAndTheNextEditKeepsTheValues()
+        Dim collection = Ui.NewFolder("edit")
+        Directory.CreateDirectory(Path.Combine(collection, "Saltwind"))
+        File.WriteAllText(Path.Combine(collection, "Saltwind", "Saltwind.mkv"), "video")
+        Dim picked = Path.Combine(Ui.NewFolder("pictures"), "poster.png")
+        Using poster As New Bitmap(31, 47)
+            poster.Save(picked, Imaging.ImageFormat.Png)
+        End Using
+        Dim cast = {"Theodora Vance-Whitlock", "Rafe Quinlan", "Tobias Wrenfield", "Declan Mossgrove", "Felix Adeyemi-Shaw", "Kenji Armitage", "Jasper Kettleby", "Augustin Ravelle", "Ngozi Pemberton"}
+        Ui.Run(Sub()
+                   SolviRa.My.Settings.movieFolder = collection
+                   Ui.Answer(Nothing, "Yes")
+                   Ui.Forms.Collection_Browser.Show()
+                   Open("Saltwind")
+                   Edit(Sub(dialog)
+                            Assert.Equal("the storm is only the beginning.", dialog.tagLineTextBox.Text)
+                            Assert.Equal({"Theodora Vance-Whitlock", "Rafferty Quinlan"}, {dialog.actorNameTextBox1.Text, dialog.actorNameTextBox2.Text})
+                            dialog.movieNameTextbox.Text = "Saltwind Redux"
+                            dialog.tagLineTextBox.Text = "Salt on the wind."
+                            dialog.StarRating.Value = 9
+                            dialog.actorNameTextBox2.Text = "Rafe Quinlan"
+                            dialog.watchedCheckBox.Checked = True
+                            Ui.Answer(picked, "Open")
+                            Ui.Raise(dialog.posterPictureBox, "Click", EventArgs.Empty)
+                        End Sub)
+                   Assert.True(File.Exists(Path.Combine(collection, "Saltwind Redux", "Saltwind.mkv")))
+                   Open("Saltwind Redux")
+                   Assert.Equal(collection & "\Saltwind Redux", Ui.Forms.Homepage.movieLocation)
+                   Assert.Equal(New Size(31, 47), Ui.Forms.Movie_Details.posterPictureBox2.Image.Size)
+                   ' The second edit opens with what the first saved, and saves again.
+                   Edit(Sub(dialog)
+                            Assert.Equal("salt on the wind.", dialog.tagLineTextBox.Text)
+                            Assert.Equal(cast, {dialog.actorNameTextBox1, dialog.actorNameTextBox2, dialog.actorNameTextBox3, dialog.actorNameTextBox4, dialog.actorNameTextBox5, dialog.actorNameTextBox6, dialog.actorNameTextBox7, dialog.actorNameTextBox8, dialog.actorNameTextBox9}.Select(Function(box) box.Text))
+                            Assert.True(dialog.watchedCheckBox.Checked)
+                            dialog.StarRating.Value = 8
+                        End Sub)
+                   Open("Saltwind Redux")
+                   Dim details = Ui.Forms.Movie_Details
+                   Assert.Equal({"Saltwind Redux", "  SALT ON THE WIND."}, {details.titleLabel.Text, details.taglineLabel.Text})
+                   Assert.Equal(8.0, details.StarRate1.Value)
+                   Assert.Equal(cast, Enumerable.Range(0, 9).Select(Function(i) details.castTextBox.Controls("crewLabel" & i).Text))
+                   details.Close()
+                   Ui.Forms.Collection_Browser.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WriteFillsEveryEmptyField()
+        Ui.Run(Sub()
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Brambleholt"
+                   ' The cast boxes start as "Unknown"; here all are cleared.
+                   For i As Integer = 1 To 9
+                       Ui.Member(Ui.Forms.Edit_Movie, "actorNameTextBox" & i).Text = ""
+                       Ui.Member(Ui.Forms.Edit_Movie, "characterTextBox" & i).Text = ""
+                   Next
+                   Call New SolviRa.Xml().WriteXmlData()
+               End Sub)
+        Dim saved As New System.Xml.XmlDocument With {.PreserveWhitespace = True}
+        saved.Load(Path.Combine(Ui.WorkFolder, "Movie Contents", "MetaData", "Brambleholt.xml"))
+        Assert.Equal(" 0 mins ", saved.SelectSingleNode("//runtime").InnerText)
+        For Each name In {"tagline", "releaseDate", "genre", "budget", "revenue", "popularity", "overview", "adult", "homepage", "trailerID"}.Concat(Enumerable.Range(1, 9).SelectMany(Function(i) {"actor" & i, "crewMember" & i}))
+            Assert.Equal(" ", saved.SelectSingleNode("//" & name).InnerText)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub WatchedIsSavedAsItsStateAndReadBackCheckedUnlessUnchecked()
+        Ui.Run(Sub()
+                   Ui.Forms.Movie_Details.titleLabel.Text = "Midnight Ferry"
+                   For Each state In {CheckState.Checked, CheckState.Unchecked, CheckState.Indeterminate}
+                       Ui.Forms.Edit_Movie = Nothing
+                       Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Midnight Ferry"
+                       Ui.Forms.Edit_Movie.watchedCheckBox.CheckState = state
+                       Call New SolviRa.Xml().WriteXmlData()
+                       Ui.Forms.Edit_Movie = Nothing
+                       Ui.Forms.Edit_Movie.Show()
+                       Assert.Equal(If(state = CheckState.Unchecked, CheckState.Unchecked, CheckState.Checked), Ui.Forms.Edit_Movie.watchedCheckBox.CheckState)
+                       Ui.Forms.Edit_Movie.Close()
+                   Next
+                   Ui.Forms.Movie_Details = Nothing
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedTaglineComesBackToTheEditAsTyped()
+        Ui.Run(Sub()
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "The Copper Orchard"
+                   Ui.Forms.Edit_Movie.tagLineTextBox.Text = "every harvest has a price."
+                   Dim xml As New SolviRa.Xml
+                   xml.WriteXmlData()
+                   Ui.Forms.Movie_Details = Nothing
+                   xml.ReadXmlData(Path.Combine(Ui.WorkFolder, "Movie Contents", "MetaData", "The Copper Orchard.xml"))
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.Show()
+                   Assert.Equal("every harvest has a price.", Ui.Forms.Edit_Movie.tagLineTextBox.Text)
+                   Ui.Forms.Edit_Movie.Close()
+                   Ui.Forms.Movie_Details = Nothing
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveRenamesTheFolderWhoseTidiedNameIsTheOriginalTitle()
+        Dim collection = Ui.NewFolder("match")
+        Directory.CreateDirectory(Path.Combine(collection, "Brambleholt"))
+        Directory.CreateDirectory(Path.Combine(collection, "MIDNIGHT.FERRY"))
+        Ui.Run(Sub()
+                   Ui.Forms.Collection_Browser.Dirs = {collection & "\Brambleholt", collection & "\MIDNIGHT.FERRY"}
+                   Ui.Forms.Movie_Details.titleLabel.Text = "Midnight Ferry"
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.Show()
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Night Crossing"
+                   Ui.Raise(Ui.Forms.Edit_Movie.savePictureBox, "Click", EventArgs.Empty)
+                   Assert.Equal({collection & "\Brambleholt", collection & "\Night Crossing"}, Ui.Forms.Collection_Browser.Dirs)
+                   Ui.Forms.Collection_Browser = Nothing
+                   Ui.Forms.Movie_Details = Nothing
+               End Sub)
+        Assert.Equal({"Brambleholt", "Night Crossing"}, Directory.GetDirectories(collection).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a movie in the collection browser, which opens its details.
+    ''' </summary>
+    Private Shared Sub Open(title As String)
+        Dim label = Ui.Forms.Collection_Browser.SplitContainer1.Panel1.Controls.Cast(Of Control).Single(Function(c) c.Text = title)
+        Ui.Raise(label, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the details' edit icon; once the (modal) dialog shows, runs the action on it and
+    ''' clicks save. A failure closes the dialog and is thrown after it.
+    ''' </summary>
+    Private Shared Sub Edit(action As Action(Of SolviRa.Edit_Movie))
+        Dim failure As Exception = Nothing
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Ui.Forms.Edit_Movie
+                                   If Not dialog.Visible Then Exit Sub
+                                   timer.Dispose()
+                                   Try
+                                       action(dialog)
+                                       Ui.Raise(dialog.savePictureBox, "Click", EventArgs.Empty)
+                                   Catch ex As Exception
+                                       failure = ex
+                                       dialog.Close()
+                                   End Try
+                               End Sub
+        timer.Start()
+        Ui.Raise(Ui.Forms.Movie_Details.editMoviePictureBox, "Click", EventArgs.Empty)
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+End Class
