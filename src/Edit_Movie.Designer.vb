@@ -983,6 +983,7 @@ Partial Class Edit_Movie
         '
         'StarRating
         '
+        Me.TableLayoutPanel2.SetColumnSpan(Me.StarRating, 9)
         Me.StarRating.DisplayOnly = False
         Me.StarRating.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StarRating.Location = New System.Drawing.Point(116, 64)
