@@ -592,8 +592,9 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Posters\" & movieNameTextbox.Text & ".jpg"
 
                 ' Images on both forms are released first so that no loaded image still holds the
-                ' target file when it is overwritten. The inner Try blocks cover boxes that have
-                ' no image yet.
+                ' target file when it is overwritten; the details' box is emptied, as a disposed
+                ' image left there throws when it is next painted. The inner Try blocks cover
+                ' boxes that have no image yet.
                 Try
                     Try
                         posterPictureBox.Image.Dispose()
@@ -602,7 +603,7 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.posterPictureBox2.Image.Dispose()
+                        Movie_Details.posterPictureBox2.Image = Nothing
                     Catch ex As Exception
 
                     End Try
@@ -654,7 +655,7 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.movieDetailsPanel.BackgroundImage.Dispose()
+                        Movie_Details.movieDetailsPanel.BackgroundImage = Nothing
                     Catch ex As Exception
 
                     End Try
@@ -708,7 +709,7 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.certificationPictureBox.Image.Dispose()
+                        Movie_Details.certificationPictureBox.Image = Nothing
                     Catch ex As Exception
 
                     End Try
@@ -762,7 +763,7 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.productionCompanyPictureBox2.Image.Dispose()
+                        Movie_Details.productionCompanyPictureBox2.Image = Nothing
                     Catch ex As Exception
 
                     End Try
@@ -811,7 +812,7 @@ Public Class Edit_Movie
                     ' from 1, so "actor0" there belongs to actorPictureBox1 here.
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor0") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -852,7 +853,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor1") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -892,7 +893,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor2") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -932,7 +933,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor3") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -972,7 +973,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor4") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -1012,7 +1013,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor5") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -1051,7 +1052,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor6") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -1091,7 +1092,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor7") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
@@ -1131,7 +1132,7 @@ Public Class Edit_Movie
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor8") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
