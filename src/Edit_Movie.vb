@@ -13,7 +13,7 @@ Public Class Edit_Movie
     ''' </summary>
     Dim editfolderClassification As String = Nothing
     ''' <summary>
-    ''' Lowercased company name as searched at load, or Nothing when no studio folder matched.
+    ''' Name of the studio folder matched at load, or Nothing when no studio folder matched.
     ''' </summary>
     Dim editProductionCompany As String = Nothing
     ''' <summary>
@@ -434,7 +434,7 @@ Public Class Edit_Movie
                     End Using
 
                     productionCompanyPictureBox.Image.Tag = Dirs(i).FullName & "\folder.png"
-                    editProductionCompany = CompanyName.tolower
+                    editProductionCompany = DirName
 
                     Exit Sub
 
@@ -750,9 +750,8 @@ Public Class Edit_Movie
 
             If fileExists = True Then
                 ' The target is the shared folder.png of a studio, so every film using that studio
-                ' shows the new image. The path is built from editProductionCompany, the
-                ' lowercased name that was searched at load, not from the name of the folder that
-                ' matched.
+                ' shows the new image. The path is built from editProductionCompany, the name of
+                ' the folder that matched at load (folder names are case-sensitive under Mono).
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Resources\Studios\" & editProductionCompany & "\folder.png"
 
                 Try
