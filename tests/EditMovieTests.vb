@@ -8,10 +8,19 @@ Public Class EditMovieTests
         Dim collection = Ui.NewFolder("edit")
         Directory.CreateDirectory(Path.Combine(collection, "Saltwind"))
         File.WriteAllText(Path.Combine(collection, "Saltwind", "Saltwind.mkv"), "video")
-        Dim picked = Path.Combine(Ui.NewFolder("pictures"), "poster.png")
-        Using poster As New Bitmap(31, 47)
-            poster.Save(picked, Imaging.ImageFormat.Png)
-        End Using
+        Dim pictures = Ui.NewFolder("pictures")
+        For Each size In {New Size(31, 47), New Size(13, 17), New Size(41, 19), New Size(5, 5)}
+            Using picture As New Bitmap(size.Width, size.Height)
+                picture.Save(Path.Combine(pictures, size.Width & ".png"), Imaging.ImageFormat.Png)
+            End Using
+        Next
+        Dim studio = Path.Combine(Ui.WorkFolder, "Movie Contents", "Resources", "Studios", "Deepwater Pictures")
+        Directory.CreateDirectory(studio)
+        File.Copy(Path.Combine(pictures, "5.png"), Path.Combine(studio, "folder.png"), True)
+        Dim pick = Sub(box As PictureBox, width As Integer)
+                       Ui.Answer(Path.Combine(pictures, width & ".png"), "Open")
+                       Ui.Raise(box, "Click", EventArgs.Empty)
+                   End Sub
         Dim cast = {"Theodora Vance-Whitlock", "Rafe Quinlan", "Tobias Wrenfield", "Declan Mossgrove", "Felix Adeyemi-Shaw", "Kenji Armitage", "Jasper Kettleby", "Augustin Ravelle", "Ngozi Pemberton"}
         Ui.Run(Sub()
                    SolviRa.My.Settings.movieFolder = collection
@@ -26,9 +35,14 @@ Public Class EditMovieTests
                             dialog.StarRating.Value = 9
                             dialog.actorNameTextBox2.Text = "Rafe Quinlan"
                             dialog.watchedCheckBox.Checked = True
-                            Ui.Answer(picked, "Open")
-                            Ui.Raise(dialog.posterPictureBox, "Click", EventArgs.Empty)
+                            pick(dialog.posterPictureBox, 31)
+                            pick(dialog.actorPictureBox2, 13)
+                            pick(dialog.productionCompanyPictureBox, 41)
+                            Assert.Equal({New Size(31, 47), New Size(13, 17), New Size(41, 19)}, {dialog.posterPictureBox.Image.Size, dialog.actorPictureBox2.Image.Size, dialog.productionCompanyPictureBox.Image.Size})
                         End Sub)
+                   ' The details behind the dialog can still be painted.
+                   Ui.Forms.Movie_Details.Refresh()
+                   Assert.Equal(File.ReadAllBytes(Path.Combine(pictures, "41.png")), File.ReadAllBytes(Path.Combine(studio, "folder.png")))
                    Assert.True(File.Exists(Path.Combine(collection, "Saltwind Redux", "Saltwind.mkv")))
                    Open("Saltwind Redux")
                    Assert.Equal(collection & "\Saltwind Redux", Ui.Forms.Homepage.movieLocation)
