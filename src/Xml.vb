@@ -275,10 +275,11 @@ Public Class Xml
         Dim watched As CheckState = Edit_Movie.watchedCheckBox.CheckState
         Dim certificationPath = Nothing
         Dim productionCompanyPath = Nothing
-        ' Both tags are read in one Try, so if the certification box has no image,
-        ' productionCompanyPath also stays Nothing even when that box has one.
         Try
             certificationPath = Edit_Movie.certificationPictureBox.Image.Tag
+        Catch ex As Exception
+        End Try
+        Try
             productionCompanyPath = Edit_Movie.productionCompanyPictureBox.Image.Tag
 
         Catch ex As Exception
