@@ -665,6 +665,9 @@ Public Class Xml
             Using fs As New FileStream(certification, FileMode.Open, FileAccess.Read)
                 Movie_Details.certificationPictureBox.Image = Image.FromStream(fs)
             End Using
+            ' As fetchData does, for Edit_Movie: the icon's folder (e.g. "12A") names the
+            ' certification, and the logo's folder the studio.
+            Movie_Details.editCertification = IO.Path.GetFileName(IO.Path.GetDirectoryName(certification.Replace("\", "/")))
 
 
         Catch ex As Exception
@@ -674,6 +677,7 @@ Public Class Xml
             Using fs As New FileStream(productionCompany, FileMode.Open, FileAccess.Read)
                 Movie_Details.productionCompanyPictureBox2.Image = Image.FromStream(fs)
             End Using
+            Movie_Details.editProductionCompany = IO.Path.GetFileName(IO.Path.GetDirectoryName(productionCompany.Replace("\", "/")))
 
         Catch ex As Exception
         End Try
