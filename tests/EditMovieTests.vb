@@ -47,8 +47,11 @@ Public Class EditMovieTests
                    Open("Saltwind Redux")
                    Assert.Equal(collection & "\Saltwind Redux", Ui.Forms.Homepage.movieLocation)
                    Assert.Equal(New Size(31, 47), Ui.Forms.Movie_Details.posterPictureBox2.Image.Size)
-                   ' The second edit opens with what the first saved, and saves again.
+                   ' The second edit, in a new dialog as after a restart, opens with what the first
+                   ' saved, and saves again.
+                   Ui.Forms.Edit_Movie = Nothing
                    Edit(Sub(dialog)
+                            Assert.Equal(New Size(41, 19), dialog.productionCompanyPictureBox.Image.Size)
                             Assert.Equal("salt on the wind.", dialog.tagLineTextBox.Text)
                             Assert.Equal(cast, {dialog.actorNameTextBox1, dialog.actorNameTextBox2, dialog.actorNameTextBox3, dialog.actorNameTextBox4, dialog.actorNameTextBox5, dialog.actorNameTextBox6, dialog.actorNameTextBox7, dialog.actorNameTextBox8, dialog.actorNameTextBox9}.Select(Function(box) box.Text))
                             Assert.True(dialog.watchedCheckBox.Checked)
