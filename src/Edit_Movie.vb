@@ -805,7 +805,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox1.Text & ".jpg"
 
                 Try
-                    actorPictureBox1.Image.Dispose()
+                    actorPictureBox1.Image = Nothing
 
                     ' Movie_Details names its actor pictures from 0, this form numbers its boxes
                     ' from 1, so "actor0" there belongs to actorPictureBox1 here.
@@ -848,7 +848,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox2.Text & ".jpg"
 
                 Try
-                    actorPictureBox2.Image.Dispose()
+                    actorPictureBox2.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor1") Then
@@ -888,7 +888,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox3.Text & ".jpg"
 
                 Try
-                    actorPictureBox3.Image.Dispose()
+                    actorPictureBox3.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor2") Then
@@ -928,7 +928,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox4.Text & ".jpg"
 
                 Try
-                    actorPictureBox4.Image.Dispose()
+                    actorPictureBox4.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor3") Then
@@ -968,7 +968,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox5.Text & ".jpg"
 
                 Try
-                    actorPictureBox5.Image.Dispose()
+                    actorPictureBox5.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor4") Then
@@ -1008,7 +1008,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox6.Text & ".jpg"
 
                 Try
-                    actorPictureBox6.Image.Dispose()
+                    actorPictureBox6.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor5") Then
@@ -1047,7 +1047,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox7.Text & ".jpg"
 
                 Try
-                    actorPictureBox7.Image.Dispose()
+                    actorPictureBox7.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor6") Then
@@ -1087,7 +1087,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox8.Text & ".jpg"
 
                 Try
-                    actorPictureBox8.Image.Dispose()
+                    actorPictureBox8.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor7") Then
@@ -1127,7 +1127,7 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox9.Text & ".jpg"
 
                 Try
-                    actorPictureBox9.Image.Dispose()
+                    actorPictureBox9.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor8") Then
