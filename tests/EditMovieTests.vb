@@ -36,9 +36,9 @@ Public Class EditMovieTests
                             dialog.actorNameTextBox2.Text = "Rafe Quinlan"
                             dialog.watchedCheckBox.Checked = True
                             pick(dialog.posterPictureBox, 31)
-                            pick(dialog.actorPictureBox2, 13)
+                            pick(dialog.actorPictureBox3, 13)
                             pick(dialog.productionCompanyPictureBox, 41)
-                            Assert.Equal({New Size(31, 47), New Size(13, 17), New Size(41, 19)}, {dialog.posterPictureBox.Image.Size, dialog.actorPictureBox2.Image.Size, dialog.productionCompanyPictureBox.Image.Size})
+                            Assert.Equal({New Size(31, 47), New Size(13, 17), New Size(41, 19)}, {dialog.posterPictureBox.Image.Size, dialog.actorPictureBox3.Image.Size, dialog.productionCompanyPictureBox.Image.Size})
                         End Sub)
                    ' The details behind the dialog can still be painted.
                    Ui.Forms.Movie_Details.Refresh()
@@ -56,6 +56,9 @@ Public Class EditMovieTests
                             Assert.Equal(cast, {dialog.actorNameTextBox1, dialog.actorNameTextBox2, dialog.actorNameTextBox3, dialog.actorNameTextBox4, dialog.actorNameTextBox5, dialog.actorNameTextBox6, dialog.actorNameTextBox7, dialog.actorNameTextBox8, dialog.actorNameTextBox9}.Select(Function(box) box.Text))
                             Assert.True(dialog.watchedCheckBox.Checked)
                             dialog.StarRating.Value = 8
+                            ' The renamed actor has no photo yet; one is picked into the empty box.
+                            pick(dialog.actorPictureBox2, 13)
+                            Assert.Equal(New Size(13, 17), dialog.actorPictureBox2.Image.Size)
                         End Sub)
                    Open("Saltwind Redux")
                    Dim details = Ui.Forms.Movie_Details
