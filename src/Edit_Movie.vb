@@ -13,7 +13,7 @@ Public Class Edit_Movie
     ''' </summary>
     Dim editfolderClassification As String = Nothing
     ''' <summary>
-    ''' Lowercased company name as searched at load, or Nothing when no studio folder matched.
+    ''' Name of the studio folder matched at load, or Nothing when no studio folder matched.
     ''' </summary>
     Dim editProductionCompany As String = Nothing
     ''' <summary>
@@ -434,7 +434,7 @@ Public Class Edit_Movie
                     End Using
 
                     productionCompanyPictureBox.Image.Tag = Dirs(i).FullName & "\folder.png"
-                    editProductionCompany = CompanyName.tolower
+                    editProductionCompany = DirName
 
                     Exit Sub
 
@@ -523,7 +523,7 @@ Public Class Edit_Movie
 
             'Loop through folders
             For i = 0 To DirArray.Count - 1
-                Dim splitter() As String = DirArray(i).Split("\")
+                Dim splitter() As String = DirArray(i).Split({"\"c, "/"c})
                 Dim awardNOMINATION As String = splitter(splitter.Count - 1)
 
                 ' Exact, case-sensitive match against the last segment of the folder path; the
@@ -592,8 +592,9 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Posters\" & movieNameTextbox.Text & ".jpg"
 
                 ' Images on both forms are released first so that no loaded image still holds the
-                ' target file when it is overwritten. The inner Try blocks cover boxes that have
-                ' no image yet.
+                ' target file when it is overwritten; the details' box is emptied, as a disposed
+                ' image left there throws when it is next painted. The inner Try blocks cover
+                ' boxes that have no image yet.
                 Try
                     Try
                         posterPictureBox.Image.Dispose()
@@ -602,7 +603,7 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.posterPictureBox2.Image.Dispose()
+                        Movie_Details.posterPictureBox2.Image = Nothing
                     Catch ex As Exception
 
                     End Try
@@ -654,7 +655,7 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.movieDetailsPanel.BackgroundImage.Dispose()
+                        Movie_Details.movieDetailsPanel.BackgroundImage = Nothing
                     Catch ex As Exception
 
                     End Try
@@ -708,7 +709,7 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.certificationPictureBox.Image.Dispose()
+                        Movie_Details.certificationPictureBox.Image = Nothing
                     Catch ex As Exception
 
                     End Try
@@ -749,9 +750,8 @@ Public Class Edit_Movie
 
             If fileExists = True Then
                 ' The target is the shared folder.png of a studio, so every film using that studio
-                ' shows the new image. The path is built from editProductionCompany, the
-                ' lowercased name that was searched at load, not from the name of the folder that
-                ' matched.
+                ' shows the new image. The path is built from editProductionCompany, the name of
+                ' the folder that matched at load (folder names are case-sensitive under Mono).
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Resources\Studios\" & editProductionCompany & "\folder.png"
 
                 Try
@@ -762,17 +762,15 @@ Public Class Edit_Movie
                     End Try
 
                     Try
-                        Movie_Details.productionCompanyPictureBox2.Image.Dispose()
+                        Movie_Details.productionCompanyPictureBox2.Image = Nothing
                     Catch ex As Exception
 
                     End Try
 
                     File.Copy(filePath, DirectoryPath, True)
 
-                    ' Image.FromFile keeps folder.png locked for as long as this image lives. The
-                    ' Dispose calls at the top of this handler release it before the next
-                    ' overwrite.
-                    productionCompanyPictureBox.Image = Image.FromFile(DirectoryPath)
+                    ' Read through memory, so folder.png is not held open by this image.
+                    productionCompanyPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
 
                     productionCompanyPictureBox.Image.Tag = DirectoryPath
                 Catch ex As Exception
@@ -807,20 +805,19 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox1.Text & ".jpg"
 
                 Try
-                    actorPictureBox1.Image.Dispose()
+                    actorPictureBox1.Image = Nothing
 
                     ' Movie_Details names its actor pictures from 0, this form numbers its boxes
                     ' from 1, so "actor0" there belongs to actorPictureBox1 here.
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor0") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    ' Image.FromFile keeps this file locked while the image lives. The Dispose at
-                    ' the top of the handler releases it before the next copy onto the same path.
-                    actorPictureBox1.Image = Image.FromFile(DirectoryPath)
+                    ' Read through memory, so the file is not held open by this image.
+                    actorPictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -851,16 +848,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox2.Text & ".jpg"
 
                 Try
-                    actorPictureBox2.Image.Dispose()
+                    actorPictureBox2.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor1") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox2.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -891,16 +888,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox3.Text & ".jpg"
 
                 Try
-                    actorPictureBox3.Image.Dispose()
+                    actorPictureBox3.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor2") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox3.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox3.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -931,16 +928,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox4.Text & ".jpg"
 
                 Try
-                    actorPictureBox4.Image.Dispose()
+                    actorPictureBox4.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor3") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox4.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox4.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -971,16 +968,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox5.Text & ".jpg"
 
                 Try
-                    actorPictureBox5.Image.Dispose()
+                    actorPictureBox5.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor4") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox5.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox5.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1011,16 +1008,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox6.Text & ".jpg"
 
                 Try
-                    actorPictureBox6.Image.Dispose()
+                    actorPictureBox6.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor5") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox6.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox6.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
                 End Try
 
@@ -1050,16 +1047,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox7.Text & ".jpg"
 
                 Try
-                    actorPictureBox7.Image.Dispose()
+                    actorPictureBox7.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor6") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox7.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox7.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1090,16 +1087,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox8.Text & ".jpg"
 
                 Try
-                    actorPictureBox8.Image.Dispose()
+                    actorPictureBox8.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor7") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox8.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox8.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1130,16 +1127,16 @@ Public Class Edit_Movie
                 DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox9.Text & ".jpg"
 
                 Try
-                    actorPictureBox9.Image.Dispose()
+                    actorPictureBox9.Image = Nothing
 
                     For Each ctl As PictureBox In Movie_Details.castTextBox.Controls.OfType(Of PictureBox)
                         If ctl.Name.Contains("actor8") Then
-                            ctl.Image.Dispose()
+                            ctl.Image = Nothing
                         End If
                     Next
 
                     File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox9.Image = Image.FromFile(DirectoryPath)
+                    actorPictureBox9.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
                 Catch ex As Exception
 
                 End Try
@@ -1234,7 +1231,7 @@ Public Class Edit_Movie
 
                 Try
                     File.Copy(posterSaveLocation, path, True)
-                    posterPictureBox.Image = Image.FromFile(path)
+                    posterPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
                 Catch ex As Exception
 
                 End Try
@@ -1250,7 +1247,7 @@ Public Class Edit_Movie
 
                 Try
                     File.Copy(backdropSaveLocation, path, True)
-                    backdropPictureBox.Image = Image.FromFile(path)
+                    backdropPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
                 Catch ex As Exception
 
                 End Try

@@ -35,8 +35,8 @@ Public Class Xml
         Dim productionCompanyPath = Nothing
         Try
             ' The image Tag is expected to hold the image's file path; ReadXmlData later opens
-            ' that value directly as a path. With no image in the box the lookup throws and the
-            ' path stays Nothing.
+            ' that value directly as a path. With no image in the box the lookup throws, the
+            ' path stays Nothing and the tag is saved empty.
             certificationPath = Edit_Movie.certificationPictureBox.Image.Tag
         Catch ex As Exception
         End Try
@@ -200,9 +200,9 @@ Public Class Xml
             Dim comment11 = xmlDoc.Root.Elements("MovieInfo").Elements("trailerID").Single
             comment11.Value = Movie_Details.trailerID
             Dim comment17 = xmlDoc.Root.Elements("MovieInfo").Elements("certification").Single
-            comment17.Value = certificationPath
+            comment17.Value = If(certificationPath, "")
             Dim comment16 = xmlDoc.Root.Elements("MovieInfo").Elements("productionCompany").Single
-            comment16.Value = productionCompanyPath
+            comment16.Value = If(productionCompanyPath, "")
             Dim comment15 = xmlDoc.Root.Elements("MovieInfo").Elements("watched").Single
             ' The CheckState enum converts to its number, so watched is stored as 0 (unchecked), 1
             ' (checked) or 2 (indeterminate).
@@ -275,10 +275,11 @@ Public Class Xml
         Dim watched As CheckState = Edit_Movie.watchedCheckBox.CheckState
         Dim certificationPath = Nothing
         Dim productionCompanyPath = Nothing
-        ' Both tags are read in one Try, so if the certification box has no image,
-        ' productionCompanyPath also stays Nothing even when that box has one.
         Try
             certificationPath = Edit_Movie.certificationPictureBox.Image.Tag
+        Catch ex As Exception
+        End Try
+        Try
             productionCompanyPath = Edit_Movie.productionCompanyPictureBox.Image.Tag
 
         Catch ex As Exception
@@ -503,7 +504,8 @@ Public Class Xml
         Dim counter As Integer
         Dim query1 = From p In xmlDoc.Descendants("MovieInfo") Select movieNameValue = p.Element("movieName").Value.ToString, tagline = p.Element("tagline").Value.ToString, StarRating = p.Element("StarRating").Value.ToString, releaseDate = p.Element("releaseDate").Value.ToString, genre = p.Element("genre").Value.ToString, runtime = p.Element("runtime").Value.ToString, budget = p.Element("budget").Value.ToString, revenue = p.Element("revenue").Value.ToString, popularity = p.Element("popularity").Value.ToString, overview = p.Element("overview").Value.ToString, adult = p.Element("adult").Value.ToString, homepage = p.Element("homepage").Value.ToString, ratingValue = p.Element("rating").Value.ToString, trailerID = p.Element("trailerID").Value.ToString, certification = p.Element("certification").Value.ToString, productionCompany = p.Element("productionCompany").Value.ToString
         Movie_Details.titleLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("movieName").Value
-        Movie_Details.taglineLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("tagline").Value
+        ' Shown as fetchData shows it, after two spaces in capitals; Edit_Movie takes those off again.
+        Movie_Details.taglineLabel.Text = "  " + xmlDoc.Root.Elements("MovieInfo").Single.Element("tagline").Value.ToUpper
         Movie_Details.releaseDateLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("releaseDate").Value
         Movie_Details.genreLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("genre").Value
         Movie_Details.runtimeLabel2.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("runtime").Value
@@ -524,7 +526,7 @@ Public Class Xml
         ' = 30. Character is the running y of the current row.
         Dim Actor As Integer = 10
         Dim Character As Integer = 10
-        For counter = 1 To 10
+        For counter = 0 To 8
             If counter = 11 Then
                 Exit For
             End If
@@ -542,10 +544,10 @@ Public Class Xml
                 ActorPicture.Name = "actor" + counter.ToString
                 Try
                     Dim Rootpath As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
-                    Dim ImageName As String = xmlDoc.Root.Elements("Actors").Elements("actor" + counter.ToString).Value
+                    Dim ImageName As String = xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value
                     ' Actor pictures are looked up as the actor's name plus ".jpg". A missing file
                     ' is caught and leaves the picture blank.
-                    Dim FileLocation = Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + counter.ToString).Value & ".jpg"
+                    Dim FileLocation = Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value & ".jpg"
                     Using fs As New FileStream(FileLocation, FileMode.Open, FileAccess.Read)
                         ActorPicture.Image = Image.FromStream(fs)
                     End Using
@@ -663,6 +665,9 @@ Public Class Xml
             Using fs As New FileStream(certification, FileMode.Open, FileAccess.Read)
                 Movie_Details.certificationPictureBox.Image = Image.FromStream(fs)
             End Using
+            ' As fetchData does, for Edit_Movie: the icon's folder (e.g. "12A") names the
+            ' certification, and the logo's folder the studio.
+            Movie_Details.editCertification = IO.Path.GetFileName(IO.Path.GetDirectoryName(certification.Replace("\", "/")))
 
 
         Catch ex As Exception
@@ -672,6 +677,7 @@ Public Class Xml
             Using fs As New FileStream(productionCompany, FileMode.Open, FileAccess.Read)
                 Movie_Details.productionCompanyPictureBox2.Image = Image.FromStream(fs)
             End Using
+            Movie_Details.editProductionCompany = IO.Path.GetFileName(IO.Path.GetDirectoryName(productionCompany.Replace("\", "/")))
 
         Catch ex As Exception
         End Try
