@@ -197,8 +197,10 @@ Partial Public Class Movie_Details
     End Sub
 
     Private Sub editMoviePictureBox_Click(sender As System.Object, e As System.EventArgs) Handles editMoviePictureBox.Click
-        ' Opened modally, so this form cannot be used until editing ends.
+        ' Opened modally, so this form cannot be used until editing ends. Disposed afterwards, so
+        ' the next edit starts from a new dialog rather than the last film's values.
         Edit_Movie.ShowDialog()
+        Edit_Movie.Dispose()
     End Sub
 
     Private Sub fetchPosterPictureBox_Click(sender As System.Object, e As System.EventArgs)
