@@ -58,10 +58,9 @@ Public Class General_Functions
                 'Remove everything after [ character as it usually contains information aobut the movie format
                 If replaceUnderscore.Contains("[") Then
                     Try
-                        ' Keeps only the text before the first "[". For example, "Heat [HD]"
-                        ' becomes "Heat ". The name passed to the rename is not trimmed; only the
-                        ' next checks see the trimmed text.
-                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("["), replaceUnderscore.Length - replaceUnderscore.IndexOf("["))
+                        ' Keeps only the text before the first "[", without trailing spaces, as
+                        ' Windows names the folder. For example, "Heat [HD]" becomes "Heat".
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("["), replaceUnderscore.Length - replaceUnderscore.IndexOf("[")).TrimEnd
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
                         Collection_Browser.Dirs(i) = parentFolder & revised
                         ' If the rename throws, this line is skipped and the next check works on
@@ -74,7 +73,7 @@ Public Class General_Functions
                 'Remove everything after ( character as it usually contains information aobut the movie format
                 If replaceUnderscore.ToLower.Contains("(") Then
                     Try
-                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("("), replaceUnderscore.Length - replaceUnderscore.IndexOf("("))
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("("), replaceUnderscore.Length - replaceUnderscore.IndexOf("(")).TrimEnd
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
                         Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
@@ -86,8 +85,8 @@ Public Class General_Functions
                 If replaceUnderscore.ToLower.Contains("20") Then
                     Try
                         ' Cuts from the first "20" onward. For example, "Inception 2010 720p"
-                        ' becomes "Inception ".
-                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("20"), replaceUnderscore.Length - replaceUnderscore.IndexOf("20"))
+                        ' becomes "Inception".
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf("20"), replaceUnderscore.Length - replaceUnderscore.IndexOf("20")).TrimEnd
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
                         Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
@@ -98,7 +97,7 @@ Public Class General_Functions
                 'Remove everything from .19 including year as imdb.com does not recognise movie names in this format
                 If replaceUnderscore.ToLower.Contains("19") Then
                     Try
-                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(".19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(".19"))
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(".19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(".19")).TrimEnd
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
                         Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
@@ -117,8 +116,8 @@ Public Class General_Functions
                 For Each word In nameExtensions
                     If replaceUnderscore.Contains(word) Then
                         replaceUnderscore = replaceUnderscore.Replace(word, " ")
-                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore)
-                        Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore
+                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore.TrimEnd)
+                        Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore.TrimEnd
                     End If
                 Next
 

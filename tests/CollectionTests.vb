@@ -50,17 +50,18 @@ Public Class CollectionTests
         Dim posters = Path.Combine(Ui.WorkFolder, "Movie Contents", "Posters")
         Directory.CreateDirectory(posters)
         Using poster As New Bitmap(30, 45)
-            poster.Save(Path.Combine(posters, "Saltwind.jpg"), Imaging.ImageFormat.Jpeg)
+            poster.Save(Path.Combine(posters, "Midnight Ferry.jpg"), Imaging.ImageFormat.Jpeg)
         End Using
         Ui.Run(Sub()
                    SolviRa.My.Settings.movieFolder = collection
                    Ui.Answer(Nothing, "Yes", "Yes")
                    Dim browser = Ui.Forms.Collection_Browser
                    browser.Show()
-                   Assert.Equal({"Midnight Ferry ", "Saltwind", "heat    "}, browser.Dirs.Select(Function(d) d.Split("\"c).Last).OrderBy(Function(n) n, StringComparer.Ordinal))
+                   Assert.Equal({"Midnight Ferry", "Saltwind", "heat"}, browser.Dirs.Select(Function(d) d.Split("\"c).Last).OrderBy(Function(n) n, StringComparer.Ordinal))
                    Assert.True(File.Exists(Path.Combine(collection, "Saltwind", "Saltwind.mkv")))
-                   Dim saltwind = Array.FindIndex(browser.Dirs, Function(d) d.EndsWith("\Saltwind"))
-                   Assert.NotNull(browser.myPictureBox(saltwind).Image)
+                   ' A tidied folder's name is the poster cache's name for it.
+                   Dim ferry = Array.FindIndex(browser.Dirs, Function(d) d.EndsWith("\Midnight Ferry"))
+                   Assert.NotNull(browser.myPictureBox(ferry).Image)
                    Dim label = browser.SplitContainer1.Panel1.Controls.Cast(Of Control).Single(Function(c) c.Text = "Saltwind")
                    Ui.Raise(label, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
                    Assert.Equal(collection & "\Saltwind", Ui.Forms.Homepage.movieLocation)
@@ -69,6 +70,7 @@ Public Class CollectionTests
                    Ui.Forms.Movie_Details.Close()
                    browser.Close()
                End Sub)
+        File.Delete(Path.Combine(posters, "Midnight Ferry.jpg"))
         File.Delete(Path.Combine(posters, "Saltwind.jpg"))
     End Sub
 

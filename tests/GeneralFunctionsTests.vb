@@ -10,7 +10,7 @@ Public Class GeneralFunctionsTests
         For Each name In names
             Directory.CreateDirectory(Path.Combine(collection, name))
         Next
-        Dim renamed = {"Heat ", "Alien ", "Inception ", "dune    ", "blade.runner"}
+        Dim renamed = {"Heat", "Alien", "Inception", "dune", "blade.runner"}
         Ui.Run(Sub()
                    Dim functions As New SolviRa.General_Functions
                    Ui.Forms.Collection_Browser.Dirs = names.Select(Function(n) collection & "\" & n).ToArray()
