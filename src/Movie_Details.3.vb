@@ -109,15 +109,15 @@ Partial Public Class Movie_Details
             grabReleases = api.GetMovieReleases(loct_Movie_ID)
 
             certification = Nothing
-            ' The first entry whose code is "us" or "uk" wins, whichever comes first in the list.
-            ' The code is lowercased, so "US" also matches.
-            For loop_Countries = 0 To 99
+            ' The first entry whose code is "us" or "gb" (the United Kingdom's code) wins,
+            ' whichever comes first in the list. The code is lowercased, so "US" also matches.
+            For loop_Countries = 0 To grabReleases.countries.Count - 1
                 If grabReleases.countries(loop_Countries).iso_3166_1.tolower.ToString = "us" Then
                     certification = grabReleases.countries(loop_Countries).certification.ToString
                     loadCertification(certification)
                     editCertification = certification
                     Exit For
-                ElseIf grabReleases.countries(loop_Countries).iso_3166_1.tolower.ToString = "uk" Then
+                ElseIf grabReleases.countries(loop_Countries).iso_3166_1.tolower.ToString = "gb" Then
                     certification = grabReleases.countries(loop_Countries).certification.ToString
                     loadCertification(certification)
                     editCertification = certification
@@ -130,9 +130,8 @@ Partial Public Class Movie_Details
         Return Nothing
     End Function
     ''' <summary>
-    ''' Each Try only guards against a box with no image. Within a group, the first failure skips
-    ''' the rest of that group. For example, if countryPictureBox2 is empty, boxes 3 and 4 are not
-    ''' disposed.
+    ''' Empties every picture box, so that a box the next film does not fill is left blank instead
+    ''' of keeping an image from the film before.
     ''' </summary>
     Private Sub clearAllPreviousData()
         adultLabel.Text = ""
@@ -148,22 +147,22 @@ Partial Public Class Movie_Details
         titleLabel.Text = ""
         homepageURL = ""
         Try
-            countryPictureBox1.Image.Dispose()
-            countryPictureBox2.Image.Dispose()
-            countryPictureBox3.Image.Dispose()
-            countryPictureBox4.Image.Dispose()
+            countryPictureBox1.Image = Nothing
+            countryPictureBox2.Image = Nothing
+            countryPictureBox3.Image = Nothing
+            countryPictureBox4.Image = Nothing
         Catch ex As Exception
         End Try
         Try
-            productionCompanyPictureBox2.Image.Dispose()
+            productionCompanyPictureBox2.Image = Nothing
         Catch ex As Exception
         End Try
         Try
-            posterPictureBox2.Image.Dispose()
+            posterPictureBox2.Image = Nothing
         Catch ex As Exception
         End Try
         Try
-            movieDetailsPanel.BackgroundImage.Dispose()
+            movieDetailsPanel.BackgroundImage = Nothing
         Catch ex As Exception
         End Try
         directorLabel2.Text = ""
@@ -172,15 +171,15 @@ Partial Public Class Movie_Details
         characterTextBox.Controls.Clear()
         genreLabel2.Text = ""
         Try
-            certificationPictureBox2.Image.Dispose()
-            videoQualityPictureBox.Image.Dispose()
-            audioChannelPictureBox.Image.Dispose()
-            audioChannelPictureBox.Image.Dispose()
+            certificationPictureBox2.Image = Nothing
+            videoQualityPictureBox.Image = Nothing
+            audioChannelPictureBox.Image = Nothing
+            audioFormatPictureBox.Image = Nothing
         Catch ex As Exception
         End Try
         imgResolutionLabel.Text = ""
         Try
-            certificationPictureBox.Image.Dispose()
+            certificationPictureBox.Image = Nothing
         Catch ex As Exception
         End Try
 
@@ -295,7 +294,7 @@ Partial Public Class Movie_Details
 
 #End Region
     ''' <summary>
-    ''' US ratings are mapped to UK folder names: PG-13 to 12A, R to 15, and NC17 to 18. UK codes
+    ''' US ratings are mapped to UK folder names: PG-13 to 12A, R to 15, and NC-17 to 18. UK codes
     ''' pass through unchanged. Any other value, including an empty one, leaves the icon unchanged.
     ''' </summary>
     Private Sub loadCertification(certification As Object)
@@ -308,7 +307,7 @@ Partial Public Class Movie_Details
                 Me.checkForCertificationIcon("12A")
             Case "R"
                 Me.checkForCertificationIcon("15")
-            Case "NC17"
+            Case "NC-17"
                 Me.checkForCertificationIcon("18")
             Case "12"
                 Me.checkForCertificationIcon("12")

@@ -11,7 +11,12 @@ Partial Public Class Movie_Details
 
         Dim profileSizes = sizes.images.profile_sizes.Item(0)
         Dim cast = api.GetMovieCast(movieID)
-        directorLabel2.Text = cast.crew.Item(0).name
+        For Each crewMember In cast.crew
+            If crewMember.job = "Director" Then
+                directorLabel2.Text = crewMember.name
+                Exit For
+            End If
+        Next
         Dim path = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\"
 
         If IO.Directory.Exists(path) = False Then
@@ -233,6 +238,7 @@ Partial Public Class Movie_Details
                 posterPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
                 Dim getImageResolution As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
                 imgResolutionLabel.Text = getImageResolution.Width.ToString() & " x " & getImageResolution.Height.ToString()
+                getImageResolution.Dispose()
             Catch ex As Exception
 
             End Try

@@ -10,8 +10,7 @@ Partial Public Class Movie_Details 'This is the main movie details form it is wh
 #Region "playPictureBox"
     ''' <summary>
     ''' Plays video files found in the movie's folder whose path does not contain "sample". Any
-    ''' error, including an empty or missing folder location, is caught and ignored, so the click
-    ''' then does nothing.
+    ''' error, including an empty or missing folder location, is caught and told to the user.
     ''' </summary>
     Private Sub playPictureBox_Click(sender As Object, e As EventArgs) Handles playPictureBox.Click 'Play the currently selected movie when clicking the play button
         Cursor = Cursors.WaitCursor 'Place a wait curser on the screen
@@ -122,8 +121,9 @@ Partial Public Class Movie_Details 'This is the main movie details form it is wh
                 End Select
             Next
         Catch ex As Exception
+            MessageBox.Show("Sorry we are currently unable to play the movie, the file format is unsupported or the movie does not exist")
         End Try
-        ' Reached after the empty Catch as well, so the wait cursor is always cleared.
+        ' Reached after the Catch as well, so the wait cursor is always cleared.
         Cursor = Cursors.Default
     End Sub
 

@@ -27,7 +27,7 @@ Public Class DetailsRulesTests
                    Dim icons = MarkIcons(Path.Combine("Certifications", "United Kingdom", "Small"), codes, Function(c) Path.Combine(c, "folder.png"))
                    Dim details = Ui.Forms.Movie_Details
                    Dim load = details.GetType().GetMethod("loadCertification", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                   For Each rating In {"G=G", "PG-13=12A", "R=15", "NC17=18", "15=15", "U=U"}
+                   For Each rating In {"G=G", "PG-13=12A", "R=15", "NC-17=18", "15=15", "U=U"}
                        details.certificationPictureBox.Image = Nothing
                        load.Invoke(details, {rating.Split("="c)(0)})
                        Assert.Equal(rating.Split("="c)(1), icons(details.certificationPictureBox.Image.Width))
@@ -83,6 +83,34 @@ Public Class DetailsRulesTests
                    details.sizes = config
                    details.fetchPoster("The Copper Orchard", "/copper-orchard-poster1.jpg")
                    Assert.Equal("92 x 138", details.imgResolutionLabel.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DetailsFindTheDirectorTheGbCertificationAndTheBadges()
+        Dim director As String = New WatTmdb.V3.Tmdb("test").GetPersonInfo(205).name
+        Dim folder = Ui.NewFolder("video")
+        File.Copy(Path.Combine(Ui.Repository, "tests", "data", "Saltwind.mkv"), Path.Combine(folder, "Saltwind.mkv"))
+        Ui.Run(Sub()
+                   Dim details = Ui.Forms.Movie_Details
+                   Dim open = Sub(title As String, location As String)
+                                  Ui.Forms.Homepage.movieName = title
+                                  Ui.Forms.Homepage.movieLocation = location
+                                  details.Close()
+                                  details = Ui.Forms.Movie_Details
+                                  details.Show()
+                              End Sub
+                   ' The director is listed after the writer in this film's crew.
+                   open("Lanterns Over Kessick", "")
+                   Assert.Equal(director, details.directorLabel2.Text)
+                   ' A certification released only in "GB".
+                   open("A Quiet Cartographer", "")
+                   Assert.NotNull(details.certificationPictureBox.Image)
+                   ' Released in neither the US nor GB, yet the video's badges show.
+                   open("Winter in Castellane", folder)
+                   Assert.NotNull(details.videoQualityPictureBox.Image)
+                   details.Close()
+                   Ui.Forms.Homepage.movieLocation = ""
                End Sub)
     End Sub
 End Class

@@ -164,6 +164,7 @@ Namespace WatTmdb.V3
 
     Public Class TmdbCrewPerson
         Public Property name As String
+        Public Property job As String
     End Class
 
     ' movie/{id}/releases
