@@ -97,7 +97,9 @@ Public Class General_Functions
                 'Remove everything from .19 including year as imdb.com does not recognise movie names in this format
                 If replaceUnderscore.ToLower.Contains("19") Then
                     Try
-                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(".19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(".19")).TrimEnd
+                        ' The period before the year is a space by now. For example, "Heat 1995"
+                        ' becomes "Heat".
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(" 19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(" 19")).TrimEnd
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
                         Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
