@@ -112,12 +112,12 @@ Public Class General_Functions
                 Dim nameExtensions As String() = New String() {"axxo", "dvdrip", "brrip", "hdrip", "720p", "1080p", "x264", " eng ", "750mb", "350mb", " ts ", "xvid", "dual audio", "hd rip", "br rip", "dvd rip", " subs ", " limited ", " extended ", "ac3", "dvdscreener", "ts scr", "new source", "publichd", "hardsubs", "hindi", "mkv", " hq ", " nl ", " dts ", " ger ", " pal ", " ntsc ", "dd5.1", "512x384", "25fps", "921kbs", "multisub", "collectors", "edition", "512x288", "24fps", "674kbs", "v7mp3"}
                 Dim word As String
 
-                ' Matching is case-sensitive. Terms padded with spaces only match as separate
+                ' Matching ignores case. Terms padded with spaces only match as separate
                 ' words inside the name. Each match becomes a space, and the folder is renamed
                 ' once per matching term, each time from its current name.
                 For Each word In nameExtensions
-                    If replaceUnderscore.Contains(word) Then
-                        replaceUnderscore = replaceUnderscore.Replace(word, " ")
+                    If replaceUnderscore.ToLower.Contains(word) Then
+                        replaceUnderscore = System.Text.RegularExpressions.Regex.Replace(replaceUnderscore, System.Text.RegularExpressions.Regex.Escape(word), " ", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore.TrimEnd)
                         Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore.TrimEnd
                     End If
