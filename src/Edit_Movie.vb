@@ -1173,10 +1173,10 @@ Public Class Edit_Movie
             Dim generalFunctions As New General_Functions
             Dim movieNameCheck As Object = generalFunctions.removeSpecialCharacters(dirNAME)
 
-            ' Folder names pass through removeSpecialCharacters before comparing, but
-            ' originalMovieName does not. Case is ignored on both sides, and only the first
-            ' matching folder is renamed.
-            If movieNameCheck.TOLOWER = originalMovieName.ToLower Then
+            ' Folder names and originalMovieName both pass through removeSpecialCharacters
+            ' before comparing. Case is ignored on both sides, and only the first matching
+            ' folder is renamed.
+            If movieNameCheck.TOLOWER = generalFunctions.removeSpecialCharacters(originalMovieName).ToLower Then
 
                 Dim filteredStrings() As String
                 Dim preDirectory As String
@@ -1185,11 +1185,10 @@ Public Class Edit_Movie
                 filteredStrings = Array.FindAll(Collection_Browser.Dirs, Function(s) s.Contains(dirNAME))
 
 
-                ' Cuts dirNAME off the end of the path to get the parent folder with its trailing
+                ' Cuts dirNAME off the end of Dirs(i) to get the parent folder with its trailing
                 ' backslash. For example, "D:\Films\Old" (12 chars) minus "Old" (3) from index 9
-                ' gives "D:\Films\". This assumes the first entry containing dirNAME is Dirs(i)
-                ' itself.
-                preDirectory = filteredStrings(0).ToString.Remove(filteredStrings(0).Length() - dirNAME.Length(), dirNAME.Length())
+                ' gives "D:\Films\".
+                preDirectory = dirs.Remove(dirs.Length() - dirNAME.Length(), dirNAME.Length())
 
                 newDirectoryPath = preDirectory & movieNameTextbox.Text
 

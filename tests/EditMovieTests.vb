@@ -129,20 +129,23 @@ Public Class EditMovieTests
     <Fact>
     Public Sub SaveRenamesTheFolderWhoseTidiedNameIsTheOriginalTitle()
         Dim collection = Ui.NewFolder("match")
-        Directory.CreateDirectory(Path.Combine(collection, "Brambleholt"))
-        Directory.CreateDirectory(Path.Combine(collection, "MIDNIGHT.FERRY"))
+        Dim names = {"Brambleholt", "Making.Of.SALTWIND.II.UNDERTOW", "SALTWIND.II.UNDERTOW"}
+        For Each name In names
+            Directory.CreateDirectory(Path.Combine(collection, name))
+        Next
+        Dim renamed = {"Brambleholt", "Making.Of.SALTWIND.II.UNDERTOW", "Undertow"}
         Ui.Run(Sub()
-                   Ui.Forms.Collection_Browser.Dirs = {collection & "\Brambleholt", collection & "\MIDNIGHT.FERRY"}
-                   Ui.Forms.Movie_Details.titleLabel.Text = "Midnight Ferry"
+                   Ui.Forms.Collection_Browser.Dirs = names.Select(Function(n) collection & "\" & n).ToArray()
+                   Ui.Forms.Movie_Details.titleLabel.Text = "Saltwind II: Undertow"
                    Ui.Forms.Edit_Movie = Nothing
                    Ui.Forms.Edit_Movie.Show()
-                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Night Crossing"
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Undertow"
                    Ui.Raise(Ui.Forms.Edit_Movie.savePictureBox, "Click", EventArgs.Empty)
-                   Assert.Equal({collection & "\Brambleholt", collection & "\Night Crossing"}, Ui.Forms.Collection_Browser.Dirs)
+                   Assert.Equal(renamed.Select(Function(n) collection & "\" & n), Ui.Forms.Collection_Browser.Dirs)
                    Ui.Forms.Collection_Browser = Nothing
                    Ui.Forms.Movie_Details = Nothing
                End Sub)
-        Assert.Equal({"Brambleholt", "Night Crossing"}, Directory.GetDirectories(collection).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
+        Assert.Equal(renamed, Directory.GetDirectories(collection).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
     End Sub
 
     ''' <summary>
