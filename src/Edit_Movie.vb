@@ -696,7 +696,9 @@ Public Class Edit_Movie
 
             fileExists = File.Exists(filePath)
 
-            If fileExists = True Then
+            ' With no matched certification folder there is no icon to replace, and the pick is
+            ' ignored.
+            If fileExists = True And editfolderClassification IsNot Nothing Then
                 ' The target is the shared icon of the matched certification folder. The new
                 ' picture therefore appears for every film with that certification, not only this
                 ' one.
@@ -748,7 +750,8 @@ Public Class Edit_Movie
 
             fileExists = File.Exists(filePath)
 
-            If fileExists = True Then
+            ' With no matched studio folder there is no logo to replace, and the pick is ignored.
+            If fileExists = True And editProductionCompany IsNot Nothing Then
                 ' The target is the shared folder.png of a studio, so every film using that studio
                 ' shows the new image. The path is built from editProductionCompany, the name of
                 ' the folder that matched at load (folder names are case-sensitive under Mono).

@@ -148,6 +148,24 @@ Public Class EditMovieTests
         Assert.Equal(renamed, Directory.GetDirectories(collection).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
     End Sub
 
+    <Fact>
+    Public Sub ALogoPickedForAStudioWithoutAFolderIsNotSaved()
+        Dim logo = Path.Combine(Ui.NewFolder("logo"), "logo.png")
+        Using picture As New Bitmap(7, 3)
+            picture.Save(logo, Imaging.ImageFormat.Png)
+        End Using
+        Ui.Run(Sub()
+                   Ui.Forms.Movie_Details.editProductionCompany = "Northlight Films"
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.Show()
+                   Ui.Answer(logo, "Open")
+                   Ui.Raise(Ui.Forms.Edit_Movie.productionCompanyPictureBox, "Click", EventArgs.Empty)
+                   Ui.Forms.Edit_Movie.Close()
+                   Ui.Forms.Movie_Details = Nothing
+               End Sub)
+        Assert.False(File.Exists(Path.Combine(Ui.WorkFolder, "Movie Contents", "Resources", "Studios", "folder.png")))
+    End Sub
+
     ''' <summary>
     ''' Clicks a movie in the collection browser, which opens its details.
     ''' </summary>
