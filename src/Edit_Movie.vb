@@ -578,7 +578,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -633,7 +633,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -687,7 +687,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -741,7 +741,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -793,7 +793,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -838,7 +838,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -878,7 +878,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -918,7 +918,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -958,7 +958,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -998,7 +998,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -1037,7 +1037,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -1077,7 +1077,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -1117,7 +1117,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
