@@ -165,7 +165,7 @@ Public Class Xml
         Dim query = From p In xmlDoc.Descendants("MovieInfo") Select movieNameValue = p.Element("movieName").Value.ToString, taglineValue = p.Element("tagline").Value.ToString, StarRatingValue = p.Element("StarRating").Value.ToString, releaseDateValue = p.Element("releaseDate").Value.ToString, genreValue = p.Element("genre").Value.ToString, runtimeValue = p.Element("runtime").Value.ToString, budgetValue = p.Element("budget").Value.ToString, revenueValue = p.Element("revenue").Value.ToString, popularityValue = p.Element("popularity").Value.ToString, overview = p.Element("overview").Value.ToString, adultValue = p.Element("adult").Value.ToString, homepage = p.Element("homepage").Value.ToString, ratingValue = p.Element("rating").Value.ToString, trailerIDValue = p.Element("trailerID").Value.ToString, watchedValue = p.Element("watched").Value.ToString, certification = p.Element("certification").Value.ToString, productionCompany = p.Element("productionCompany").Value.ToString
         Try
             ' Single needs each tag to appear exactly once. Any missing or repeated tag throws,
-            ' the catch swallows it, and nothing is written because the Save call comes last in
+            ' the catch reports it, and nothing is written because the Save call comes last in
             ' this block.
             Dim comment = xmlDoc.Root.Elements("MovieInfo").Elements("movieName").Single
             comment.Value = Edit_Movie.movieNameTextbox.Text
@@ -247,6 +247,7 @@ Public Class Xml
             ' The file is written back to the same path it was loaded from.
             xmlDoc.Save(rootPathMetaData & movieName & ".xml")
         Catch ex As Exception
+            MessageBox.Show("Unable to save the movie's details" + vbNewLine + ex.Message)
         End Try
         ' The metadata is saved before the folder is renamed. A failed rename, for example because
         ' a folder of that name already exists, is ignored. The file then carries the new title
@@ -474,6 +475,7 @@ Public Class Xml
 
             End With
         Catch ex As Exception
+            MessageBox.Show("Unable to save the movie's details" + vbNewLine + ex.Message)
         End Try
     End Sub
     ''' <summary>

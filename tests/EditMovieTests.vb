@@ -166,6 +166,30 @@ Public Class EditMovieTests
         Assert.False(File.Exists(Path.Combine(Ui.WorkFolder, "Movie Contents", "Resources", "Studios", "folder.png")))
     End Sub
 
+    <Fact>
+    Public Sub AFailedSaveIsShown()
+        Dim shown = Function(save As Action)
+                        Dim told = False
+                        Ui.Later(Sub()
+                                     told = True
+                                     Ui.Answer(Nothing, "OK")
+                                 End Sub)
+                        save()
+                        Return told
+                    End Function
+        Ui.Run(Sub()
+                   Dim metaData = Path.Combine(Ui.WorkFolder, "Movie Contents", "MetaData")
+                   Directory.CreateDirectory(metaData)
+                   ' A metadata file that holds only the title.
+                   File.WriteAllText(Path.Combine(metaData, "Ironbark Road.xml"), "<MovieData><MovieInfo><movieName>Ironbark Road</movieName></MovieInfo></MovieData>")
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Face/Off"
+                   Assert.True(shown(Sub() Call New SolviRa.Xml().WriteXmlData()))
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Ironbark Road"
+                   Assert.True(shown(Sub() Call New SolviRa.Xml().SaveXmlData(Path.Combine(metaData, "Ironbark Road"))))
+               End Sub)
+    End Sub
+
     ''' <summary>
     ''' Clicks a movie in the collection browser, which opens its details.
     ''' </summary>
