@@ -550,9 +550,7 @@ Public Class Xml
                     ' Actor pictures are looked up as the actor's name plus ".jpg". A missing file
                     ' is caught and leaves the picture blank.
                     Dim FileLocation = Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value & ".jpg"
-                    Using fs As New FileStream(FileLocation, FileMode.Open, FileAccess.Read)
-                        ActorPicture.Image = Image.FromStream(fs)
-                    End Using
+                    ActorPicture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(FileLocation)))
                 Catch ex As Exception
                 End Try
 
@@ -604,9 +602,7 @@ Public Class Xml
                 Try
                     Dim Rootpath As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
                     ' Here the picture, like both labels, reads entry counter + 1.
-                    Using fs As New FileStream(Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value & ".jpg", FileMode.Open, FileAccess.Read)
-                        ActorPicture.Image = Image.FromStream(fs)
-                    End Using
+                    ActorPicture.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value & ".jpg")))
                 Catch ex As Exception
                 End Try
 
@@ -646,18 +642,14 @@ Public Class Xml
         ' A missing poster leaves whatever image the box already shows. A file that exists but is
         ' not a valid image throws out of this method, since this block has no catch.
         If System.IO.File.Exists(PosterPathName) Then
-            Using fs As New FileStream(PosterPathName, FileMode.Open, FileAccess.Read)
-                Movie_Details.posterPictureBox2.Image = Image.FromStream(fs)
-            End Using
+            Movie_Details.posterPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(PosterPathName)))
         End If
 
         Dim BackdropDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Backdrops"
         ' PosterPathName is reused here to hold the backdrop path.
         PosterPathName = (BackdropDirectory & "\" & MovieName & ".jpg")
         If System.IO.File.Exists(PosterPathName) Then
-            Using fs As New FileStream(PosterPathName, FileMode.Open, FileAccess.Read)
-                Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(fs)
-            End Using
+            Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(PosterPathName)))
 
         End If
         Try
