@@ -114,12 +114,17 @@ Public Class General_Functions
 
                 ' Matching ignores case. Terms padded with spaces only match as separate
                 ' words inside the name. Each match becomes a space, and the folder is renamed
-                ' once per matching term, each time from its current name.
+                ' once per matching term, each time from its current name. A rename that fails,
+                ' for example to a name another folder has, leaves the folder as it is.
                 For Each word In nameExtensions
                     If replaceUnderscore.ToLower.Contains(word) Then
                         replaceUnderscore = System.Text.RegularExpressions.Regex.Replace(replaceUnderscore, System.Text.RegularExpressions.Regex.Escape(word), " ", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore.TrimEnd)
-                        Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore.TrimEnd
+                        Try
+                            My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore.TrimEnd)
+                            Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore.TrimEnd
+                        Catch ex As Exception
+
+                        End Try
                     End If
                 Next
 

@@ -6,11 +6,11 @@ Public Class GeneralFunctionsTests
     <Fact>
     Public Sub RenameDirectoriesCutsFormatDetailsFromEachNameOnlyAfterAYes()
         Dim collection = Ui.NewFolder("rename")
-        Dim names = {"Heat [HD]", "Alien (Directors Cut)", "Inception 2010 720p", "dune.dvdrip.xvid", "blade.runner", "ronin.dvdrip.1998"}
+        Dim names = {"Heat [HD]", "Alien (Directors Cut)", "Inception 2010 720p", "dune.dvdrip.xvid", "blade.runner", "ronin.dvdrip.1998", "solaris", "solaris.xvid"}
         For Each name In names
             Directory.CreateDirectory(Path.Combine(collection, name))
         Next
-        Dim renamed = {"Heat", "Alien", "Inception", "dune", "blade.runner", "ronin"}
+        Dim renamed = {"Heat", "Alien", "Inception", "dune", "blade.runner", "ronin", "solaris", "solaris.xvid"}
         Ui.Run(Sub()
                    Dim functions As New SolviRa.General_Functions
                    Ui.Forms.Collection_Browser.Dirs = names.Select(Function(n) collection & "\" & n).ToArray()
