@@ -578,7 +578,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -633,7 +633,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -687,7 +687,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -696,7 +696,9 @@ Public Class Edit_Movie
 
             fileExists = File.Exists(filePath)
 
-            If fileExists = True Then
+            ' With no matched certification folder there is no icon to replace, and the pick is
+            ' ignored.
+            If fileExists = True And editfolderClassification IsNot Nothing Then
                 ' The target is the shared icon of the matched certification folder. The new
                 ' picture therefore appears for every film with that certification, not only this
                 ' one.
@@ -739,7 +741,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -748,7 +750,8 @@ Public Class Edit_Movie
 
             fileExists = File.Exists(filePath)
 
-            If fileExists = True Then
+            ' With no matched studio folder there is no logo to replace, and the pick is ignored.
+            If fileExists = True And editProductionCompany IsNot Nothing Then
                 ' The target is the shared folder.png of a studio, so every film using that studio
                 ' shows the new image. The path is built from editProductionCompany, the name of
                 ' the folder that matched at load (folder names are case-sensitive under Mono).
@@ -790,7 +793,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -835,7 +838,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -875,7 +878,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -915,7 +918,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -955,7 +958,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -995,7 +998,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -1034,7 +1037,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -1074,7 +1077,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -1114,7 +1117,7 @@ Public Class Edit_Movie
         Dim openFD As New OpenFileDialog()
 
         openFD.Title = "Please Select Poster Location"
-        openFD.InitialDirectory = "C\Pictures:"
+        openFD.InitialDirectory = "C:\Pictures"
         openFD.Filter = "All Files|*.*"
 
         If openFD.ShowDialog = DialogResult.OK Then
@@ -1173,10 +1176,10 @@ Public Class Edit_Movie
             Dim generalFunctions As New General_Functions
             Dim movieNameCheck As Object = generalFunctions.removeSpecialCharacters(dirNAME)
 
-            ' Folder names pass through removeSpecialCharacters before comparing, but
-            ' originalMovieName does not. Case is ignored on both sides, and only the first
-            ' matching folder is renamed.
-            If movieNameCheck.TOLOWER = originalMovieName.ToLower Then
+            ' Folder names and originalMovieName both pass through removeSpecialCharacters
+            ' before comparing. Case is ignored on both sides, and only the first matching
+            ' folder is renamed.
+            If movieNameCheck.TOLOWER = generalFunctions.removeSpecialCharacters(originalMovieName).ToLower Then
 
                 Dim filteredStrings() As String
                 Dim preDirectory As String
@@ -1185,11 +1188,10 @@ Public Class Edit_Movie
                 filteredStrings = Array.FindAll(Collection_Browser.Dirs, Function(s) s.Contains(dirNAME))
 
 
-                ' Cuts dirNAME off the end of the path to get the parent folder with its trailing
+                ' Cuts dirNAME off the end of Dirs(i) to get the parent folder with its trailing
                 ' backslash. For example, "D:\Films\Old" (12 chars) minus "Old" (3) from index 9
-                ' gives "D:\Films\". This assumes the first entry containing dirNAME is Dirs(i)
-                ' itself.
-                preDirectory = filteredStrings(0).ToString.Remove(filteredStrings(0).Length() - dirNAME.Length(), dirNAME.Length())
+                ' gives "D:\Films\".
+                preDirectory = dirs.Remove(dirs.Length() - dirNAME.Length(), dirNAME.Length())
 
                 newDirectoryPath = preDirectory & movieNameTextbox.Text
 

@@ -97,7 +97,9 @@ Public Class General_Functions
                 'Remove everything from .19 including year as imdb.com does not recognise movie names in this format
                 If replaceUnderscore.ToLower.Contains("19") Then
                     Try
-                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(".19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(".19")).TrimEnd
+                        ' The period before the year is a space by now. For example, "Heat 1995"
+                        ' becomes "Heat".
+                        revised = replaceUnderscore.Remove(replaceUnderscore.IndexOf(" 19"), replaceUnderscore.Length - replaceUnderscore.IndexOf(" 19")).TrimEnd
                         My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), revised)
                         Collection_Browser.Dirs(i) = parentFolder & revised
                         replaceUnderscore = revised.Trim
@@ -110,14 +112,19 @@ Public Class General_Functions
                 Dim nameExtensions As String() = New String() {"axxo", "dvdrip", "brrip", "hdrip", "720p", "1080p", "x264", " eng ", "750mb", "350mb", " ts ", "xvid", "dual audio", "hd rip", "br rip", "dvd rip", " subs ", " limited ", " extended ", "ac3", "dvdscreener", "ts scr", "new source", "publichd", "hardsubs", "hindi", "mkv", " hq ", " nl ", " dts ", " ger ", " pal ", " ntsc ", "dd5.1", "512x384", "25fps", "921kbs", "multisub", "collectors", "edition", "512x288", "24fps", "674kbs", "v7mp3"}
                 Dim word As String
 
-                ' Matching is case-sensitive. Terms padded with spaces only match as separate
+                ' Matching ignores case. Terms padded with spaces only match as separate
                 ' words inside the name. Each match becomes a space, and the folder is renamed
-                ' once per matching term, each time from its current name.
+                ' once per matching term, each time from its current name. A rename that fails,
+                ' for example to a name another folder has, leaves the folder as it is.
                 For Each word In nameExtensions
-                    If replaceUnderscore.Contains(word) Then
-                        replaceUnderscore = replaceUnderscore.Replace(word, " ")
-                        My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore.TrimEnd)
-                        Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore.TrimEnd
+                    If replaceUnderscore.ToLower.Contains(word) Then
+                        replaceUnderscore = System.Text.RegularExpressions.Regex.Replace(replaceUnderscore, System.Text.RegularExpressions.Regex.Escape(word), " ", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                        Try
+                            My.Computer.FileSystem.RenameDirectory(Collection_Browser.Dirs(i), replaceUnderscore.TrimEnd)
+                            Collection_Browser.Dirs(i) = parentFolder & replaceUnderscore.TrimEnd
+                        Catch ex As Exception
+
+                        End Try
                     End If
                 Next
 

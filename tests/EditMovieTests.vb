@@ -129,20 +129,65 @@ Public Class EditMovieTests
     <Fact>
     Public Sub SaveRenamesTheFolderWhoseTidiedNameIsTheOriginalTitle()
         Dim collection = Ui.NewFolder("match")
-        Directory.CreateDirectory(Path.Combine(collection, "Brambleholt"))
-        Directory.CreateDirectory(Path.Combine(collection, "MIDNIGHT.FERRY"))
+        Dim names = {"Brambleholt", "Making.Of.SALTWIND.II.UNDERTOW", "SALTWIND.II.UNDERTOW"}
+        For Each name In names
+            Directory.CreateDirectory(Path.Combine(collection, name))
+        Next
+        Dim renamed = {"Brambleholt", "Making.Of.SALTWIND.II.UNDERTOW", "Undertow"}
         Ui.Run(Sub()
-                   Ui.Forms.Collection_Browser.Dirs = {collection & "\Brambleholt", collection & "\MIDNIGHT.FERRY"}
-                   Ui.Forms.Movie_Details.titleLabel.Text = "Midnight Ferry"
+                   Ui.Forms.Collection_Browser.Dirs = names.Select(Function(n) collection & "\" & n).ToArray()
+                   Ui.Forms.Movie_Details.titleLabel.Text = "Saltwind II: Undertow"
                    Ui.Forms.Edit_Movie = Nothing
                    Ui.Forms.Edit_Movie.Show()
-                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Night Crossing"
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Undertow"
                    Ui.Raise(Ui.Forms.Edit_Movie.savePictureBox, "Click", EventArgs.Empty)
-                   Assert.Equal({collection & "\Brambleholt", collection & "\Night Crossing"}, Ui.Forms.Collection_Browser.Dirs)
+                   Assert.Equal(renamed.Select(Function(n) collection & "\" & n), Ui.Forms.Collection_Browser.Dirs)
                    Ui.Forms.Collection_Browser = Nothing
                    Ui.Forms.Movie_Details = Nothing
                End Sub)
-        Assert.Equal({"Brambleholt", "Night Crossing"}, Directory.GetDirectories(collection).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
+        Assert.Equal(renamed, Directory.GetDirectories(collection).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub ALogoPickedForAStudioWithoutAFolderIsNotSaved()
+        Dim logo = Path.Combine(Ui.NewFolder("logo"), "logo.png")
+        Using picture As New Bitmap(7, 3)
+            picture.Save(logo, Imaging.ImageFormat.Png)
+        End Using
+        Ui.Run(Sub()
+                   Ui.Forms.Movie_Details.editProductionCompany = "Northlight Films"
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.Show()
+                   Ui.Answer(logo, "Open")
+                   Ui.Raise(Ui.Forms.Edit_Movie.productionCompanyPictureBox, "Click", EventArgs.Empty)
+                   Ui.Forms.Edit_Movie.Close()
+                   Ui.Forms.Movie_Details = Nothing
+               End Sub)
+        Assert.False(File.Exists(Path.Combine(Ui.WorkFolder, "Movie Contents", "Resources", "Studios", "folder.png")))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedSaveIsShown()
+        Dim shown = Function(save As Action)
+                        Dim told = False
+                        Ui.Later(Sub()
+                                     told = True
+                                     Ui.Answer(Nothing, "OK")
+                                 End Sub)
+                        save()
+                        Return told
+                    End Function
+        Ui.Run(Sub()
+                   Dim metaData = Path.Combine(Ui.WorkFolder, "Movie Contents", "MetaData")
+                   Directory.CreateDirectory(metaData)
+                   ' A metadata file that holds only the title.
+                   File.WriteAllText(Path.Combine(metaData, "Ironbark Road.xml"), "<MovieData><MovieInfo><movieName>Ironbark Road</movieName></MovieInfo></MovieData>")
+                   Ui.Forms.Edit_Movie = Nothing
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Face/Off"
+                   Assert.True(shown(Sub() Call New SolviRa.Xml().WriteXmlData()))
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Ironbark Road"
+                   Assert.True(shown(Sub() Call New SolviRa.Xml().SaveXmlData(Path.Combine(metaData, "Ironbark Road"))))
+               End Sub)
     End Sub
 
     ''' <summary>
