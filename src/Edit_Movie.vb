@@ -451,7 +451,7 @@ Public Class Edit_Movie
 
 
     ''' <summary>
-    ''' Maps US ratings onto the UK icon folders: PG-13 to 12A, R to 15, NC17 to 18. UK values pass
+    ''' Maps US ratings onto the UK icon folders: PG-13 to 12A, R to 15, NC-17 to 18. UK values pass
     ''' through unchanged. Any other value leaves the certification picture empty and
     ''' editfolderClassification Nothing.
     ''' </summary>
@@ -477,7 +477,7 @@ Public Class Edit_Movie
 
                 checkForCertificationIcon("15")
 
-            Case "NC17"
+            Case "NC-17"
 
                 checkForCertificationIcon("18")
 
