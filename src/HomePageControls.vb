@@ -208,6 +208,7 @@ Public Class Now_Playing
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
                 End Try
+                dwnJpeg.Dispose()
                 NowPlayingPosterPaths(i) = "No Poster"
             Next i
         Catch ex As Exception
@@ -243,9 +244,7 @@ Public Class Now_Playing
         For i As Integer = 0 To 7 Step 1
             Dim poster = NowPlayingPosterPaths(i)
             If File.Exists(poster) Then
-                Using Stream As New FileStream(poster, FileMode.Open, FileAccess.Read)
-                    npPicArray(i).Image = Image.FromStream(Stream)
-                End Using
+                npPicArray(i).Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(poster)))
             End If
         Next i
     End Sub

@@ -143,7 +143,7 @@ Public Class Popular
                     pictureBoxes(i).Name = title
                     AddHandler pictureBoxes(i).Click, AddressOf pic_Click
                 End Try
-
+                wClient.Dispose()
 
                 popularPosterPaths(i) = "No Poster"
 
@@ -179,9 +179,7 @@ Public Class Popular
         For i = 0 To 7
             ' Slots with no stored path are skipped, since File.Exists returns False for Nothing.
             If (IO.File.Exists(popularPosterPaths(i))) Then
-                Using stream = New IO.FileStream(popularPosterPaths(i), IO.FileMode.Open, IO.FileAccess.Read)
-                    pictureBoxes(i).Image = Image.FromStream(stream)
-                End Using
+                pictureBoxes(i).Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(popularPosterPaths(i))))
             End If
         Next
     End Sub

@@ -150,7 +150,7 @@ Public Class Upcoming
                     pic(i).Name = mvName
                     AddHandler pic(i).Click, AddressOf pic_Click
                 End Try
-
+                webClient.Dispose()
 
                 'what if image doesn't exist
                 upComingPosterPaths(i) = "No Poster"
@@ -194,9 +194,7 @@ Public Class Upcoming
             ' Slots left Nothing or set to "No Poster" are skipped here, so those boxes keep
             ' whatever image they already had.
             If (File.Exists(upComingPosterPaths(i))) Then
-                Using fs As New FileStream(upComingPosterPaths(i), FileMode.Open, FileAccess.Read)
-                    pic(i).Image = Image.FromStream(fs)
-                End Using
+                pic(i).Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(upComingPosterPaths(i))))
             End If
 
         Next
