@@ -96,14 +96,11 @@ Public Class Homepage
             Dim settingsDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\Settings"
             If Directory.Exists(settingsDirectory) Then
                 Try
-                    ' The picture is read through a stream that is closed straight away, so the
-                    ' file on disk is not held open by the picture box and the account-image click
-                    ' handler can overwrite it.
-                    Using Fs As FileStream = New FileStream(Directory.GetCurrentDirectory() & "\Movie Contents\Settings\Account Image.jpg", FileMode.Open, FileAccess.Read)
-                        ' If the file is missing or unreadable, the exception is swallowed and the
-                        ' designer's default user icon stays in place.
-                        accImagePictureBox.Image = Image.FromStream(Fs)
-                    End Using
+                    ' The picture is read through a copy in memory, so the file on disk is not held
+                    ' open by the picture box and the account-image click handler can overwrite it.
+                    ' If the file is missing or unreadable, the exception is swallowed and the
+                    ' designer's default user icon stays in place.
+                    accImagePictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Directory.GetCurrentDirectory() & "\Movie Contents\Settings\Account Image.jpg")))
                 Catch ex As Exception
 
                 End Try
@@ -235,7 +232,7 @@ Public Class Homepage
         Dim fd As OpenFileDialog = New OpenFileDialog()
 
         fd.Title = "Please Select Poster Location"
-        fd.InitialDirectory = "C\Pictures:"
+        fd.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
         fd.Filter = "All Files|*.*"
         If fd.ShowDialog() = DialogResult.OK Then
             Dim openFilePath As String = fd.FileName
@@ -245,15 +242,14 @@ Public Class Homepage
                 ' not from its extension.
                 Dim copyFilePath As String = Directory.GetCurrentDirectory & "\Movie Contents\Settings\" & "Account Image.jpg"
                 Try
-                    ' The current picture is released before the file it may have been read from
-                    ' is overwritten.
-                    accImagePictureBox.Image.Dispose()
+                    ' The current picture is released only once the new one is shown, so a failed
+                    ' copy or read leaves it in place.
+                    Dim oldImage As Image = accImagePictureBox.Image
                     ' Overwrite is True, so each new pick replaces the previous account image.
                     System.IO.File.Copy(openFilePath, copyFilePath, True)
 
-                    Using Fs As FileStream = New FileStream(copyFilePath, FileMode.Open, FileAccess.Read)
-                        accImagePictureBox.Image = Image.FromStream(Fs)
-                    End Using
+                    accImagePictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
+                    oldImage.Dispose()
 
                 Catch ex As Exception
 

@@ -9,6 +9,7 @@ Public Class CollectionTests
         Using picture As New Bitmap(120, 100)
             picture.Save(picked, Imaging.ImageFormat.Png)
         End Using
+        Dim kept = Path.Combine(Ui.WorkFolder, "Movie Contents", "Settings", "Account Image.jpg")
         Ui.Run(Sub()
                    Ui.Forms.Homepage.Show()
                    Ui.Answer(picked, "Open")
@@ -18,8 +19,12 @@ Public Class CollectionTests
                    Ui.Forms.Homepage = Nothing
                    Ui.Forms.Homepage.Show()
                    Assert.Equal(New Size(120, 100), Ui.Forms.Homepage.accImagePictureBox.Image.Size)
+                   ' Picking the kept copy itself fails to copy; the picture shown stays usable.
+                   Ui.Answer(kept, "Open")
+                   Ui.Raise(Ui.Forms.Homepage.accImagePictureBox, "Click", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                   Assert.Equal(New Size(120, 100), Ui.Forms.Homepage.accImagePictureBox.Image.Size)
                End Sub)
-        Assert.Equal(File.ReadAllBytes(picked), File.ReadAllBytes(Path.Combine(Ui.WorkFolder, "Movie Contents", "Settings", "Account Image.jpg")))
+        Assert.Equal(File.ReadAllBytes(picked), File.ReadAllBytes(kept))
     End Sub
 
     <Fact>
