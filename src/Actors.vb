@@ -49,6 +49,7 @@ Public Class Actors
         Dim client As New Net.WebClient()
 
         For x = 0 To creditCount
+            If bgwFetchPosters.CancellationPending Then Exit For
             Dim posterFile As String = jpgInFolder(PictureDirectory, credits.cast(x).title)
             If posterFile Is Nothing Then
                 Continue For
@@ -95,9 +96,7 @@ Public Class Actors
 
             If FilePath IsNot Nothing AndAlso File.Exists(FilePath) = True Then
 
-                Using fs As New FileStream(FilePath, FileMode.Open, FileAccess.Read)
-                    picBoxArray(Counter).Image = Image.FromStream(fs)
-                End Using
+                picBoxArray(Counter).Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(FilePath)))
 
             End If
 
@@ -160,6 +159,7 @@ Public Class Actors
         Dim searchName As String = Homepage.movieName
 
         Dim result = api.SearchMovie(searchName, 1)
+        If result.results.Count = 0 Then Exit Sub
         Dim movieID = result.results(0).id
 
         Dim credit2 = api.GetMovieCast(movieID)
@@ -224,7 +224,7 @@ Public Class Actors
 
         End Try
 
-        If bgwFetchPosters.CancellationPending Then
+        If bgwFetchPosters.IsBusy Then
             bgwFetchPosters.CancelAsync()
         End If
 
@@ -238,7 +238,7 @@ Public Class Actors
 
         End Try
 
-        If bgwFetchPosters.CancellationPending Then
+        If bgwFetchPosters.IsBusy Then
             bgwFetchPosters.CancelAsync()
         End If
 

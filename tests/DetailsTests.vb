@@ -114,6 +114,17 @@ Public Class DetailsTests
     End Sub
 
     <Fact>
+    Public Sub ActorCardOpensForAFilmTheSearchDoesNotFind()
+        Ui.Run(Sub()
+                   ' As from the saved details of a film renamed in an edit, which TMDb does not know.
+                   Ui.Forms.Homepage.movieName = "Saltwind Redux"
+                   Ui.Forms.Homepage.clickedActorsName = "Rafe Quinlan"
+                   Ui.Later(Sub() Ui.Raise(Ui.Forms.Actors.closeLabel, "Click", EventArgs.Empty))
+                   Ui.Forms.Actors.ShowDialog()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TrailerIconHandsTheYouTubeUrlToThePlayer()
         Ui.Run(Sub()
                    Dim details = OpenDetails("Saltwind")
