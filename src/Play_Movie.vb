@@ -45,9 +45,8 @@ Public Class Play_Movie
         Else
             Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         End If
-        ' Full screen is requested on every click, whether the window has just been maximized or
-        ' restored.
-        AxWindowsMediaPlayer1.fullScreen = True
+        ' Full screen is requested only when the window has just been maximized.
+        AxWindowsMediaPlayer1.fullScreen = (Me.WindowState = System.Windows.Forms.FormWindowState.Maximized)
     End Sub
 
     Private Sub Label1_mouseEnter(sender As Object, e As EventArgs) Handles Label1.MouseEnter 'Highlight the maximize button
