@@ -71,8 +71,8 @@ Public Class Transfer_Movie
             End If
 
             For Each file As IO.FileInfo In SourceDir.GetFiles
-                ' True replaces any same-named file already at the destination.
-                file.CopyTo(IO.Path.Combine(DestDir.FullName, file.Name), True)
+                ' Overwrite True replaces any same-named file already at the destination.
+                file.CopyTo(IO.Path.Combine(DestDir.FullName, file.Name), Overwrite)
             Next
         Else
             Throw New IO.DirectoryNotFoundException("Source directory does not exist: " & SourceDir.FullName)
@@ -85,7 +85,7 @@ Public Class Transfer_Movie
     ''' </summary>
     Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick
         Dim movieFolder As String = Homepage.movieLocation.Split("\").Last
-        CopyDirectory(Homepage.movieLocation, IO.Path.Combine(ListView1.SelectedItems(0).Text, movieFolder))
+        CopyDirectory(Homepage.movieLocation, IO.Path.Combine(ListView1.SelectedItems(0).Text, movieFolder), True)
         Me.Close()
     End Sub
 End Class
