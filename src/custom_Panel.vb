@@ -18,8 +18,8 @@ Public Class custom_Panel
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
         Get
             Dim cParms As CreateParams = MyBase.CreateParams
-            ' Replaces every extended style from the base class with this one flag.
-            cParms.ExStyle = &H20
+            ' Adds this one flag to the extended styles from the base class.
+            cParms.ExStyle = cParms.ExStyle Or &H20
             Return cParms
         End Get
     End Property
@@ -29,7 +29,9 @@ Public Class custom_Panel
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         ' An alpha of 128 out of 255 gives black at about half opacity. Paint event handlers never
         ' run, because the base OnPaint is not called.
-        e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(128, 0, 0, 0)), ClientRectangle)
+        Using brush As New SolidBrush(Color.FromArgb(128, 0, 0, 0))
+            e.Graphics.FillRectangle(brush, ClientRectangle)
+        End Using
     End Sub
 
     Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
