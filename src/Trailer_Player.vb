@@ -30,13 +30,13 @@ Public Class Trailer_Player
         id = getit.youtube.Count
         Dim url As Object
         Try
-            ' With no YouTube trailer, Item(0) throws; the Catch then leaves the player empty and
-            ' skips BringToFront.
+            ' With no YouTube trailer, Item(0) throws; the Catch then says so, leaves the player
+            ' empty and skips BringToFront.
             url = "http://www.youtube.com/v/" + getit.youtube.Item(0).source
             AxShockwaveFlash1.Movie = url
             Me.BringToFront()
         Catch ex As Exception
-
+            MessageBox.Show("Sorry we are currently unable to find a trailer for this movie")
         End Try
 
     End Sub
