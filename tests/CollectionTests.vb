@@ -10,6 +10,8 @@ Public Class CollectionTests
             picture.Save(picked, Imaging.ImageFormat.Png)
         End Using
         Dim kept = Path.Combine(Ui.WorkFolder, "Movie Contents", "Settings", "Account Image.jpg")
+        Dim notes = Path.Combine(Path.GetDirectoryName(picked), "notes.txt")
+        File.WriteAllText(notes, "notes")
         Ui.Run(Sub()
                    Ui.Forms.Homepage.Show()
                    Ui.Answer(picked, "Open")
@@ -19,12 +21,12 @@ Public Class CollectionTests
                    Ui.Forms.Homepage = Nothing
                    Ui.Forms.Homepage.Show()
                    Assert.Equal(New Size(120, 100), Ui.Forms.Homepage.accImagePictureBox.Image.Size)
-                   ' Picking the kept copy itself fails to copy; the picture shown stays usable.
-                   Ui.Answer(kept, "Open")
+                   Assert.Equal(File.ReadAllBytes(picked), File.ReadAllBytes(kept))
+                   ' A pick that is no picture can't be shown; the picture shown stays usable.
+                   Ui.Answer(notes, "Open")
                    Ui.Raise(Ui.Forms.Homepage.accImagePictureBox, "Click", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                    Assert.Equal(New Size(120, 100), Ui.Forms.Homepage.accImagePictureBox.Image.Size)
                End Sub)
-        Assert.Equal(File.ReadAllBytes(picked), File.ReadAllBytes(kept))
     End Sub
 
     <Fact>
