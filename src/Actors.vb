@@ -155,7 +155,7 @@ Public Class Actors
     Private Sub fetchActorInfo()
 
         Dim general As New General_Functions
-        Dim movieName = general.removeSpecialCharacters(Movie_Details.MovieName)
+        Dim movieName = general.removeSpecialCharacters(Movie_Details.titleLabel.Text)
         Dim searchName As String = Homepage.movieName
 
         Dim result = api.SearchMovie(searchName, 1)

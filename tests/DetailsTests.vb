@@ -116,11 +116,13 @@ Public Class DetailsTests
     <Fact>
     Public Sub ActorCardOpensForAFilmTheSearchDoesNotFind()
         Ui.Run(Sub()
-                   ' As from the saved details of a film renamed in an edit, which TMDb does not know.
+                   Dim details = OpenDetails("Saltwind")
+                   ' As for a film saved under a title of the user's own, which TMDb does not know.
                    Ui.Forms.Homepage.movieName = "Saltwind Redux"
-                   Ui.Forms.Homepage.clickedActorsName = "Rafe Quinlan"
+                   Dim label = details.castTextBox.Controls.OfType(Of LinkLabel).First()
                    Ui.Later(Sub() Ui.Raise(Ui.Forms.Actors.closeLabel, "Click", EventArgs.Empty))
-                   Ui.Forms.Actors.ShowDialog()
+                   Ui.Raise(label, "LinkClicked", New LinkLabelLinkClickedEventArgs(label.Links(0)))
+                   details.Close()
                End Sub)
     End Sub
 
