@@ -233,7 +233,7 @@ Public Class Actors
 
         Try
             nameLabel.Focus()
-            Me.Hide()
+            Me.Close()
         Catch ex As Exception
 
         End Try

@@ -114,7 +114,7 @@ Public Class DetailsTests
     End Sub
 
     <Fact>
-    Public Sub ActorCardOpensForAFilmTheSearchDoesNotFind()
+    Public Sub ActorCardOfAFilmTheSearchDoesNotFindOpensAndCloses()
         Ui.Run(Sub()
                    Dim details = OpenDetails("Saltwind")
                    ' As for a film saved under a title of the user's own, which TMDb does not know.
@@ -122,6 +122,8 @@ Public Class DetailsTests
                    Dim label = details.castTextBox.Controls.OfType(Of LinkLabel).First()
                    Ui.Later(Sub() Ui.Raise(Ui.Forms.Actors.closeLabel, "Click", EventArgs.Empty))
                    Ui.Raise(label, "LinkClicked", New LinkLabelLinkClickedEventArgs(label.Links(0)))
+                   ' The card's close hands the details back to the user.
+                   Assert.True(details.Enabled)
                    details.Close()
                End Sub)
     End Sub
