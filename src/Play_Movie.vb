@@ -44,9 +44,9 @@ Public Class Play_Movie
             Me.WindowState = System.Windows.Forms.FormWindowState.Normal
         Else
             Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+            ' Full screen is requested only when the window is maximized, not when it is restored.
+            AxWindowsMediaPlayer1.fullScreen = True
         End If
-        ' Full screen is requested only when the window has just been maximized.
-        AxWindowsMediaPlayer1.fullScreen = (Me.WindowState = System.Windows.Forms.FormWindowState.Maximized)
     End Sub
 
     Private Sub Label1_mouseEnter(sender As Object, e As EventArgs) Handles Label1.MouseEnter 'Highlight the maximize button
