@@ -49,6 +49,7 @@ Public Class Actors
         Dim client As New Net.WebClient()
 
         For x = 0 To creditCount
+            If bgwFetchPosters.CancellationPending Then Exit For
             Dim posterFile As String = jpgInFolder(PictureDirectory, credits.cast(x).title)
             If posterFile Is Nothing Then
                 Continue For
@@ -95,9 +96,7 @@ Public Class Actors
 
             If FilePath IsNot Nothing AndAlso File.Exists(FilePath) = True Then
 
-                Using fs As New FileStream(FilePath, FileMode.Open, FileAccess.Read)
-                    picBoxArray(Counter).Image = Image.FromStream(fs)
-                End Using
+                picBoxArray(Counter).Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(FilePath)))
 
             End If
 
@@ -156,10 +155,11 @@ Public Class Actors
     Private Sub fetchActorInfo()
 
         Dim general As New General_Functions
-        Dim movieName = general.removeSpecialCharacters(Movie_Details.MovieName)
+        Dim movieName = general.removeSpecialCharacters(Movie_Details.titleLabel.Text)
         Dim searchName As String = Homepage.movieName
 
         Dim result = api.SearchMovie(searchName, 1)
+        If result.results.Count = 0 Then Exit Sub
         Dim movieID = result.results(0).id
 
         Dim credit2 = api.GetMovieCast(movieID)
@@ -224,7 +224,7 @@ Public Class Actors
 
         End Try
 
-        If bgwFetchPosters.CancellationPending Then
+        If bgwFetchPosters.IsBusy Then
             bgwFetchPosters.CancelAsync()
         End If
 
@@ -233,12 +233,12 @@ Public Class Actors
 
         Try
             nameLabel.Focus()
-            Me.Hide()
+            Me.Close()
         Catch ex As Exception
 
         End Try
 
-        If bgwFetchPosters.CancellationPending Then
+        If bgwFetchPosters.IsBusy Then
             bgwFetchPosters.CancelAsync()
         End If
 

@@ -114,6 +114,21 @@ Public Class DetailsTests
     End Sub
 
     <Fact>
+    Public Sub ActorCardOfAFilmTheSearchDoesNotFindOpensAndCloses()
+        Ui.Run(Sub()
+                   Dim details = OpenDetails("Saltwind")
+                   ' As for a film saved under a title of the user's own, which TMDb does not know.
+                   Ui.Forms.Homepage.movieName = "Saltwind Redux"
+                   Dim label = details.castTextBox.Controls.OfType(Of LinkLabel).First()
+                   Ui.Later(Sub() Ui.Raise(Ui.Forms.Actors.closeLabel, "Click", EventArgs.Empty))
+                   Ui.Raise(label, "LinkClicked", New LinkLabelLinkClickedEventArgs(label.Links(0)))
+                   ' The card's close hands the details back to the user.
+                   Assert.True(details.Enabled)
+                   details.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TrailerIconHandsTheYouTubeUrlToThePlayer()
         Ui.Run(Sub()
                    Dim details = OpenDetails("Saltwind")
