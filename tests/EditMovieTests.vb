@@ -181,12 +181,12 @@ Public Class EditMovieTests
                    Dim metaData = Path.Combine(Ui.WorkFolder, "Movie Contents", "MetaData")
                    Directory.CreateDirectory(metaData)
                    ' A metadata file that holds only the title.
-                   File.WriteAllText(Path.Combine(metaData, "Ironbark Road.xml"), "<MovieData><MovieInfo><movieName>Ironbark Road</movieName></MovieInfo></MovieData>")
+                   File.WriteAllText(Path.Combine(metaData, "The Tin Admiral.xml"), "<MovieData><MovieInfo><movieName>The Tin Admiral</movieName></MovieInfo></MovieData>")
                    Ui.Forms.Edit_Movie = Nothing
                    Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Face/Off"
                    Assert.True(shown(Sub() Call New SolviRa.Xml().WriteXmlData()))
-                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "Ironbark Road"
-                   Assert.True(shown(Sub() Call New SolviRa.Xml().SaveXmlData(Path.Combine(metaData, "Ironbark Road"))))
+                   Ui.Forms.Edit_Movie.movieNameTextbox.Text = "The Tin Admiral"
+                   Assert.True(shown(Sub() Call New SolviRa.Xml().SaveXmlData(Path.Combine(metaData, "The Tin Admiral"))))
                End Sub)
     End Sub
 
