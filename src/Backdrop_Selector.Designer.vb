@@ -52,6 +52,7 @@ Partial Class Backdrop_Selector
         '
         'backdropPanel
         '
+        Me.backdropPanel.AutoScroll = True
         Me.TableLayoutPanel1.SetColumnSpan(Me.backdropPanel, 4)
         Me.backdropPanel.Controls.Add(Me.noBackdropsPictureBox)
         Me.backdropPanel.Controls.Add(Me.PictureBox1)

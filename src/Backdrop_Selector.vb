@@ -42,6 +42,12 @@ Public Class Backdrop_Selector
         ''The "SearchMovie" method of the "TMDB" object 
         ''returns a result, at which we set the name "tmpResults".
         Dim tempResults = api.SearchMovie(searchText, 1)
+        ' A title with no search hit has no backdrops to list.
+        If tempResults.results.Count = 0 Then
+            noBackdropsPictureBox.Visible = True
+            client.Dispose()
+            Exit Sub
+        End If
         ''From "tmpResults", we obtain the first result, index = 0.
         Dim tempID = tempResults.results(0).id
 
@@ -62,13 +68,14 @@ Public Class Backdrop_Selector
         ' nothing to dispose.
         If tempDetails.backdrops.count = 0 Then
             noBackdropsPictureBox.Visible = True
+            client.Dispose()
             Exit Sub
         End If
 
         Do While k < tempDetails.backdrops.count
             ' Tries the configured sizes from the last entry back to the first and stops at the
             ' first download that does not throw. If every size fails, no file is written for this
-            ' k.
+            ' k, and its box below stays empty and cannot be picked.
             For sizeIndex As Integer = sizes.images.poster_sizes.Count - 1 To 0 Step -1
                 Try
                     backdropPath = "http://cf2.imgobject.com/t/p/" + sizes.images.poster_sizes(sizeIndex) + tempDetails.backdrops(k).file_path
@@ -91,23 +98,23 @@ Public Class Backdrop_Selector
             myPictureBox(k).SizeMode = PictureBoxSizeMode.StretchImage
 
             Dim boxpath = newMoviePosterpath + "\" + filename + "b" + k.ToString + ".jpg"
-            ' The stream is closed when this block ends, so no handle is left open on the temp
-            ' file.
-            Using imageStream As New System.IO.FileStream(boxpath, IO.FileMode.Open, IO.FileAccess.Read)
-                myPictureBox(k).Image = Image.FromStream(imageStream)
-            End Using
+            ' The image is read from a copy in memory, so no handle is left open on the temp file.
+            If File.Exists(boxpath) Then
+                myPictureBox(k).Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(boxpath)))
 
-            ' All thumbnails share these handlers, and the sender tells which box was clicked.
-            AddHandler myPictureBox(k).Click, AddressOf poster_Clicked
+                ' All thumbnails share these handlers, and the sender tells which box was clicked.
+                AddHandler myPictureBox(k).Click, AddressOf poster_Clicked
+            End If
             AddHandler myPictureBox(k).MouseEnter, AddressOf poster_MouseEnter
             AddHandler myPictureBox(k).MouseLeave, AddressOf poster_MouseLeave
             backdropPanel.Controls.Add(myPictureBox(k))
 
             ' Each thumbnail is 230 wide, so stepping 242 leaves a 12 pixel gap. The third box (k
-            ' = 2) starts at x = 494, all in one row at y = 10.
+            ' = 2) starts at x = 494, all in one row at y = 10, and the panel scrolls.
             w += 242
             k += 1
         Loop
+        client.Dispose()
         noBackdropsPictureBox.Hide()
 
     End Sub
@@ -128,14 +135,16 @@ Public Class Backdrop_Selector
 
         Dim generalFunctions As New General_Functions
         'instance for calling the function removeSpecialCharacters
-        tmpFilename = generalFunctions.removeSpecialCharacters(Movie_Details.titleLabel.Text + setCover.Name.Substring(0, setCover.Name.Length - 2))
+        tmpFilename = generalFunctions.removeSpecialCharacters(Movie_Details.titleLabel.Text + setCover.Name.Substring(0, setCover.Name.LastIndexOf("b"c)))
 
         ''I think this code will be the cleanest way of deleting found instances of the image
         ''apart from them overwriting, which they do.
+        ' The panel is emptied, not its image disposed: a disposed image left there throws when the
+        ' panel is next painted, and a panel with no image yet must not stop the copy.
         Try
-            Movie_Details.movieDetailsPanel.BackgroundImage.Dispose()
+            Movie_Details.movieDetailsPanel.BackgroundImage = Nothing
             Try
-                If File.Exists(IO.Path.Combine(backdropsMovieContents, Movie_Details.titleLabel.Text + ".jpg")) Then
+                If File.Exists(IO.Path.Combine(backdropsMovieContents, tmpFilename + ".jpg")) Then
                     IO.File.Delete(IO.Path.Combine(backdropsMovieContents, tmpFilename + ".jpg"))
                 End If
             Catch exfile As Exception
@@ -147,14 +156,12 @@ Public Class Backdrop_Selector
             Dim h = backdropsMovieContents + tmpFilename + ".jpg"
 
             Try
-                Using imageStream As New System.IO.FileStream(h, IO.FileMode.Open, IO.FileAccess.Read)
-                    Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(imageStream)
-                End Using
+                Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(h)))
             Catch eximage As Exception
-
+                MessageBox.Show(eximage.Message, "Could not show the backdrop", MessageBoxButtons.OK)
             End Try
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Could not save the backdrop", MessageBoxButtons.OK)
         End Try
 
         Me.Cursor = Cursors.Default
