@@ -3,7 +3,8 @@ Imports System.Net
 Public Class Poster_Selector
     Public api As Object
     Public sizes As Object
-    Private myPictureBox() As PictureBox
+    ' Empty until fetchPosters fills it, so closeLabel_click also works when no poster was listed.
+    Private myPictureBox(-1) As PictureBox
     Private Sub Poster_Selector_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         api = New WatTmdb.V3.Tmdb("YOUR_TMDB_API_KEY", "en")
         sizes = (api.GetConfiguration())
@@ -31,6 +32,11 @@ Public Class Poster_Selector
         savePath = myTempDirectory & "\" & Movie_Details.titleLabel.Text & ".jpg"
         movieSearchName = Movie_Details.titleLabel.Text
         searchResults = api.SearchMovie(movieSearchName, 1)
+        ' A title with no search hit has no posters to list.
+        If searchResults.results.Count = 0 Then
+            noPostersPictureBox.Visible = True
+            Exit Sub
+        End If
         ' The first search hit is taken as the film.
         id = searchResults.results(0).id
         fetchedPosters = api.GetMovieImages(id, "en")
@@ -53,7 +59,8 @@ Public Class Poster_Selector
                 If i = 9 Then Exit While
                 ' Sizes are tried from the last configured poster size down to the first. A failed
                 ' download moves on to the next smaller size, and the first success skips the
-                ' rest.
+                ' rest. If every size fails, no file is written, and the box below stays empty and
+                ' cannot be picked.
                 For j As Integer = sizes.images.poster_sizes.Count - 1 To 0 Step -1
                     Try
                         ' Each download goes to Temp as the cleaned title plus "p" plus the index,
@@ -76,10 +83,10 @@ Public Class Poster_Selector
                 myPictureBox(i).BorderStyle = BorderStyle.FixedSingle
                 myPictureBox(i).Location = New System.Drawing.Point(x, y)
                 myPictureBox(i).SizeMode = PictureBoxSizeMode.StretchImage
-                Using fs As New System.IO.FileStream(myTempDirectory + "\" + tempFileName + "p" + i.ToString + ".jpg", IO.FileMode.Open, IO.FileAccess.Read)
-                    myPictureBox(i).Image = System.Drawing.Image.FromStream(fs)
-                End Using
-                AddHandler Me.myPictureBox(i).Click, AddressOf poster_Clicked
+                If File.Exists(myTempDirectory + "\" + tempFileName + "p" + i.ToString + ".jpg") Then
+                    myPictureBox(i).Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(myTempDirectory + "\" + tempFileName + "p" + i.ToString + ".jpg")))
+                    AddHandler Me.myPictureBox(i).Click, AddressOf poster_Clicked
+                End If
                 AddHandler Me.myPictureBox(i).MouseEnter, AddressOf poster_MouseEnter
                 AddHandler Me.myPictureBox(i).MouseLeave, AddressOf poster_MouseLeave
                 posterPanel.Controls.Add(myPictureBox(i))
@@ -109,15 +116,16 @@ Public Class Poster_Selector
         Dim g As New General_Functions
         tempFileName = g.removeSpecialCharacters(Movie_Details.titleLabel.Text & clickedPoster.Name.Substring(0, clickedPoster.Name.Length - 2))
         ' The empty Catch blocks let each cleanup step fail on its own without stopping the copy
-        ' below.
+        ' below. The details' box is emptied, not its image disposed: a disposed image left there
+        ' throws when the box is next painted, and a box with no image yet must not stop the copy.
         Try
-            Movie_Details.posterPictureBox2.Image.Dispose()
+            Movie_Details.posterPictureBox2.Image = Nothing
             Try
                 For i As Integer = 0 To Collection_Browser.myPictureBox.Count - 1
-                    Collection_Browser.myPictureBox(i).Image.Dispose()
+                    If Collection_Browser.myPictureBox(i).Image IsNot Nothing Then Collection_Browser.myPictureBox(i).Image.Dispose()
                 Next
                 Try
-                    For Each c As PictureBox In Collection_Browser.SplitContainer1.Panel2.Controls
+                    For Each c As PictureBox In Collection_Browser.SplitContainer1.Panel2.Controls.OfType(Of PictureBox).ToList()
                         c.Dispose()
                     Next
                 Catch ex As Exception
@@ -139,14 +147,12 @@ Public Class Poster_Selector
             File.Copy(Path.Combine(myTempDirectory, tempFileName + clickedPoster.Name + ".jpg"), Path.Combine(myPicturesDirectory, tempFileName + ".jpg"), True)
             Dim imageName = myPicturesDirectory + tempFileName + ".jpg"
             Try
-                Using fs As New System.IO.FileStream(imageName, IO.FileMode.Open, IO.FileAccess.Read)
-                    Movie_Details.posterPictureBox2.Image = System.Drawing.Image.FromStream(fs)
-                End Using
+                Movie_Details.posterPictureBox2.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imageName)))
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Could not show the poster", MessageBoxButtons.OK)
             End Try
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Could not save the poster", MessageBoxButtons.OK)
         End Try
         Me.Cursor = Cursors.Default
     End Sub
