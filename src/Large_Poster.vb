@@ -14,9 +14,7 @@ Public Class Large_Poster
 		Dim posterName As String = directory + "\" + gen.removeSpecialCharacters(Homepage.movieName) + ".jpg"
 		' A missing poster file leaves the picture box empty.
 		If (IO.File.Exists(posterName)) Then
-			Using stream As New IO.FileStream(posterName, IO.FileMode.Open, IO.FileAccess.Read)
-				Me.posterPictureBox.Image = Image.FromStream(stream)
-			End Using
+			Me.posterPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(posterName)))
 		End If
 
 	End Sub
