@@ -57,12 +57,12 @@ Public Class Find_Movie
         Dim k As Integer = 5
 
         Dim searchText As String = findTextBox.Text
-        If findTextBox.Text.Contains("2") Then searchText = findTextBox.Text.Replace("2", "")
-        If findTextBox.Text.Contains("3") Then searchText = findTextBox.Text.Replace("3", "")
-        If findTextBox.Text.Contains("4") Then searchText = findTextBox.Text.Replace("4", "")
-        If findTextBox.Text.Contains("5") Then searchText = findTextBox.Text.Replace("5", "")
-        If findTextBox.Text.Contains("6") Then searchText = findTextBox.Text.Replace("6", "")
-        If findTextBox.Text.Contains("7") Then searchText = findTextBox.Text.Replace("7", "")
+        If findTextBox.Text.Contains("2") Then searchText = searchText.Replace("2", "")
+        If findTextBox.Text.Contains("3") Then searchText = searchText.Replace("3", "")
+        If findTextBox.Text.Contains("4") Then searchText = searchText.Replace("4", "")
+        If findTextBox.Text.Contains("5") Then searchText = searchText.Replace("5", "")
+        If findTextBox.Text.Contains("6") Then searchText = searchText.Replace("6", "")
+        If findTextBox.Text.Contains("7") Then searchText = searchText.Replace("7", "")
 
 
         ' The result is typed as Object, so results, title, poster_path and the other members are
@@ -154,7 +154,7 @@ Public Class Find_Movie
                         ' The loop stops after the first call that does not throw.
                         For a As Integer = Homepage.sizes.images.poster_sizes.Count - 1 To 0 Step -1
                             Try
-                                imageWebClient.DownloadFileAsync(New Uri("http://cf2.imgobject.com/t/p/" + Homepage.sizes.images.poster_sizes(a) + posterPath), CurrentDir + title + ".jpg")
+                                imageWebClient.DownloadFile(New Uri("http://cf2.imgobject.com/t/p/" + Homepage.sizes.images.poster_sizes(a) + posterPath), CurrentDir + title + ".jpg")
                                 imageWebClient.Dispose()
                                 Exit For
                             Catch ex As Exception
@@ -250,7 +250,7 @@ Public Class Find_Movie
         Catch ex As Exception
             ' Any exception in the loop ends it early. Controls already added for earlier results
             ' stay on the panel.
-            MessageBox.Show("Not Results found", "No Results Found", MessageBoxButtons.OK)
+            MessageBox.Show(ex.Message, "Could not list the results", MessageBoxButtons.OK)
         End Try
 
     End Sub
