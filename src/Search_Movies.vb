@@ -151,10 +151,9 @@ Public Class Search_Movies
                                 ' The URL uses the first listed poster size plus the result's
                                 ' poster_path.
                                 Dim u2 As Object = "http://cf2.imgobject.com/t/p/" + Homepage.sizes.images.poster_sizes(0) + posterPath
-                                ' DownloadFileAsync returns before the file is written, so the
-                                ' read below usually finds no file. The box then stays empty until
-                                ' a later search finds the poster in the cache.
-                                client.DownloadFileAsync(New Uri(u2), dir + originalTitle + ".jpg")
+                                ' The download ends before the read below, so the new poster
+                                ' shows at once and is cached for later searches.
+                                client.DownloadFile(New Uri(u2), dir + originalTitle + ".jpg")
                                 client.Dispose()
                             Catch ex As Exception
 
@@ -267,10 +266,11 @@ Public Class Search_Movies
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Try
-            ' The message assumes any failure here comes from the online search.
+            ' The message assumes any failure here comes from the online search. Retry searches
+            ' again; Abort and Ignore leave it.
             SearchForMovie()
         Catch ex As Exception
-            MessageBox.Show("Please check your internet connect  . . ", "Could not obtain a connection", MessageBoxButtons.AbortRetryIgnore)
+            If MessageBox.Show("Please check your internet connect  . . ", "Could not obtain a connection", MessageBoxButtons.AbortRetryIgnore) = DialogResult.Retry Then PictureBox1_Click(sender, e)
             Exit Sub
         End Try
 
@@ -307,8 +307,9 @@ Public Class Search_Movies
     End Sub
 
     Private Sub searchTextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles searchTextBox.KeyDown
+        ' Enter searches as the search icon does, which reports a failed search.
         If e.KeyCode = Keys.Enter Then
-            SearchForMovie()
+            PictureBox1_Click(sender, e)
         End If
     End Sub
 
