@@ -170,12 +170,54 @@ Public Class DetailsTests
     End Sub
 
     <Fact>
+    Public Sub SelectorsSetAnImageTheDetailsLackAndListNothingForAnUnknownTitle()
+        Ui.Run(Sub()
+                   ' The film has no poster or backdrop of its own, and the image server lacks its
+                   ' third poster and sixth backdrop.
+                   Dim details = OpenDetails("Fennick Hollow")
+                   Ui.Later(Sub()
+                                Dim boxes = Ui.Forms.Poster_Selector.posterPanel.Controls.OfType(Of PictureBox).Where(Function(p) p.Name.StartsWith("p")).ToList()
+                                Assert.Equal(3, boxes.Count)
+                                Assert.Null(boxes(2).Image)
+                                Ui.Raise(boxes(1), "Click", EventArgs.Empty)
+                                Ui.Raise(Ui.Forms.Poster_Selector.closeLabel, "Click", EventArgs.Empty)
+                            End Sub)
+                   Ui.Raise(details.posterViewerPictureBox, "Click", EventArgs.Empty)
+                   Assert.NotNull(details.posterPictureBox2.Image)
+                   Ui.Later(Sub()
+                                Dim panel = Ui.Forms.Backdrop_Selector.backdropPanel
+                                Dim fifth = panel.Controls.OfType(Of PictureBox).Single(Function(p) p.Name = "b4")
+                                panel.ScrollControlIntoView(fifth)
+                                Assert.True(panel.ClientRectangle.Contains(fifth.Bounds))
+                                Ui.Raise(fifth, "Click", EventArgs.Empty)
+                                Ui.Raise(Ui.Forms.Backdrop_Selector.closeLabel, "Click", EventArgs.Empty)
+                            End Sub)
+                   Ui.Raise(details.backdropViewerPictureBox, "Click", EventArgs.Empty)
+                   Assert.NotNull(details.movieDetailsPanel.BackgroundImage)
+                   details.titleLabel.Text = "Nothing Like This"
+                   Ui.Later(Sub()
+                                Assert.True(Ui.Forms.Poster_Selector.noPostersPictureBox.Visible)
+                                Ui.Raise(Ui.Forms.Poster_Selector.closeLabel, "Click", EventArgs.Empty)
+                            End Sub)
+                   Ui.Raise(details.posterViewerPictureBox, "Click", EventArgs.Empty)
+                   Ui.Later(Sub()
+                                Assert.True(Ui.Forms.Backdrop_Selector.noBackdropsPictureBox.Visible)
+                                Ui.Raise(Ui.Forms.Backdrop_Selector.closeLabel, "Click", EventArgs.Empty)
+                            End Sub)
+                   Ui.Raise(details.backdropViewerPictureBox, "Click", EventArgs.Empty)
+                   details.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FindResultReplacesTheWrongFilm()
         Ui.Run(Sub()
                    Ui.Forms.Homepage.Show()
                    Dim details = OpenDetails("Saltwind")
+                   File.Delete(Path.Combine(Ui.WorkFolder, "Movie Contents", "Posters", "Saltwind II Undertow.jpg"))
                    Ui.Later(Sub()
                                 Dim result = Ui.Forms.Find_Movie.posterPanel.Controls.OfType(Of PictureBox).Single(Function(p) p.Name = "Saltwind II Undertow")
+                                Assert.NotNull(result.Image)
                                 Ui.Raise(result, "Click", EventArgs.Empty)
                             End Sub)
                    Ui.Raise(details.UpdateMoviePictureBox, "Click", EventArgs.Empty)
@@ -191,10 +233,19 @@ Public Class DetailsTests
                    Ui.Forms.Homepage.Show()
                    Dim search = Ui.Forms.Search_Movies
                    search.Show()
+                   File.Delete(Path.Combine(Ui.WorkFolder, "Movie Contents", "Posters", "The Glass Harbour.jpg"))
+                   ' The service first refuses the search (no key); Retry, once it answers, searches again.
+                   Dim service = Ui.Forms.Homepage.api
+                   Ui.Forms.Homepage.api = New WatTmdb.V3.Tmdb("", "en")
+                   Ui.Later(Sub()
+                                Ui.Forms.Homepage.api = service
+                                Ui.Answer(Nothing, "Retry")
+                            End Sub)
                    search.searchTextBox.Text = "glass"
                    Ui.Raise(search.searchTextBox, "KeyDown", New KeyEventArgs(Keys.Enter))
                    Dim results = search.SplitContainerPanels.Panel2.Controls.OfType(Of PictureBox).ToList()
                    Assert.Equal({"The Glass Harbour"}, results.Select(Function(p) p.Name))
+                   Assert.NotNull(results(0).Image)
                    Assert.Contains(search.SplitContainerPanels.Panel2.Controls.OfType(Of Label), Function(l) l.Text.Contains("2019"))
                    search.searchTextBox.Text = "nothing like this"
                    Ui.Raise(search.searchTextBox, "KeyDown", New KeyEventArgs(Keys.Enter))
