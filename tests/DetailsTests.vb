@@ -175,6 +175,8 @@ Public Class DetailsTests
                    ' The film has no poster or backdrop of its own, and the image server lacks its
                    ' third poster and sixth backdrop.
                    Dim details = OpenDetails("Fennick Hollow")
+                   ' A failure's message is answered, so that the assertions below report it.
+                   Ui.Answer(Nothing, "OK")
                    Ui.Later(Sub()
                                 Dim boxes = Ui.Forms.Poster_Selector.posterPanel.Controls.OfType(Of PictureBox).Where(Function(p) p.Name.StartsWith("p")).ToList()
                                 Assert.Equal(3, boxes.Count)
