@@ -65,19 +65,19 @@ Public Class Find_Movie
         If findTextBox.Text.Contains("7") Then searchText = searchText.Replace("7", "")
 
 
-        ' The result is typed as Object, so results, title, poster_path and the other members are
-        ' resolved by late binding at run time.
-        Dim search As Object = Homepage.api.SearchMovie(searchText, 1)
-
-        ' This must stay after the disposal loop, because ReDim drops the only references to the
-        ' previous controls. With zero results the count is 0, so the arrays become empty and the
-        ' loop below adds nothing.
-        ReDim myPictureBoxControl(search.results.Count - 1)
-        ReDim myRatingControl(search.results.Count - 1)
-        ReDim myMovieNameControl(search.results.Count - 1)
-        ReDim yearControl(search.results.Count - 1)
-
         Try
+            ' The result is typed as Object, so results, title, poster_path and the other members are
+            ' resolved by late binding at run time.
+            Dim search As Object = Homepage.api.SearchMovie(searchText, 1)
+
+            ' This must stay after the disposal loop, because ReDim drops the only references to the
+            ' previous controls. With zero results the count is 0, so the arrays become empty and the
+            ' loop below adds nothing.
+            ReDim myPictureBoxControl(search.results.Count - 1)
+            ReDim myRatingControl(search.results.Count - 1)
+            ReDim myMovieNameControl(search.results.Count - 1)
+            ReDim yearControl(search.results.Count - 1)
+
 
             For i As Integer = 0 To search.results.Count - 1
 
@@ -248,8 +248,8 @@ Public Class Find_Movie
                 j += 110
             Next
         Catch ex As Exception
-            ' Any exception in the loop ends it early. Controls already added for earlier results
-            ' stay on the panel.
+            ' Any exception in the search or the loop ends it early. Controls already added for
+            ' earlier results stay on the panel.
             MessageBox.Show(ex.Message, "Could not list the results", MessageBoxButtons.OK)
         End Try
 
