@@ -217,7 +217,14 @@ Public Class DetailsTests
                    Ui.Forms.Homepage.Show()
                    Dim details = OpenDetails("Saltwind")
                    File.Delete(Path.Combine(Ui.WorkFolder, "Movie Contents", "Posters", "Saltwind II Undertow.jpg"))
+                   ' The service first refuses the search; the failure is reported, and the search
+                   ' icon, once it answers, searches again.
+                   Dim service = Ui.Forms.Homepage.api
+                   Ui.Forms.Homepage.api = New WatTmdb.V3.Tmdb("", "en")
+                   Ui.Answer(Nothing, "OK")
                    Ui.Later(Sub()
+                                Ui.Forms.Homepage.api = service
+                                Ui.Raise(Ui.Forms.Find_Movie.searchPictureBox, "Click", EventArgs.Empty)
                                 Dim result = Ui.Forms.Find_Movie.posterPanel.Controls.OfType(Of PictureBox).Single(Function(p) p.Name = "Saltwind II Undertow")
                                 Assert.NotNull(result.Image)
                                 Ui.Raise(result, "Click", EventArgs.Empty)
