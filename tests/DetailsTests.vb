@@ -171,10 +171,23 @@ Public Class DetailsTests
 
     <Fact>
     Public Sub SelectorsSetAnImageTheDetailsLackAndListNothingForAnUnknownTitle()
+        ' The browser lists a film with a poster before this one, which has none.
+        Dim collection = Ui.NewFolder("movies")
+        Directory.CreateDirectory(Path.Combine(collection, "Aardvark Home Video"))
+        Directory.CreateDirectory(Path.Combine(collection, "Fennick Hollow"))
+        Directory.CreateDirectory(Path.Combine(Ui.WorkFolder, "Movie Contents", "Posters"))
+        Using poster As New Bitmap(30, 45)
+            poster.Save(Path.Combine(Ui.WorkFolder, "Movie Contents", "Posters", "Aardvark Home Video.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
         Ui.Run(Sub()
+                   SolviRa.My.Settings.movieFolder = collection
+                   Ui.Answer(Nothing, "No")
+                   Ui.Forms.Collection_Browser.Show()
+                   Dim label = Ui.Forms.Collection_Browser.SplitContainer1.Panel1.Controls.Cast(Of Control).Single(Function(c) c.Text = "Fennick Hollow")
+                   Ui.Raise(label, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
                    ' The film has no poster or backdrop of its own, and the image server lacks its
                    ' third poster and sixth backdrop.
-                   Dim details = OpenDetails("Fennick Hollow")
+                   Dim details = Ui.Forms.Movie_Details
                    ' A failure's message is answered, so that the assertions below report it.
                    Ui.Answer(Nothing, "OK")
                    Ui.Later(Sub()
@@ -208,6 +221,11 @@ Public Class DetailsTests
                             End Sub)
                    Ui.Raise(details.backdropViewerPictureBox, "Click", EventArgs.Empty)
                    details.Close()
+                   ' Browsing again paints the browser, which the picked poster must not break.
+                   Ui.Forms.Collection_Browser.Show()
+                   Ui.Forms.Collection_Browser.Refresh()
+                   Application.DoEvents()
+                   Ui.Forms.Collection_Browser.Close()
                End Sub)
     End Sub
 
