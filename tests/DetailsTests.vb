@@ -261,14 +261,14 @@ Public Class DetailsTests
                    Dim search = Ui.Forms.Search_Movies
                    search.Show()
                    File.Delete(Path.Combine(Ui.WorkFolder, "Movie Contents", "Posters", "The Glass Harbour.jpg"))
-                   ' The service first refuses the search (no key); Retry, once it answers, searches again.
+                   ' The service first refuses the search (no key): the failure is reported, the text
+                   ' stays, and Enter, once it answers, searches again.
                    Dim service = Ui.Forms.Homepage.api
                    Ui.Forms.Homepage.api = New WatTmdb.V3.Tmdb("", "en")
-                   Ui.Later(Sub()
-                                Ui.Forms.Homepage.api = service
-                                Ui.Answer(Nothing, "Retry")
-                            End Sub)
+                   Ui.Answer(Nothing, "Abort")
                    search.searchTextBox.Text = "glass"
+                   Ui.Raise(search.searchTextBox, "KeyDown", New KeyEventArgs(Keys.Enter))
+                   Ui.Forms.Homepage.api = service
                    Ui.Raise(search.searchTextBox, "KeyDown", New KeyEventArgs(Keys.Enter))
                    Dim results = search.SplitContainerPanels.Panel2.Controls.OfType(Of PictureBox).ToList()
                    Assert.Equal({"The Glass Harbour"}, results.Select(Function(p) p.Name))
