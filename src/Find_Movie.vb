@@ -57,27 +57,27 @@ Public Class Find_Movie
         Dim k As Integer = 5
 
         Dim searchText As String = findTextBox.Text
-        If findTextBox.Text.Contains("2") Then searchText = findTextBox.Text.Replace("2", "")
-        If findTextBox.Text.Contains("3") Then searchText = findTextBox.Text.Replace("3", "")
-        If findTextBox.Text.Contains("4") Then searchText = findTextBox.Text.Replace("4", "")
-        If findTextBox.Text.Contains("5") Then searchText = findTextBox.Text.Replace("5", "")
-        If findTextBox.Text.Contains("6") Then searchText = findTextBox.Text.Replace("6", "")
-        If findTextBox.Text.Contains("7") Then searchText = findTextBox.Text.Replace("7", "")
+        If findTextBox.Text.Contains("2") Then searchText = searchText.Replace("2", "")
+        If findTextBox.Text.Contains("3") Then searchText = searchText.Replace("3", "")
+        If findTextBox.Text.Contains("4") Then searchText = searchText.Replace("4", "")
+        If findTextBox.Text.Contains("5") Then searchText = searchText.Replace("5", "")
+        If findTextBox.Text.Contains("6") Then searchText = searchText.Replace("6", "")
+        If findTextBox.Text.Contains("7") Then searchText = searchText.Replace("7", "")
 
-
-        ' The result is typed as Object, so results, title, poster_path and the other members are
-        ' resolved by late binding at run time.
-        Dim search As Object = Homepage.api.SearchMovie(searchText, 1)
-
-        ' This must stay after the disposal loop, because ReDim drops the only references to the
-        ' previous controls. With zero results the count is 0, so the arrays become empty and the
-        ' loop below adds nothing.
-        ReDim myPictureBoxControl(search.results.Count - 1)
-        ReDim myRatingControl(search.results.Count - 1)
-        ReDim myMovieNameControl(search.results.Count - 1)
-        ReDim yearControl(search.results.Count - 1)
 
         Try
+            ' The result is typed as Object, so results, title, poster_path and the other members are
+            ' resolved by late binding at run time.
+            Dim search As Object = Homepage.api.SearchMovie(searchText, 1)
+
+            ' This must stay after the disposal loop, because ReDim drops the only references to the
+            ' previous controls. With zero results the count is 0, so the arrays become empty and the
+            ' loop below adds nothing.
+            ReDim myPictureBoxControl(search.results.Count - 1)
+            ReDim myRatingControl(search.results.Count - 1)
+            ReDim myMovieNameControl(search.results.Count - 1)
+            ReDim yearControl(search.results.Count - 1)
+
 
             For i As Integer = 0 To search.results.Count - 1
 
@@ -154,7 +154,7 @@ Public Class Find_Movie
                         ' The loop stops after the first call that does not throw.
                         For a As Integer = Homepage.sizes.images.poster_sizes.Count - 1 To 0 Step -1
                             Try
-                                imageWebClient.DownloadFileAsync(New Uri("http://cf2.imgobject.com/t/p/" + Homepage.sizes.images.poster_sizes(a) + posterPath), CurrentDir + title + ".jpg")
+                                imageWebClient.DownloadFile(New Uri("http://cf2.imgobject.com/t/p/" + Homepage.sizes.images.poster_sizes(a) + posterPath), CurrentDir + title + ".jpg")
                                 imageWebClient.Dispose()
                                 Exit For
                             Catch ex As Exception
@@ -248,9 +248,9 @@ Public Class Find_Movie
                 j += 110
             Next
         Catch ex As Exception
-            ' Any exception in the loop ends it early. Controls already added for earlier results
-            ' stay on the panel.
-            MessageBox.Show("Not Results found", "No Results Found", MessageBoxButtons.OK)
+            ' Any exception in the search or the loop ends it early. Controls already added for
+            ' earlier results stay on the panel.
+            MessageBox.Show(ex.Message, "Could not list the results", MessageBoxButtons.OK)
         End Try
 
     End Sub
