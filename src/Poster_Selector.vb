@@ -83,8 +83,9 @@ Public Class Poster_Selector
                 myPictureBox(i).BorderStyle = BorderStyle.FixedSingle
                 myPictureBox(i).Location = New System.Drawing.Point(x, y)
                 myPictureBox(i).SizeMode = PictureBoxSizeMode.StretchImage
-                If File.Exists(myTempDirectory + "\" + tempFileName + "p" + i.ToString + ".jpg") Then
-                    myPictureBox(i).Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(myTempDirectory + "\" + tempFileName + "p" + i.ToString + ".jpg")))
+                Dim thumbnailPath As String = myTempDirectory + "\" + tempFileName + "p" + i.ToString + ".jpg"
+                If File.Exists(thumbnailPath) Then
+                    myPictureBox(i).Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(thumbnailPath)))
                     AddHandler Me.myPictureBox(i).Click, AddressOf poster_Clicked
                 End If
                 AddHandler Me.myPictureBox(i).MouseEnter, AddressOf poster_MouseEnter
