@@ -232,7 +232,7 @@ Public Class Homepage
         Dim fd As OpenFileDialog = New OpenFileDialog()
 
         fd.Title = "Please Select Poster Location"
-        fd.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
+        fd.InitialDirectory = "C:\Pictures"
         fd.Filter = "All Files|*.*"
         If fd.ShowDialog() = DialogResult.OK Then
             Dim openFilePath As String = fd.FileName
