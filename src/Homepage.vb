@@ -12,7 +12,7 @@ Public Class Homepage
     ''' PictureBox1 starts hidden in the designer, so this flag changes only after that box is made
     ''' visible.
     ''' </summary>
-    Private weatherPanelCollasped As Boolean = False
+    Private weatherPanelCollapsed As Boolean = False
     Public movieName As String = ""
     Public movieLocation As String = ""
     Public clickedActorsName As String
@@ -44,7 +44,7 @@ Public Class Homepage
     ''' UpdateStyles pushes the new style bits to the window that already exists; without it, the
     ''' SetStyle calls would only apply to a handle created later.
     ''' </summary>
-    Private Sub PreVentFlicker()
+    Private Sub PreventFlicker()
         With Me
             .SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
             .SetStyle(ControlStyles.UserPaint, True)
@@ -57,7 +57,7 @@ Public Class Homepage
     ''' The next form is shown before this one is hidden, so there is no moment with no window on
     ''' screen.
     ''' </summary>
-    Private Sub collectionPictureBox_Click_1(sender As System.Object, e As System.EventArgs) Handles collectionPictureBox.Click
+    Private Sub collectionPictureBox_Click(sender As System.Object, e As System.EventArgs) Handles collectionPictureBox.Click
         Collection_Browser.Show()
         Me.Hide()
     End Sub
@@ -82,10 +82,10 @@ Public Class Homepage
 
         PictureBox2.Focus()
         featurePanel.Width = Me.Width
-        Dim celebDate As DateTime = DateTime.Now
+        Dim currentDate As DateTime = DateTime.Now
         ' The month is written out in full in the current culture, and the day is always two
         ' digits.
-        dateTimeTextBox.Text = celebDate.ToString("MMMM dd, yyyy")
+        dateTimeTextBox.Text = currentDate.ToString("MMMM dd, yyyy")
         ' Environ returns an empty string when USERNAME is not set, which leaves the name box
         ' blank.
         usernameTextBox.Text = Environ("USERNAME")
@@ -129,7 +129,7 @@ Public Class Homepage
         ' The flicker styles are applied before layout is suspended, and layout stays suspended
         ' until the downloads and the weather lookup finish, so the page lays out once at the end
         ' instead of after every change.
-        PreVentFlicker()
+        PreventFlicker()
         Me.SuspendLayout()
         fetchMainInfo()
         'Temp info
@@ -226,7 +226,7 @@ Public Class Homepage
 
     End Sub
 
-    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles accImagePictureBox.Click
+    Private Sub accImagePictureBox_Click(sender As Object, e As EventArgs) Handles accImagePictureBox.Click
         ' This is a new local dialog, not the designer's accImageOpenFileDialog, so that dialog's
         ' FileOk handler never runs on this path. It is disposed after the copy.
         Dim fd As OpenFileDialog = New OpenFileDialog()
@@ -474,11 +474,7 @@ Public Class Homepage
         pLabel5.ForeColor = SystemColors.Highlight
 
     End Sub
-    ''' <summary>
-    ''' The Handles clause, not the method name, binds the event, so odd names like this one still
-    ''' handle pPictureBox6.
-    ''' </summary>
-    Private Sub pPictureBox61_mouseEnter(sender As Object, e As EventArgs) Handles pPictureBox6.MouseEnter
+    Private Sub pPictureBox6_mouseEnter(sender As Object, e As EventArgs) Handles pPictureBox6.MouseEnter
         Me.Cursor = Cursors.Hand
         pLabel6.ForeColor = SystemColors.Highlight
 
@@ -518,7 +514,7 @@ Public Class Homepage
         pLabel5.ForeColor = SystemColors.ControlDark
 
     End Sub
-    Private Sub pPictureBox61_mouseLeave(sender As Object, e As EventArgs) Handles pPictureBox6.MouseLeave
+    Private Sub pPictureBox6_mouseLeave(sender As Object, e As EventArgs) Handles pPictureBox6.MouseLeave
         Me.Cursor = Cursors.Default
         pLabel6.ForeColor = SystemColors.ControlDark
 
@@ -528,11 +524,7 @@ Public Class Homepage
         pLabel7.ForeColor = SystemColors.ControlDark
 
     End Sub
-    ''' <summary>
-    ''' The trailing "r" in the name does not matter; the Handles clause wires it to
-    ''' pPictureBox8.MouseLeave.
-    ''' </summary>
-    Private Sub pPictureBox8_mouseLeaver(sender As Object, e As EventArgs) Handles pPictureBox8.MouseLeave
+    Private Sub pPictureBox8_mouseLeave(sender As Object, e As EventArgs) Handles pPictureBox8.MouseLeave
         Me.Cursor = Cursors.Default
         pLabel8.ForeColor = SystemColors.ControlDark
 
@@ -676,7 +668,7 @@ Public Class Homepage
         hideMovieIcons = True
 
     End Sub
-    Private Sub pPictureBox61_Click(sender As Object, e As EventArgs) Handles pPictureBox6.Click
+    Private Sub pPictureBox6_Click(sender As Object, e As EventArgs) Handles pPictureBox6.Click
         movieName = pLabel6.Text
         previousForm = "Homepage"
         hideMovieIcons = True
@@ -724,7 +716,7 @@ Public Class Homepage
     ''' Settings opens without hiding the home page. It is closed again when the pointer enters the
     ''' poster grid.
     ''' </summary>
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles settingPictureBox.Click
+    Private Sub settingPictureBox_Click(sender As Object, e As EventArgs) Handles settingPictureBox.Click
         Setup.Show()
     End Sub
     Private Sub settingPictureBox_MouseEnter(sender As Object, e As EventArgs) Handles settingPictureBox.MouseEnter
@@ -746,22 +738,22 @@ Public Class Homepage
     End Sub
 
     Private Sub PictureBox1_Click_1(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        If weatherPanelCollasped = False Then
-            weatherPanelCollasped = True
+        If weatherPanelCollapsed = False Then
+            weatherPanelCollapsed = True
         Else
-            weatherPanelCollasped = False
+            weatherPanelCollapsed = False
         End If
     End Sub
 
     Private Sub PictureBox1_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox1.MouseEnter
-        If weatherPanelCollasped = True Then
+        If weatherPanelCollapsed = True Then
 
         End If
 
     End Sub
 
     Private Sub PictureBox1_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox1.MouseLeave
-        If weatherPanelCollasped = True Then
+        If weatherPanelCollapsed = True Then
 
         End If
     End Sub

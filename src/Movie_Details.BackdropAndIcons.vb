@@ -9,7 +9,7 @@ Partial Public Class Movie_Details
     ''' to smallest. Every failure is swallowed, so if nothing loads the panel keeps whatever
     ''' background it had.
     ''' </summary>
-    Private Sub fetchBackdrop(movieName, posterPath)
+    Private Sub fetchBackdrop(movieName, backdropPath)
         Dim backdropFolder As String = IO.Directory.GetCurrentDirectory() & "\Movie Contents\Backdrops\"
 
         If IO.File.Exists(backdropFolder) = True Then
@@ -21,46 +21,46 @@ Partial Public Class Movie_Details
 
         Dim gf As New General_Functions
         Dim name = gf.removeSpecialCharacters(movieName)
-        Dim backdropPath As String = backdropFolder + "\" + name + ".jpg"
+        Dim backdropFile As String = backdropFolder + "\" + name + ".jpg"
 
         ' A cached file always wins, so a better backdrop is only fetched after the cached file is
         ' deleted.
-        If (IO.File.Exists(backdropPath)) Then
+        If (IO.File.Exists(backdropFile)) Then
             ' The image is read from a copy in memory, so the cached file is not held open while
             ' it is shown.
-            movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(backdropPath)))
+            movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(backdropFile)))
         Else
             Try
-                ' posterPath is appended as is and must start with "/", e.g. "/abc.jpg" gives
+                ' backdropPath is appended as is and must start with "/", e.g. "/abc.jpg" gives
                 ' ".../t/p/original/abc.jpg". Each smaller size is tried only when the previous
                 ' download threw.
-                Dim largeURL = "http://cf2.imgobject.com/t/p/original" + posterPath
-                ' Saves to the same file that backdropPath names, so the load below finds it.
+                Dim largeURL = "http://cf2.imgobject.com/t/p/original" + backdropPath
+                ' Saves to the same file that backdropFile names, so the load below finds it.
                 webClient.DownloadFile(largeURL, backdropFolder + "\" + name + ".jpg")
                 webClient.Dispose()
             Catch ex As Exception
                 Try
-                    Dim largeURL = "http://cf2.imgobject.com/t/p/w500" + posterPath
+                    Dim largeURL = "http://cf2.imgobject.com/t/p/w500" + backdropPath
                     webClient.DownloadFile(largeURL, backdropFolder + "\" + name + ".jpg")
                     webClient.Dispose()
                 Catch ex2 As Exception
                     Try
-                        Dim largeURL = "http://cf2.imgobject.com/t/p/w342" + posterPath
+                        Dim largeURL = "http://cf2.imgobject.com/t/p/w342" + backdropPath
                         webClient.DownloadFile(largeURL, backdropFolder + "\" + name + ".jpg")
                         webClient.Dispose()
                     Catch ex3 As Exception
                         Try
-                            Dim largeURL = "http://cf2.imgobject.com/t/p/w185" + posterPath
+                            Dim largeURL = "http://cf2.imgobject.com/t/p/w185" + backdropPath
                             webClient.DownloadFile(largeURL, backdropFolder + "\" + name + ".jpg")
                             webClient.Dispose()
                         Catch ex4 As Exception
                             Try
-                                Dim largeURL = "http://cf2.imgobject.com/t/p/w154" + posterPath
+                                Dim largeURL = "http://cf2.imgobject.com/t/p/w154" + backdropPath
                                 webClient.DownloadFile(largeURL, backdropFolder + "\" + name + ".jpg")
                                 webClient.Dispose()
                             Catch ex5 As Exception
                                 Try
-                                    Dim largeURL = "http://cf2.imgobject.com/t/p/w92" + posterPath
+                                    Dim largeURL = "http://cf2.imgobject.com/t/p/w92" + backdropPath
                                     webClient.DownloadFile(largeURL, backdropFolder + "\" + name + ".jpg")
                                     webClient.Dispose()
                                 Catch ex6 As Exception
@@ -73,7 +73,7 @@ Partial Public Class Movie_Details
             ' Throws when every download failed; the error is ignored and the background is left
             ' unchanged.
             Try
-                movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(backdropPath)))
+                movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(backdropFile)))
             Catch ex As Exception
             End Try
         End If
@@ -86,12 +86,6 @@ Partial Public Class Movie_Details
 
     Private Sub posterPictureBox2_MouseEnter_1(sender As System.Object, e As System.EventArgs) Handles posterPictureBox2.MouseEnter
         Me.Cursor = Cursors.Hand
-        Dim id As Integer = 0
-        Dim movieName As String = Homepage.movieName
-        Try
-
-        Catch ex As Exception
-        End Try
     End Sub
 
     Private Sub posterPictureBox2_MouseLeave(sender As System.Object, e As System.EventArgs) Handles posterPictureBox2.MouseLeave

@@ -23,7 +23,7 @@ Partial Public Class Movie_Details
             IO.Directory.CreateDirectory(path)
         End If
         Dim client As New System.Net.WebClient
-        Dim yPosition, xPosition, i, maxRows As Integer
+        Dim yPosition, xPosition, i, sizeIndex As Integer
         yPosition = 0
         xPosition = 0
 
@@ -42,9 +42,9 @@ Partial Public Class Movie_Details
                 ' moves on to the next size, and the first success exits the loop. If every size
                 ' fails, no file is written and the image load below fails silently, leaving the
                 ' picture empty.
-                For maxRows = sizes.images.poster_sizes.Count - 1 To 0 Step -1
+                For sizeIndex = sizes.images.poster_sizes.Count - 1 To 0 Step -1
                     Try
-                        Dim location = "http://cf2.imgobject.com/t/p/" + sizes.images.poster_sizes(maxRows) + cast.cast.Item(i).profile_path
+                        Dim location = "http://cf2.imgobject.com/t/p/" + sizes.images.poster_sizes(sizeIndex) + cast.cast.Item(i).profile_path
                         client.DownloadFile(location, actorImage)
                         client.Dispose()
                     Catch ex As Exception
@@ -204,10 +204,10 @@ Partial Public Class Movie_Details
         End If
 
         Dim client As New System.Net.WebClient
-        Dim name As New General_Functions
+        Dim generalFunctions As New General_Functions
         ' The cleaned name is the cache key, so movies that clean to the same name share one
         ' poster file.
-        Dim nameOfMovie = name.removeSpecialCharacters(movieName)
+        Dim nameOfMovie = generalFunctions.removeSpecialCharacters(movieName)
         Dim imagePath As String = path + "\" + nameOfMovie + ".jpg"
 
         If IO.File.Exists(imagePath) = True Then

@@ -7,11 +7,8 @@ Partial Public Class Movie_Details
     Private Function fetchData()
         Dim result, m As Object
         Dim certification As String
-        Dim release_date As DateTime
-        Dim value As Integer
         Dim loct_Movie_Name As String
-        Dim loct_Movie_ID, loct_Movie_Info, runtime, grabBackdrop, grabPosters, grabGenres, grabReleases As Object
-        Dim loct_Movie_Rating As String
+        Dim loct_Movie_ID, grabReleases As Object
         Dim loct_Release_Date As Date
         ' Any exception in this block abandons every later step, including getFileHeaders. Fields
         ' set before the failure keep the new film's values, and fields after it keep whatever
@@ -29,7 +26,6 @@ Partial Public Class Movie_Details
             'Extracting ID of trailer and passing it to the Player object
             trailerID = loct_Movie_ID
             adultLabel.Text = m.adult
-            grabBackdrop = m.backdrop_path
             ' The "n" format adds group separators and two decimals in the current culture, so
             ' 1500000 shows as "1,500,000.00" under en-US.
             budgetLabel2.Text = String.Format("{0:n}", m.budget)
@@ -40,7 +36,6 @@ Partial Public Class Movie_Details
             ' CInt rounds halves to even, so 7.5 gives "8 / 10" and 6.5 gives "6 / 10". The stars
             ' get the unrounded value.
             ratingLabel2.Text = CInt(m.vote_average).ToString & " / 10"
-            grabPosters = m.poster_path
             loct_Release_Date = m.release_date
             ' The month name follows the current culture, for example "March 2010".
             releaseDateLabel2.Text = loct_Release_Date.ToString("MMMM yyyy")
@@ -49,10 +44,9 @@ Partial Public Class Movie_Details
             taglineLabel.Text = "  " + m.tagline.ToUpper
             titleLabel.Text = m.title
             homepageURL = m.homepage
-            release_date = m.release_date
-            dateTimeLabel.Text = release_date.ToString("yyyy")
+            dateTimeLabel.Text = loct_Release_Date.ToString("yyyy")
 #Region "Grabbing the countries in which the movie was made, in its own Try-Catch block as the extraction of movie countries takes a backseat to the rest."
-            Dim localCounter, iso_3166_1 As String
+            Dim iso_3166_1 As String
             Dim orgno As Integer
             Try
 
@@ -198,7 +192,6 @@ Partial Public Class Movie_Details
         Dim Country_Dir As DirectoryInfo = New DirectoryInfo(Directory.GetCurrentDirectory & "\Movie Contents\Resources\Flag_Icons")
         Dim picture_System_Files() As FileInfo = Country_Dir.GetFiles()
         Dim system_File As FileInfo = Nothing
-        Dim objectCount As Integer = 0
         For Each system_File In picture_System_Files
             If system_File.Name.ToLower = countryName.tolower Then
                 ' Indexes 0 to 2 each have their own box. Every index from 3 up goes to
@@ -234,23 +227,20 @@ Partial Public Class Movie_Details
                         End Using
                 End Select
             End If
-            objectCount += 1
         Next
     End Sub
 
     Private Sub fetchCompany(CompanyName)
-        Dim Studio, Current_Directory, Certification As String
+        Dim Studios_Path As String
         Dim Studio_Directory As DirectoryInfo
         Dim studio_System_Files() As DirectoryInfo
-        Current_Directory = Directory.GetCurrentDirectory() + "\Movie Contents\Resources\Studios"
-        Studio_Directory = New DirectoryInfo(Current_Directory)
+        Studios_Path = Directory.GetCurrentDirectory() + "\Movie Contents\Resources\Studios"
+        Studio_Directory = New DirectoryInfo(Studios_Path)
         Try
             studio_System_Files = Studio_Directory.GetDirectories()
             ' Folders are checked in the order GetDirectories returns them, and the first match
             ' wins.
             For Studio_SubDirectory As Integer = 0 To studio_System_Files.Count - 1
-                Studio = studio_System_Files(Studio_SubDirectory).Name
-                Certification = studio_System_Files(Studio_SubDirectory).FullName
                 ' This is a substring match, so the company name "Studio" would pick a folder
                 ' named "Big Studio Pictures".
                 If studio_System_Files(Studio_SubDirectory).Name.ToLower.Contains(CompanyName.tolower) Then
@@ -270,7 +260,6 @@ Partial Public Class Movie_Details
     Private Sub checkForCertificationIcon(certification As Object)
         Dim GetCertificationDirectory As String
         Dim DirectoryArray As String() 'This holds all the certifications available for the certifications icon  
-        Dim CertificationIcon As String
 
         ' Only the UK small icon set is searched, so US ratings must already have been translated
         ' to UK codes by loadCertification.
@@ -284,7 +273,6 @@ Partial Public Class Movie_Details
                 ' The folder name must equal the code exactly, including case.
                 If fileNameWithOutExtension = (certification) Then
                     certificationPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(GetCertificationDirectory + "\" + fileNameWithOutExtension + "\folder.png"))) ''The overall directory plus the name without extension plus folder.png
-                    CertificationIcon = GetCertificationDirectory + "\" + fileNameWithOutExtension + "\folder.png" ''The overall directory plus the name without extension plus folder.png
 
                     Exit For
                 End If

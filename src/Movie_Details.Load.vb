@@ -36,7 +36,7 @@ Partial Public Class Movie_Details
         Dim xmlClass As New Xml
         ' False means no saved copy exists, so the metadata is fetched online. When it is true,
         ' nothing is fetched here.
-        result = CBool(xmlClass.CheckForExistingFile())
+        result = xmlClass.CheckForExistingFile()
         If Not result Then
             ' The client and the size configuration are assigned before fetchData runs, so both
             ' are already set when it is called.
@@ -51,8 +51,6 @@ Partial Public Class Movie_Details
         Else
             Try
                 playPictureBox.Visible = True
-                Dim location As String = Homepage.movieLocation
-
             Catch ex As Exception
 
             End Try

@@ -15,106 +15,104 @@ Partial Public Class Movie_Details 'This is the main movie details form it is wh
     Private Sub playPictureBox_Click(sender As Object, e As EventArgs) Handles playPictureBox.Click 'Play the currently selected movie when clicking the play button
         Cursor = Cursors.WaitCursor 'Place a wait curser on the screen
         Try
-            Dim folder As String
             Dim pathAndName As String()
             Dim extension As String
-            folder = Homepage.movieLocation 'The location of the folder for the movie
             ' GetFiles lists only the top folder, so videos inside subfolders are never found.
             pathAndName = Directory.GetFiles(Homepage.movieLocation) 'Get the contents of the folder
             For count As Integer = 0 To pathAndName.Count - 1 'For each of the entries
                 extension = Path.GetExtension(pathAndName(count)) 'Get the extension of the file
                 ' Stored before the extension check so the path is already in place when
                 ' Play_Movie loads and reads it.
-                movePathPlusExt = pathAndName(count) 'Store the file's full path plus the extension
+                moviePathPlusExt = pathAndName(count) 'Store the file's full path plus the extension
                 ' The extension is lowered first, so ".MKV" and ".mkv" both match; files with any
                 ' other extension are passed over.
                 Select Case extension.ToLower 'Select the extension of the file
                     Case ".mkv" 'Chcek to see if the file is a .mkv file
                         ' The test covers the whole lowered path, so a folder whose name contains
                         ' "sample" causes every file in it to be skipped.
-                        If movePathPlusExt.ToLower.Contains("sample") Then 'Make sure that the file is not a sample or extra file
+                        If moviePathPlusExt.ToLower.Contains("sample") Then 'Make sure that the file is not a sample or extra file
                             Continue For
                         End If
                         ' ShowDialog blocks here until the player window is closed, and only then
                         ' does the loop go on to the next file.
                         Play_Movie.ShowDialog() 'When it finds the movie show the Play_Movie Form
                     Case ".asf"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".asx"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".avi"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".wav"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".wax"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".wma"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".wm"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".avi"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".mp2v"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".mpg"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".mpeg"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".m1v"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".mp2"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".mov"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".mpg4"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
                     Case ".mp4"
-                        If movePathPlusExt.ToLower.Contains("sample") Then
+                        If moviePathPlusExt.ToLower.Contains("sample") Then
                             Continue For
                         End If
                         Play_Movie.ShowDialog()
@@ -139,16 +137,16 @@ Partial Public Class Movie_Details 'This is the main movie details form it is wh
 #End Region
 
 #Region "UpdatePictureBox"
-    Private Sub FindMoviePictureBox_Click(sender As Object, e As EventArgs) Handles UpdateMoviePictureBox.Click
+    Private Sub UpdateMoviePictureBox_Click(sender As Object, e As EventArgs) Handles UpdateMoviePictureBox.Click
         Find_Movie.ShowDialog()
     End Sub
 
-    Private Sub FindMoviePictureBox_MouseEnter(sender As Object, e As EventArgs) Handles UpdateMoviePictureBox.MouseEnter 'Change the find movie icon picturebox
+    Private Sub UpdateMoviePictureBox_MouseEnter(sender As Object, e As EventArgs) Handles UpdateMoviePictureBox.MouseEnter 'Change the find movie icon picturebox
         Cursor = Cursors.Hand
         UpdateMoviePictureBox.Image = My.Resources.Blue_Update_Icon
     End Sub
 
-    Private Sub FindMoviePictureBox_MouseLeave(sender As Object, e As EventArgs) Handles UpdateMoviePictureBox.MouseLeave 'Change the find movie icon picturebox
+    Private Sub UpdateMoviePictureBox_MouseLeave(sender As Object, e As EventArgs) Handles UpdateMoviePictureBox.MouseLeave 'Change the find movie icon picturebox
         Cursor = Cursors.Default
         UpdateMoviePictureBox.Image = My.Resources.Update_Icon
     End Sub

@@ -108,7 +108,7 @@ Partial Public Class Movie_Details
     ''' Also Object-typed for lack of an As clause. The "" start means code reading them before
     ''' assignment gets an empty string rather than Nothing.
     ''' </summary>
-    Public movePathPlusExt = ""
+    Public moviePathPlusExt = ""
     Public previousMovieName = ""
 
     Public c As String = Nothing

@@ -9,9 +9,7 @@ Public Class Play_Movie
     ''' </summary>
     Private Sub Play_Movie_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim filewithlocation
-            filewithlocation = Movie_Details.movePathPlusExt 'Get the full path for the movie
-            AxWindowsMediaPlayer1.URL = filewithlocation 'Set the URL of the player to be the select movie
+            AxWindowsMediaPlayer1.URL = Movie_Details.moviePathPlusExt 'Set the URL of the player to be the select movie
             MyBase.BringToFront() 'Make sure the form is shown to the front to avoid the fact that it will hide
         Catch ex As Exception
             MessageBox.Show("Sorry we are currently unable to play the movie, the file format is unsupported or the movie does not exist")
