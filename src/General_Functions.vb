@@ -35,23 +35,22 @@ Public Class General_Functions
         Dim result As DialogResult = MessageBox.Show("Tidy up directory names?", "Rename Folders", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         If result = DialogResult.Yes Then
             Dim i As Integer = 0
-            Dim folderCount As Integer = Collection_Browser.Dirs.Count
             'Renames folder by trimming file location and moved specified movies to new file.
             While i < Collection_Browser.Dirs.Count
-                Dim foldernames As String = Collection_Browser.Dirs(i)
+                Dim folderPath As String = Collection_Browser.Dirs(i)
                 Dim split() As String
                 ' Only the last path element is cleaned. A path ending in a backslash gives an
                 ' empty name, so no check below matches.
-                split = foldernames.Split("\")
+                split = folderPath.Split("\")
 
-                Dim organizeFolders As String = split(split.Count - 1)
+                Dim folderName As String = split(split.Count - 1)
                 ' Each rename starts from the folder's current path, so Dirs(i) follows every rename.
-                Dim parentFolder As String = foldernames.Remove(foldernames.Length - organizeFolders.Length)
+                Dim parentFolder As String = folderPath.Remove(folderPath.Length - folderName.Length)
                 Dim j As Integer = 0
                 Dim revised As String
                 ' Dots, dashes and underscores become spaces before any search. For example,
                 ' "Heat.1995-DVDRip_x" becomes "Heat 1995 DVDRip x".
-                Dim replace As String = organizeFolders.Replace(".", " ")
+                Dim replace As String = folderName.Replace(".", " ")
                 Dim replaceDash As String = replace.Replace("-", " ")
                 Dim replaceUnderscore As String = replaceDash.Replace("_", " ")
 
@@ -148,8 +147,8 @@ Public Class General_Functions
         Dim singleMovie As FileInfo
         Dim moviesarraynotorganised As FileInfo() = moviesnotinfolders.GetFiles()
         If moviesarraynotorganised.Count <> 0 Then
-            Dim result3 As DialogResult = MessageBox.Show("Movies not in correct folder structure. Add Now?", "Incorrect Structure", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-            If result3 = DialogResult.Yes Then
+            Dim result As DialogResult = MessageBox.Show("Movies not in correct folder structure. Add Now?", "Incorrect Structure", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            If result = DialogResult.Yes Then
                 For Each singleMovie In moviesarraynotorganised
                     Try
 

@@ -31,38 +31,38 @@ Public Class Media_Info
                 Dim audioChannels As Integer
                 Dim audioFormat As String
                 Dim videoCompression As String
-                Dim mdiax As New MediaInfoNET.MediaFile(file.FullName)
-                audioChannels = mdiax.Audio(0).Channels
-                audioFormat = mdiax.Audio(0).FormatID
-                videoCompression = mdiax.Video(0).Format
-                Dim videoHeight As Integer = mdiax.Video(0).Height
+                Dim mediaFile As New MediaInfoNET.MediaFile(file.FullName)
+                audioChannels = mediaFile.Audio(0).Channels
+                audioFormat = mediaFile.Audio(0).FormatID
+                videoCompression = mediaFile.Video(0).Format
+                Dim videoHeight As Integer = mediaFile.Video(0).Height
                 ' Logo paths are resolved against the current working directory, not the
                 ' executable's folder.
-                If Convert.ToInt32(videoHeight) <= 540 Then
+                If videoHeight <= 540 Then
                     Dim qualityLoc = Directory.GetCurrentDirectory & "\Movie Contents\Resources\Logos\540p.png"
                     Using qualityStream As New FileStream(qualityLoc, FileMode.Open, FileAccess.Read)
                         Movie_Details.videoQualityPictureBox.Image = Image.FromStream(qualityStream)
                     End Using
                 End If
-                If Convert.ToInt32(videoHeight) >= 540 And Convert.ToInt32(videoHeight) < 576 Then
+                If videoHeight >= 540 And videoHeight < 576 Then
                     Dim qualityLoc = Directory.GetCurrentDirectory & "\Movie Contents\Resources\Logos\720p.png"
                     Using qualityStream As New FileStream(qualityLoc, FileMode.Open, FileAccess.Read)
                         Movie_Details.videoQualityPictureBox.Image = Image.FromStream(qualityStream)
                     End Using
                 End If
-                If Convert.ToInt32(videoHeight) >= 576 And Convert.ToInt32(videoHeight) < 720 Then
+                If videoHeight >= 576 And videoHeight < 720 Then
                     Dim qualityLoc = Directory.GetCurrentDirectory & "\Movie Contents\Resources\Logos\720i.png"
                     Using qualityStream As New FileStream(qualityLoc, FileMode.Open, FileAccess.Read)
                         Movie_Details.videoQualityPictureBox.Image = Image.FromStream(qualityStream)
                     End Using
                 End If
-                If Convert.ToInt32(videoHeight) >= 720 And Convert.ToInt32(videoHeight) < 1080 Then
+                If videoHeight >= 720 And videoHeight < 1080 Then
                     Dim qualityLoc = Directory.GetCurrentDirectory & "\Movie Contents\Resources\Logos\720p.png"
                     Using qualityStream As New FileStream(qualityLoc, FileMode.Open, FileAccess.Read)
                         Movie_Details.videoQualityPictureBox.Image = Image.FromStream(qualityStream)
                     End Using
                 End If
-                If Convert.ToInt32(videoHeight) >= 1080 Then
+                If videoHeight >= 1080 Then
                     Dim qualityLoc = Directory.GetCurrentDirectory & "\Movie Contents\Resources\Logos\1080p.png"
                     Using qualityStream As New FileStream(qualityLoc, FileMode.Open, FileAccess.Read)
                         Movie_Details.videoQualityPictureBox.Image = Image.FromStream(qualityStream)
@@ -70,7 +70,7 @@ Public Class Media_Info
                 End If
                 ' Mono audio loads no badge and leaves the previous one in place. Six channels
                 ' loads "6.png".
-                If Convert.ToInt32(audioChannels) > 1 Then
+                If audioChannels > 1 Then
                     Dim aud = Directory.GetCurrentDirectory & "\Movie Contents\Resources\Logos\" & audioChannels & ".png"
                     Using aStream As New FileStream(aud, FileMode.Open, FileAccess.Read)
                         Movie_Details.audioChannelPictureBox.Image = Image.FromStream(aStream)
@@ -129,20 +129,20 @@ Public Class Now_Playing
             ' This assumes at least eight results. With fewer, the outer Catch ends the loop, and
             ' the tiles filled so far still get their posters.
             For i As Integer = 0 To 7 Step 1
-                Dim search1 As String = nowPlaying.results(i).poster_path
+                Dim posterPath As String = nowPlaying.results(i).poster_path
                 Dim searchTerm As String = nowPlaying.results(i).title
                 Dim dwnJpeg As New System.Net.WebClient
-                Dim c As New General_Functions
+                Dim generalFunctions As New General_Functions
                 ' Titles that produce the same file name share one poster file, and the later
                 ' download overwrites it.
-                Dim serachFilename = c.removeSpecialCharacters(searchTerm)
+                Dim searchFilename = generalFunctions.removeSpecialCharacters(searchTerm)
                 ' Poster sizes are tried in order: w185, w342, w500, original, w154, w92. The
                 ' first successful download ends the attempts for this movie through Continue For.
                 Try
-                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w185" & search1, NowPlayingfolderLocation + "\" + serachFilename + ".jpg")
+                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w185" & posterPath, NowPlayingfolderLocation + "\" + searchFilename + ".jpg")
                     dwnJpeg.Dispose()
                     ' The path is recorded only after a successful download.
-                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + serachFilename + ".jpg"
+                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + searchFilename + ".jpg"
                     npLabelArray(i).Text = searchTerm
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
@@ -151,9 +151,9 @@ Public Class Now_Playing
                 End Try
 
                 Try
-                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w342" & search1, NowPlayingfolderLocation + "\" + serachFilename + ".jpg")
+                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w342" & posterPath, NowPlayingfolderLocation + "\" + searchFilename + ".jpg")
                     dwnJpeg.Dispose()
-                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + serachFilename + ".jpg"
+                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + searchFilename + ".jpg"
                     npLabelArray(i).Text = searchTerm
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
@@ -162,9 +162,9 @@ Public Class Now_Playing
                 End Try
 
                 Try
-                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w500" & search1, NowPlayingfolderLocation + "\" + serachFilename + ".jpg")
+                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w500" & posterPath, NowPlayingfolderLocation + "\" + searchFilename + ".jpg")
                     dwnJpeg.Dispose()
-                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + serachFilename + ".jpg"
+                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + searchFilename + ".jpg"
                     npLabelArray(i).Text = searchTerm
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
@@ -173,9 +173,9 @@ Public Class Now_Playing
                 End Try
 
                 Try
-                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/original" & search1, NowPlayingfolderLocation + "\" + serachFilename + ".jpg")
+                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/original" & posterPath, NowPlayingfolderLocation + "\" + searchFilename + ".jpg")
                     dwnJpeg.Dispose()
-                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + serachFilename + ".jpg"
+                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + searchFilename + ".jpg"
                     npLabelArray(i).Text = searchTerm
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
@@ -185,9 +185,9 @@ Public Class Now_Playing
 
 
                 Try
-                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w154" & search1, NowPlayingfolderLocation + "\" + serachFilename + ".jpg")
+                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w154" & posterPath, NowPlayingfolderLocation + "\" + searchFilename + ".jpg")
                     dwnJpeg.Dispose()
-                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + serachFilename + ".jpg"
+                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + searchFilename + ".jpg"
                     npLabelArray(i).Text = searchTerm
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
@@ -196,9 +196,9 @@ Public Class Now_Playing
                 End Try
 
                 Try
-                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w92" & search1, NowPlayingfolderLocation + "\" + serachFilename + ".jpg")
+                    dwnJpeg.DownloadFile("http://cf2.imgobject.com/t/p/w92" & posterPath, NowPlayingfolderLocation + "\" + searchFilename + ".jpg")
                     dwnJpeg.Dispose()
-                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + serachFilename + ".jpg"
+                    NowPlayingPosterPaths(i) = NowPlayingfolderLocation + "\" + searchFilename + ".jpg"
                     npLabelArray(i).Text = searchTerm
                     npPicArray(i).Name = searchTerm
                     AddHandler npPicArray(i).Click, AddressOf pic_Click
@@ -222,8 +222,6 @@ Public Class Now_Playing
     ''' Opens the details screen and hides the home page.
     ''' </summary>
     Private Sub pic_Click(sender As Object, e As EventArgs)
-        Dim pic As PictureBox = CType(sender, PictureBox)
-
         Movie_Details.Show()
         Homepage.Hide()
     End Sub

@@ -157,8 +157,6 @@ Public Class Popular
 
     Private Sub pic_Click(sender As Object, e As EventArgs)
         Homepage.Hide()
-        ' The box's Name was set to the film title when the slot was filled.
-        Dim pbox As PictureBox = sender
         Movie_Details.Show()
 
     End Sub

@@ -59,11 +59,11 @@ Public Class Upcoming
                 Dim mvName As String = movies.results(i).title
 
                 Dim webClient = New System.Net.WebClient()
-                Dim lop As New General_Functions
+                Dim generalFunctions As New General_Functions
 
                 ' The cleaned title becomes the file name. Two titles that clean to the same text
                 ' share one file, and the later download overwrites the earlier.
-                Dim movieTitle = lop.removeSpecialCharacters(mvName)
+                Dim movieTitle = generalFunctions.removeSpecialCharacters(mvName)
 
 
                 'This combination of Try Catch Blocks downlserhwar w keno keda hayfidak kowayes w a3red al size iltaly 3ayzo w ziha w aslen ant
@@ -169,7 +169,6 @@ Public Class Upcoming
 
     Private Sub pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Homepage.Hide()
-        Dim pic As PictureBox = CType(sender, PictureBox)
         Movie_Details.Show()
 
 

@@ -9,44 +9,42 @@ Public Class Weather
 
 
     ''' <summary>
-    ''' p and U are appended raw to the query string as the p and u parameters.
+    ''' location and unit are appended raw to the query string as the p and u parameters.
     ''' </summary>
-    Sub New(ByVal p As String, ByVal U As String)
+    Sub New(ByVal location As String, ByVal unit As String)
 
         '==============================================
 
         Dim UpdateRSS As XmlDocument = New XmlDocument()
 
-        UpdateRSS = New XmlDocument()
-
 
         ' Update the RSS Feed using the Forcast URL
 
-        UpdateRSS.Load("http://xml.weather.yahoo.com/forecastrss?p=" & p & "&u=" & U)
+        UpdateRSS.Load("http://xml.weather.yahoo.com/forecastrss?p=" & location & "&u=" & unit)
 
 
-        Dim rsstNodes As XmlNodeList
+        Dim forecastNodes As XmlNodeList
 
 
-        Dim reservoirNode As XmlNode
+        Dim forecastNode As XmlNode
 
-        Dim rs As XmlNamespaceManager
+        Dim namespaceManager As XmlNamespaceManager
 
-        rs = New XmlNamespaceManager(UpdateRSS.NameTable)
+        namespaceManager = New XmlNamespaceManager(UpdateRSS.NameTable)
 
         ' The prefix must map to the exact namespace URI the feed declares, or the XPath below
         ' matches nothing.
-        rs.AddNamespace("yweather", "http://xml.weather.yahoo.com/ns/rss/1.0")
+        namespaceManager.AddNamespace("yweather", "http://xml.weather.yahoo.com/ns/rss/1.0")
 
-        rsstNodes = UpdateRSS.SelectNodes("/rss/channel/item/yweather:forecast", rs)
+        forecastNodes = UpdateRSS.SelectNodes("/rss/channel/item/yweather:forecast", namespaceManager)
 
 
         ' The first forecast node is taken as today. An empty list gives Nothing, and the next
         ' line then throws.
-        reservoirNode = rsstNodes(0)
+        forecastNode = forecastNodes(0)
 
 
-        Homepage.todayHighLabel.Text = reservoirNode.Attributes("high").InnerText
+        Homepage.todayHighLabel.Text = forecastNode.Attributes("high").InnerText
 
         Homepage.todayHighLabel.Text = Homepage.todayHighLabel.Text & " °C"
 
@@ -58,8 +56,6 @@ Public Class Weather
     ''' imageNo 1 to 5 all search the same way. Any other value does nothing.
     ''' </summary>
     Public Sub getImage(ByVal imageName, ByVal imageNo)
-
-        Dim file As String
 
         ' This path depends on the current working directory. GetFiles throws if the folder is
         ' missing.
@@ -79,7 +75,6 @@ Public Class Weather
             Case 1
 
                 For Each fi In fileinfo
-                    file = fi.FullName
 
                     ' This is a case-insensitive substring match, and the first file in GetFiles
                     ' order wins. An empty imageName matches the first file.
@@ -95,7 +90,6 @@ Public Class Weather
             Case 2
 
                 For Each fi In fileinfo
-                    file = fi.FullName
 
                     If fi.Name.ToLower.Contains(imageName.ToLower) Then
 
@@ -109,7 +103,6 @@ Public Class Weather
             Case 3
 
                 For Each fi In fileinfo
-                    file = fi.FullName
 
                     If fi.Name.ToLower.Contains(imageName.ToLower) Then
 
@@ -123,7 +116,6 @@ Public Class Weather
             Case 4
 
                 For Each fi In fileinfo
-                    file = fi.FullName
 
                     If fi.Name.ToLower.Contains(imageName.ToLower) Then
 
@@ -138,7 +130,6 @@ Public Class Weather
             Case 5
 
                 For Each fi In fileinfo
-                    file = fi.FullName
 
 
                     If fi.Name.ToLower.Contains(imageName.ToLower) Then

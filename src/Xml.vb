@@ -162,87 +162,86 @@ Public Class Xml
         ' already exist. An empty box gives the name " .xml". A missing or unreadable file throws
         ' from here, before the save and the rename.
         Dim xmlDoc As XDocument = XDocument.Load(rootPathMetaData & movieName & ".xml")
-        Dim query = From p In xmlDoc.Descendants("MovieInfo") Select movieNameValue = p.Element("movieName").Value.ToString, taglineValue = p.Element("tagline").Value.ToString, StarRatingValue = p.Element("StarRating").Value.ToString, releaseDateValue = p.Element("releaseDate").Value.ToString, genreValue = p.Element("genre").Value.ToString, runtimeValue = p.Element("runtime").Value.ToString, budgetValue = p.Element("budget").Value.ToString, revenueValue = p.Element("revenue").Value.ToString, popularityValue = p.Element("popularity").Value.ToString, overview = p.Element("overview").Value.ToString, adultValue = p.Element("adult").Value.ToString, homepage = p.Element("homepage").Value.ToString, ratingValue = p.Element("rating").Value.ToString, trailerIDValue = p.Element("trailerID").Value.ToString, watchedValue = p.Element("watched").Value.ToString, certification = p.Element("certification").Value.ToString, productionCompany = p.Element("productionCompany").Value.ToString
         Try
             ' Single needs each tag to appear exactly once. Any missing or repeated tag throws,
             ' the catch reports it, and nothing is written because the Save call comes last in
             ' this block.
-            Dim comment = xmlDoc.Root.Elements("MovieInfo").Elements("movieName").Single
-            comment.Value = Edit_Movie.movieNameTextbox.Text
-            Dim comment2 = xmlDoc.Root.Elements("MovieInfo").Elements("tagline").Single
-            comment2.Value = Edit_Movie.tagLineTextBox.Text
-            Dim comment14 = xmlDoc.Root.Elements("MovieInfo").Elements("StarRating").Single
+            Dim movieNameElement = xmlDoc.Root.Elements("MovieInfo").Elements("movieName").Single
+            movieNameElement.Value = Edit_Movie.movieNameTextbox.Text
+            Dim taglineElement = xmlDoc.Root.Elements("MovieInfo").Elements("tagline").Single
+            taglineElement.Value = Edit_Movie.tagLineTextBox.Text
+            Dim starRatingElement = xmlDoc.Root.Elements("MovieInfo").Elements("StarRating").Single
             ' StarRating and rating both receive the same slider value, so after a save the two
             ' tags always match.
-            comment14.Value = Edit_Movie.StarRating.Value
-            Dim comment3 = xmlDoc.Root.Elements("MovieInfo").Elements("releaseDate").Single
-            comment3.Value = Edit_Movie.releaseDateTextBox.Text
-            Dim comment4 = xmlDoc.Root.Elements("MovieInfo").Elements("genre").Single
-            comment4.Value = Edit_Movie.genreTextBox.Text
-            Dim comment13 = xmlDoc.Root.Elements("MovieInfo").Elements("runtime").Single
-            comment13.Value = Edit_Movie.runtimeTextBox.Text
-            Dim comment5 = xmlDoc.Root.Elements("MovieInfo").Elements("budget").Single
-            comment5.Value = Edit_Movie.budgetTextBox.Text
-            Dim comment6 = xmlDoc.Root.Elements("MovieInfo").Elements("revenue").Single
-            comment6.Value = Edit_Movie.revenueTextBox.Text
-            Dim comment7 = xmlDoc.Root.Elements("MovieInfo").Elements("popularity").Single
-            comment7.Value = Edit_Movie.popularityTextBox.Text
-            Dim comment8 = xmlDoc.Root.Elements("MovieInfo").Elements("overview").Single
-            comment8.Value = Edit_Movie.overview1TextBox.Text
-            Dim comment9 = xmlDoc.Root.Elements("MovieInfo").Elements("adult").Single
-            comment9.Value = Edit_Movie.adultTextBox.Text
-            Dim comment10 = xmlDoc.Root.Elements("MovieInfo").Elements("homepage").Single
+            starRatingElement.Value = Edit_Movie.StarRating.Value
+            Dim releaseDateElement = xmlDoc.Root.Elements("MovieInfo").Elements("releaseDate").Single
+            releaseDateElement.Value = Edit_Movie.releaseDateTextBox.Text
+            Dim genreElement = xmlDoc.Root.Elements("MovieInfo").Elements("genre").Single
+            genreElement.Value = Edit_Movie.genreTextBox.Text
+            Dim runtimeElement = xmlDoc.Root.Elements("MovieInfo").Elements("runtime").Single
+            runtimeElement.Value = Edit_Movie.runtimeTextBox.Text
+            Dim budgetElement = xmlDoc.Root.Elements("MovieInfo").Elements("budget").Single
+            budgetElement.Value = Edit_Movie.budgetTextBox.Text
+            Dim revenueElement = xmlDoc.Root.Elements("MovieInfo").Elements("revenue").Single
+            revenueElement.Value = Edit_Movie.revenueTextBox.Text
+            Dim popularityElement = xmlDoc.Root.Elements("MovieInfo").Elements("popularity").Single
+            popularityElement.Value = Edit_Movie.popularityTextBox.Text
+            Dim overviewElement = xmlDoc.Root.Elements("MovieInfo").Elements("overview").Single
+            overviewElement.Value = Edit_Movie.overview1TextBox.Text
+            Dim adultElement = xmlDoc.Root.Elements("MovieInfo").Elements("adult").Single
+            adultElement.Value = Edit_Movie.adultTextBox.Text
+            Dim homepageElement = xmlDoc.Root.Elements("MovieInfo").Elements("homepage").Single
             ' homepage and trailerID come from the details screen, not the edit form, so they keep
             ' whatever ReadXmlData last loaded there.
-            comment10.Value = Movie_Details.homepageURL
-            Dim comment12 = xmlDoc.Root.Elements("MovieInfo").Elements("rating").Single
-            comment12.Value = Edit_Movie.StarRating.Value
-            Dim comment11 = xmlDoc.Root.Elements("MovieInfo").Elements("trailerID").Single
-            comment11.Value = Movie_Details.trailerID
-            Dim comment17 = xmlDoc.Root.Elements("MovieInfo").Elements("certification").Single
-            comment17.Value = If(certificationPath, "")
-            Dim comment16 = xmlDoc.Root.Elements("MovieInfo").Elements("productionCompany").Single
-            comment16.Value = If(productionCompanyPath, "")
-            Dim comment15 = xmlDoc.Root.Elements("MovieInfo").Elements("watched").Single
+            homepageElement.Value = Movie_Details.homepageURL
+            Dim ratingElement = xmlDoc.Root.Elements("MovieInfo").Elements("rating").Single
+            ratingElement.Value = Edit_Movie.StarRating.Value
+            Dim trailerIDElement = xmlDoc.Root.Elements("MovieInfo").Elements("trailerID").Single
+            trailerIDElement.Value = Movie_Details.trailerID
+            Dim certificationElement = xmlDoc.Root.Elements("MovieInfo").Elements("certification").Single
+            certificationElement.Value = If(certificationPath, "")
+            Dim productionCompanyElement = xmlDoc.Root.Elements("MovieInfo").Elements("productionCompany").Single
+            productionCompanyElement.Value = If(productionCompanyPath, "")
+            Dim watchedElement = xmlDoc.Root.Elements("MovieInfo").Elements("watched").Single
             ' The CheckState enum converts to its number, so watched is stored as 0 (unchecked), 1
             ' (checked) or 2 (indeterminate).
-            comment15.Value = watched
-            Dim comment18 = xmlDoc.Root.Elements("Actors").Elements("actor1").Single
-            comment18.Value = Edit_Movie.actorNameTextBox1.Text
-            Dim comment19 = xmlDoc.Root.Elements("Actors").Elements("actor2").Single
-            comment19.Value = Edit_Movie.actorNameTextBox2.Text
-            Dim comment20 = xmlDoc.Root.Elements("Actors").Elements("actor3").Single
-            comment20.Value = Edit_Movie.actorNameTextBox3.Text
-            Dim comment21 = xmlDoc.Root.Elements("Actors").Elements("actor4").Single
-            comment21.Value = Edit_Movie.actorNameTextBox4.Text
-            Dim comment22 = xmlDoc.Root.Elements("Actors").Elements("actor5").Single
-            comment22.Value = Edit_Movie.actorNameTextBox5.Text
-            Dim comment23 = xmlDoc.Root.Elements("Actors").Elements("actor6").Single
-            comment23.Value = Edit_Movie.actorNameTextBox6.Text
-            Dim comment24 = xmlDoc.Root.Elements("Actors").Elements("actor7").Single
-            comment24.Value = Edit_Movie.actorNameTextBox7.Text
-            Dim comment25 = xmlDoc.Root.Elements("Actors").Elements("actor8").Single
-            comment25.Value = Edit_Movie.actorNameTextBox8.Text
-            Dim comment30 = xmlDoc.Root.Elements("Actors").Elements("actor9").Single
-            comment30.Value = Edit_Movie.actorNameTextBox9.Text
-            Dim comment26 = xmlDoc.Root.Elements("Crew").Elements("crewMember1").Single
-            comment26.Value = Edit_Movie.characterTextBox1.Text
-            Dim comment27 = xmlDoc.Root.Elements("Crew").Elements("crewMember2").Single
-            comment27.Value = Edit_Movie.characterTextBox2.Text
-            Dim comment28 = xmlDoc.Root.Elements("Crew").Elements("crewMember3").Single
-            comment28.Value = Edit_Movie.characterTextBox3.Text
-            Dim comment29 = xmlDoc.Root.Elements("Crew").Elements("crewMember4").Single
-            comment29.Value = Edit_Movie.characterTextBox4.Text
-            Dim comment31 = xmlDoc.Root.Elements("Crew").Elements("crewMember5").Single
-            comment31.Value = Edit_Movie.characterTextBox5.Text
-            Dim comment32 = xmlDoc.Root.Elements("Crew").Elements("crewMember6").Single
-            comment32.Value = Edit_Movie.characterTextBox6.Text
-            Dim comment33 = xmlDoc.Root.Elements("Crew").Elements("crewMember7").Single
-            comment33.Value = Edit_Movie.characterTextBox7.Text
-            Dim comment34 = xmlDoc.Root.Elements("Crew").Elements("crewMember8").Single
-            comment34.Value = Edit_Movie.characterTextBox8.Text
-            Dim comment35 = xmlDoc.Root.Elements("Crew").Elements("crewMember9").Single
-            comment35.Value = Edit_Movie.characterTextBox9.Text
+            watchedElement.Value = watched
+            Dim actor1Element = xmlDoc.Root.Elements("Actors").Elements("actor1").Single
+            actor1Element.Value = Edit_Movie.actorNameTextBox1.Text
+            Dim actor2Element = xmlDoc.Root.Elements("Actors").Elements("actor2").Single
+            actor2Element.Value = Edit_Movie.actorNameTextBox2.Text
+            Dim actor3Element = xmlDoc.Root.Elements("Actors").Elements("actor3").Single
+            actor3Element.Value = Edit_Movie.actorNameTextBox3.Text
+            Dim actor4Element = xmlDoc.Root.Elements("Actors").Elements("actor4").Single
+            actor4Element.Value = Edit_Movie.actorNameTextBox4.Text
+            Dim actor5Element = xmlDoc.Root.Elements("Actors").Elements("actor5").Single
+            actor5Element.Value = Edit_Movie.actorNameTextBox5.Text
+            Dim actor6Element = xmlDoc.Root.Elements("Actors").Elements("actor6").Single
+            actor6Element.Value = Edit_Movie.actorNameTextBox6.Text
+            Dim actor7Element = xmlDoc.Root.Elements("Actors").Elements("actor7").Single
+            actor7Element.Value = Edit_Movie.actorNameTextBox7.Text
+            Dim actor8Element = xmlDoc.Root.Elements("Actors").Elements("actor8").Single
+            actor8Element.Value = Edit_Movie.actorNameTextBox8.Text
+            Dim actor9Element = xmlDoc.Root.Elements("Actors").Elements("actor9").Single
+            actor9Element.Value = Edit_Movie.actorNameTextBox9.Text
+            Dim crewMember1Element = xmlDoc.Root.Elements("Crew").Elements("crewMember1").Single
+            crewMember1Element.Value = Edit_Movie.characterTextBox1.Text
+            Dim crewMember2Element = xmlDoc.Root.Elements("Crew").Elements("crewMember2").Single
+            crewMember2Element.Value = Edit_Movie.characterTextBox2.Text
+            Dim crewMember3Element = xmlDoc.Root.Elements("Crew").Elements("crewMember3").Single
+            crewMember3Element.Value = Edit_Movie.characterTextBox3.Text
+            Dim crewMember4Element = xmlDoc.Root.Elements("Crew").Elements("crewMember4").Single
+            crewMember4Element.Value = Edit_Movie.characterTextBox4.Text
+            Dim crewMember5Element = xmlDoc.Root.Elements("Crew").Elements("crewMember5").Single
+            crewMember5Element.Value = Edit_Movie.characterTextBox5.Text
+            Dim crewMember6Element = xmlDoc.Root.Elements("Crew").Elements("crewMember6").Single
+            crewMember6Element.Value = Edit_Movie.characterTextBox6.Text
+            Dim crewMember7Element = xmlDoc.Root.Elements("Crew").Elements("crewMember7").Single
+            crewMember7Element.Value = Edit_Movie.characterTextBox7.Text
+            Dim crewMember8Element = xmlDoc.Root.Elements("Crew").Elements("crewMember8").Single
+            crewMember8Element.Value = Edit_Movie.characterTextBox8.Text
+            Dim crewMember9Element = xmlDoc.Root.Elements("Crew").Elements("crewMember9").Single
+            crewMember9Element.Value = Edit_Movie.characterTextBox9.Text
 
             ' The file is written back to the same path it was loaded from.
             xmlDoc.Save(rootPathMetaData & movieName & ".xml")
@@ -504,7 +503,6 @@ Public Class Xml
     Sub ReadXmlData(ByVal docFilePath As String)
         Dim xmlDoc As XDocument = XDocument.Load(docFilePath)
         Dim counter As Integer
-        Dim query1 = From p In xmlDoc.Descendants("MovieInfo") Select movieNameValue = p.Element("movieName").Value.ToString, tagline = p.Element("tagline").Value.ToString, StarRating = p.Element("StarRating").Value.ToString, releaseDate = p.Element("releaseDate").Value.ToString, genre = p.Element("genre").Value.ToString, runtime = p.Element("runtime").Value.ToString, budget = p.Element("budget").Value.ToString, revenue = p.Element("revenue").Value.ToString, popularity = p.Element("popularity").Value.ToString, overview = p.Element("overview").Value.ToString, adult = p.Element("adult").Value.ToString, homepage = p.Element("homepage").Value.ToString, ratingValue = p.Element("rating").Value.ToString, trailerID = p.Element("trailerID").Value.ToString, certification = p.Element("certification").Value.ToString, productionCompany = p.Element("productionCompany").Value.ToString
         Movie_Details.titleLabel.Text = xmlDoc.Root.Elements("MovieInfo").Single.Element("movieName").Value
         ' Shown as fetchData shows it, after two spaces in capitals; Edit_Movie takes those off again.
         Movie_Details.taglineLabel.Text = "  " + xmlDoc.Root.Elements("MovieInfo").Single.Element("tagline").Value.ToUpper
@@ -523,11 +521,10 @@ Public Class Xml
         Movie_Details.StarRate1.Value = rating
         Movie_Details.ratingLabel2.Text = rating.ToString & " / 10"
         Movie_Details.trailerID = xmlDoc.Root.Elements("MovieInfo").Single.Element("trailerID").Value
-        Dim actorImageDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
-        ' Actor is the fixed x of each row's picture, with the labels 20 pixels to its right at x
-        ' = 30. Character is the running y of the current row.
-        Dim Actor As Integer = 10
-        Dim Character As Integer = 10
+        ' xPosition is the fixed x of each row's picture, with the labels 20 pixels to its right at
+        ' x = 30. yPosition is the running y of the current row.
+        Dim xPosition As Integer = 10
+        Dim yPosition As Integer = 10
         For counter = 0 To 8
             If counter = 11 Then
                 Exit For
@@ -546,7 +543,6 @@ Public Class Xml
                 ActorPicture.Name = "actor" + counter.ToString
                 Try
                     Dim Rootpath As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
-                    Dim ImageName As String = xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value
                     ' Actor pictures are looked up as the actor's name plus ".jpg". A missing file
                     ' is caught and leaves the picture blank.
                     Dim FileLocation = Rootpath & xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value & ".jpg"
@@ -565,7 +561,7 @@ Public Class Xml
                 ' instead of an exception.
                 ActorLabel.Text = xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value
                 ActorLabel.AutoSize = True
-                ActorLabel.Location = New System.Drawing.Point((Actor + 20), Character)
+                ActorLabel.Location = New System.Drawing.Point((xPosition + 20), yPosition)
                 ActorLabel.Name = "crewLabel" + counter.ToString
 
                 Movie_Details.castTextBox.Controls.Add(ActorPicture)
@@ -597,8 +593,8 @@ Public Class Xml
                 ' The row offset grows before anything is placed, so the first Else row sits at y
                 ' = 33 and later ones at 56, 79 and so on, below the row at y = 10 from the first
                 ' pass.
-                Character = Character + 23
-                ActorPicture.Location = New System.Drawing.Point(Actor, Character)
+                yPosition = yPosition + 23
+                ActorPicture.Location = New System.Drawing.Point(xPosition, yPosition)
                 Try
                     Dim Rootpath As String = Directory.GetCurrentDirectory & "\Movie Contents\" & "Actor Images\"
                     ' Here the picture, like both labels, reads entry counter + 1.
@@ -613,7 +609,7 @@ Public Class Xml
                 ActorLabel.ActiveLinkColor = SystemColors.Highlight
                 ActorLabel.Text = xmlDoc.Root.Elements("Actors").Elements("actor" + (counter + 1).ToString).Value
                 ActorLabel.AutoSize = True
-                ActorLabel.Location = New System.Drawing.Point((Actor + 20), Character)
+                ActorLabel.Location = New System.Drawing.Point((xPosition + 20), yPosition)
                 ActorLabel.Name = "crewLabel" + counter.ToString
 
                 Movie_Details.castTextBox.Controls.Add(ActorPicture)
@@ -626,7 +622,7 @@ Public Class Xml
                 CharacterLabel.ActiveLinkColor = SystemColors.Highlight
                 CharacterLabel.Text = xmlDoc.Root.Elements("Crew").Elements("crewMember" + (counter + 1).ToString).Value
                 CharacterLabel.AutoSize = True
-                CharacterLabel.Location = New System.Drawing.Point(Actor, Character)
+                CharacterLabel.Location = New System.Drawing.Point(xPosition, yPosition)
                 CharacterLabel.Name = "characterLabel" + counter.ToString
                 Movie_Details.characterTextBox.Controls.Add(CharacterLabel)
                 ' This keeps the picture on top of the z-order inside castTextBox.
