@@ -11,7 +11,7 @@ Public Class Edit_Movie
     ''' <summary>
     ''' Certification folder name matched at load, or Nothing when no folder matched.
     ''' </summary>
-    Dim editfolderClassification As String = Nothing
+    Dim editCertification As String = Nothing
     ''' <summary>
     ''' Name of the studio folder matched at load, or Nothing when no studio folder matched.
     ''' </summary>
@@ -45,11 +45,9 @@ Public Class Edit_Movie
         imgFilePOSTER = savedLocationPoster + "\" + movieNameCheck + ".jpg"
 
         If File.Exists(imgFilePOSTER) Then
-            Dim imagePoster As String = imgFilePOSTER
-
             ' Loading through a stream that is closed straight away leaves the file without a
             ' lock. A later File.Copy from the click handlers can then overwrite it.
-            Using fsPOSTER As New System.IO.FileStream(imagePoster, IO.FileMode.Open, IO.FileAccess.Read)
+            Using fsPOSTER As New System.IO.FileStream(imgFilePOSTER, IO.FileMode.Open, IO.FileAccess.Read)
                 posterPictureBox.Image = Image.FromStream(fsPOSTER)
             End Using
 
@@ -60,9 +58,7 @@ Public Class Edit_Movie
         imgFileBackdrop = savedLocationBackdrop + "\" + movieNameCheck + ".jpg"
 
         If File.Exists(imgFileBackdrop) Then
-            Dim imageBackdrop As String = imgFileBackdrop
-
-            Using fsBACKDROP As New System.IO.FileStream(imageBackdrop, IO.FileMode.Open, IO.FileAccess.Read)
+            Using fsBACKDROP As New System.IO.FileStream(imgFileBackdrop, IO.FileMode.Open, IO.FileAccess.Read)
                 backdropPictureBox.Image = Image.FromStream(fsBACKDROP)
             End Using
 
@@ -372,7 +368,6 @@ Public Class Edit_Movie
 
         Dim item As FileInfo = Nothing
 
-        Dim itemcount As Integer = 0
 
         For Each item In resultsArray
 
@@ -399,7 +394,6 @@ Public Class Edit_Movie
                 End Select
 
             End If
-            itemcount += 1
         Next
     End Sub
 
@@ -423,13 +417,12 @@ Public Class Edit_Movie
 
             For i = 0 To Dirs.Count - 1
                 Dim DirName As String = Dirs(i).Name
-                Dim DirectoryPath As String = Dirs(i).FullName
 
                 If Dirs(i).Name.ToLower.Contains(CompanyName.tolower) Then
 
-                    Dim certificationFolderDirectory As String = Dirs(i).FullName & "\folder.png"
+                    Dim logoPath As String = Dirs(i).FullName & "\folder.png"
 
-                    Using fs As New FileStream(certificationFolderDirectory, FileMode.Open, FileAccess.Read)
+                    Using fs As New FileStream(logoPath, FileMode.Open, FileAccess.Read)
                         productionCompanyPictureBox.Image = Image.FromStream(fs)
                     End Using
 
@@ -453,7 +446,7 @@ Public Class Edit_Movie
     ''' <summary>
     ''' Maps US ratings onto the UK icon folders: PG-13 to 12A, R to 15, NC-17 to 18. UK values pass
     ''' through unchanged. Any other value leaves the certification picture empty and
-    ''' editfolderClassification Nothing.
+    ''' editCertification Nothing.
     ''' </summary>
     Public Sub loadCertification(ByVal certification)
 
@@ -524,22 +517,22 @@ Public Class Edit_Movie
             'Loop through folders
             For i = 0 To DirArray.Count - 1
                 Dim splitter() As String = DirArray(i).Split({"\"c, "/"c})
-                Dim awardNOMINATION As String = splitter(splitter.Count - 1)
+                Dim folderName As String = splitter(splitter.Count - 1)
 
                 ' Exact, case-sensitive match against the last segment of the folder path; the
                 ' first match wins.
-                If awardNOMINATION = certification Then
+                If folderName = certification Then
 
-                    Using fs As New FileStream(certificationFolderDirectory & "\" & awardNOMINATION & "\folder.png", FileMode.Open, FileAccess.Read)
+                    Using fs As New FileStream(certificationFolderDirectory & "\" & folderName & "\folder.png", FileMode.Open, FileAccess.Read)
                         certificationPictureBox.Image = Image.FromStream(fs)
                     End Using
 
-                    certificationPictureBox.Image.Tag = certificationFolderDirectory & "\" & awardNOMINATION & "\folder.png"
+                    certificationPictureBox.Image.Tag = certificationFolderDirectory & "\" & folderName & "\folder.png"
 
 
                     ' Kept so certificationPictureBox_Click can overwrite the icon of this same
                     ' folder.
-                    editfolderClassification = awardNOMINATION
+                    editCertification = folderName
                     Exit For
                 End If
             Next
@@ -573,7 +566,7 @@ Public Class Edit_Movie
 
     Private Sub posterPictureBox_Click(ByVal sender As Object, ByVal e As EventArgs) Handles posterPictureBox.Click
         Dim FilePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -589,7 +582,7 @@ Public Class Edit_Movie
 
             If fileExists = True Then
                 ' Saved under the title as currently typed in the dialog.
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Posters\" & movieNameTextbox.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Posters\" & movieNameTextbox.Text & ".jpg"
 
                 ' Images on both forms are released first so that no loaded image still holds the
                 ' target file when it is overwritten; the details' box is emptied, as a disposed
@@ -608,9 +601,9 @@ Public Class Edit_Movie
 
                     End Try
 
-                    File.Copy(FilePath, DirectoryPath, True)
+                    File.Copy(FilePath, copyFilePath, True)
 
-                    Using fs As New FileStream(DirectoryPath, FileMode.Open, FileAccess.Read)
+                    Using fs As New FileStream(copyFilePath, FileMode.Open, FileAccess.Read)
                         posterPictureBox.Image = Image.FromStream(fs)
 
                     End Using
@@ -628,7 +621,7 @@ Public Class Edit_Movie
 
     Private Sub backdropPictureBox_Click(ByVal sender As Object, ByVal e As EventArgs) Handles backdropPictureBox.Click
         Dim FilePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -645,7 +638,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(FilePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Backdrops\" & movieNameTextbox.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Backdrops\" & movieNameTextbox.Text & ".jpg"
 
                 Try
                     Try
@@ -660,9 +653,9 @@ Public Class Edit_Movie
 
                     End Try
 
-                    File.Copy(FilePath, DirectoryPath, True)
+                    File.Copy(FilePath, copyFilePath, True)
 
-                    Using fs As New FileStream(DirectoryPath, FileMode.Open, FileAccess.Read)
+                    Using fs As New FileStream(copyFilePath, FileMode.Open, FileAccess.Read)
                         backdropPictureBox.Image = Image.FromStream(fs)
 
                     End Using
@@ -681,7 +674,7 @@ Public Class Edit_Movie
 
     Private Sub certificationPictureBox_Click(ByVal sender As Object, ByVal e As EventArgs) Handles certificationPictureBox.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
 
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
@@ -698,11 +691,11 @@ Public Class Edit_Movie
 
             ' With no matched certification folder there is no icon to replace, and the pick is
             ' ignored.
-            If fileExists = True And editfolderClassification IsNot Nothing Then
+            If fileExists = True And editCertification IsNot Nothing Then
                 ' The target is the shared icon of the matched certification folder. The new
                 ' picture therefore appears for every film with that certification, not only this
                 ' one.
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Resources\Certifications\United Kingdom\Full Size\" & editfolderClassification & "\folder.png"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Resources\Certifications\United Kingdom\Full Size\" & editCertification & "\folder.png"
                 Try
                     Try
                         certificationPictureBox.Image.Dispose()
@@ -716,13 +709,13 @@ Public Class Edit_Movie
 
                     End Try
 
-                    File.Copy(filePath, DirectoryPath, True)
+                    File.Copy(filePath, copyFilePath, True)
 
-                    Using fs As New FileStream(DirectoryPath, FileMode.Open, FileAccess.Read)
+                    Using fs As New FileStream(copyFilePath, FileMode.Open, FileAccess.Read)
                         certificationPictureBox.Image = Image.FromStream(fs)
                     End Using
 
-                    certificationPictureBox.Image.Tag = DirectoryPath
+                    certificationPictureBox.Image.Tag = copyFilePath
                 Catch ex As Exception
 
                 End Try
@@ -736,7 +729,7 @@ Public Class Edit_Movie
 
     Private Sub productionCompanyPictureBox_Click(ByVal sender As Object, ByVal e As EventArgs) Handles productionCompanyPictureBox.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -755,7 +748,7 @@ Public Class Edit_Movie
                 ' The target is the shared folder.png of a studio, so every film using that studio
                 ' shows the new image. The path is built from editProductionCompany, the name of
                 ' the folder that matched at load (folder names are case-sensitive under Mono).
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Resources\Studios\" & editProductionCompany & "\folder.png"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Resources\Studios\" & editProductionCompany & "\folder.png"
 
                 Try
                     Try
@@ -770,12 +763,12 @@ Public Class Edit_Movie
 
                     End Try
 
-                    File.Copy(filePath, DirectoryPath, True)
+                    File.Copy(filePath, copyFilePath, True)
 
                     ' Read through memory, so folder.png is not held open by this image.
-                    productionCompanyPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    productionCompanyPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
 
-                    productionCompanyPictureBox.Image.Tag = DirectoryPath
+                    productionCompanyPictureBox.Image.Tag = copyFilePath
                 Catch ex As Exception
 
                 End Try
@@ -788,7 +781,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox1.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -805,7 +798,7 @@ Public Class Edit_Movie
             If fileExists = True Then
                 ' The target file is named after the actor text box as currently typed. Editing
                 ' the name before clicking saves the image under the new name.
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox1.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox1.Text & ".jpg"
 
                 Try
                     actorPictureBox1.Image = Nothing
@@ -818,9 +811,9 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
+                    File.Copy(filePath, copyFilePath, True)
                     ' Read through memory, so the file is not held open by this image.
-                    actorPictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    actorPictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -833,7 +826,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox2.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -848,7 +841,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox2.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox2.Text & ".jpg"
 
                 Try
                     actorPictureBox2.Image = Nothing
@@ -859,8 +852,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -873,7 +866,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox3.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -888,7 +881,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox3.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox3.Text & ".jpg"
 
                 Try
                     actorPictureBox3.Image = Nothing
@@ -899,8 +892,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox3.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox3.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -913,7 +906,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox4.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -928,7 +921,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox4.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox4.Text & ".jpg"
 
                 Try
                     actorPictureBox4.Image = Nothing
@@ -939,8 +932,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox4.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox4.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -953,7 +946,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox5.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -968,7 +961,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox5.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox5.Text & ".jpg"
 
                 Try
                     actorPictureBox5.Image = Nothing
@@ -979,8 +972,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox5.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox5.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -993,7 +986,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox6.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -1008,7 +1001,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox6.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox6.Text & ".jpg"
 
                 Try
                     actorPictureBox6.Image = Nothing
@@ -1019,8 +1012,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox6.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox6.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
                 End Try
 
@@ -1032,7 +1025,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox7.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -1047,7 +1040,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox7.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox7.Text & ".jpg"
 
                 Try
                     actorPictureBox7.Image = Nothing
@@ -1058,8 +1051,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox7.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox7.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -1072,7 +1065,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox8.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -1087,7 +1080,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox8.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox8.Text & ".jpg"
 
                 Try
                     actorPictureBox8.Image = Nothing
@@ -1098,8 +1091,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox8.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox8.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -1112,7 +1105,7 @@ Public Class Edit_Movie
 
     Private Sub actorPictureBox9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles actorPictureBox9.Click
         Dim filePath As String
-        Dim DirectoryPath As String
+        Dim copyFilePath As String
         Dim fileExists As Boolean
         Dim openFD As New OpenFileDialog()
 
@@ -1127,7 +1120,7 @@ Public Class Edit_Movie
             fileExists = File.Exists(filePath)
 
             If fileExists = True Then
-                DirectoryPath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox9.Text & ".jpg"
+                copyFilePath = IO.Directory.GetCurrentDirectory & "\Movie Contents\Actor Images\" & actorNameTextBox9.Text & ".jpg"
 
                 Try
                     actorPictureBox9.Image = Nothing
@@ -1138,8 +1131,8 @@ Public Class Edit_Movie
                         End If
                     Next
 
-                    File.Copy(filePath, DirectoryPath, True)
-                    actorPictureBox9.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(DirectoryPath)))
+                    File.Copy(filePath, copyFilePath, True)
+                    actorPictureBox9.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(copyFilePath)))
                 Catch ex As Exception
 
                 End Try
@@ -1169,9 +1162,9 @@ Public Class Edit_Movie
 
         For i = 0 To Collection_Browser.Dirs.Count - 1
 
-            Dim dirs As String = (Collection_Browser.Dirs(i))
+            Dim dirPath As String = Collection_Browser.Dirs(i)
 
-            Dim splitter() As String = dirs.Split("\")
+            Dim splitter() As String = dirPath.Split("\")
             Dim dirNAME As String = splitter(splitter.Count - 1)
             Dim generalFunctions As New General_Functions
             Dim movieNameCheck As Object = generalFunctions.removeSpecialCharacters(dirNAME)
@@ -1181,17 +1174,14 @@ Public Class Edit_Movie
             ' folder is renamed.
             If movieNameCheck.TOLOWER = generalFunctions.removeSpecialCharacters(originalMovieName).ToLower Then
 
-                Dim filteredStrings() As String
                 Dim preDirectory As String
                 Dim newDirectoryPath As String
-
-                filteredStrings = Array.FindAll(Collection_Browser.Dirs, Function(s) s.Contains(dirNAME))
 
 
                 ' Cuts dirNAME off the end of Dirs(i) to get the parent folder with its trailing
                 ' backslash. For example, "D:\Films\Old" (12 chars) minus "Old" (3) from index 9
                 ' gives "D:\Films\".
-                preDirectory = dirs.Remove(dirs.Length() - dirNAME.Length(), dirNAME.Length())
+                preDirectory = dirPath.Remove(dirPath.Length() - dirNAME.Length(), dirNAME.Length())
 
                 newDirectoryPath = preDirectory & movieNameTextbox.Text
 
