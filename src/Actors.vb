@@ -141,8 +141,7 @@ Public Class Actors
     Private Sub picClicked(sender As Object, e As MouseEventArgs)
 
         Dim senderPicBox As PictureBox = sender
-        Dim movieName = senderPicBox.Name
-        Homepage.movieName = movieName
+        Homepage.movieName = senderPicBox.Name
         ' Disposed, not closed: Mono does not close a form while this dialog is open over it.
         Movie_Details.Dispose()
         Homepage.previousForm = "Actors"
@@ -154,24 +153,19 @@ Public Class Actors
 
     Private Sub fetchActorInfo()
 
-        Dim general As New General_Functions
-        Dim movieName = general.removeSpecialCharacters(Movie_Details.titleLabel.Text)
         Dim searchName As String = Homepage.movieName
 
         Dim result = api.SearchMovie(searchName, 1)
         If result.results.Count = 0 Then Exit Sub
         Dim movieID = result.results(0).id
 
-        Dim credit2 = api.GetMovieCast(movieID)
+        Dim movieCast = api.GetMovieCast(movieID)
 
         Dim x As Integer = 0
-        While x < credit2.cast.Count
-            Dim nameOfActor = Movie_Details.clickedActorsName
-            Dim castName = credit2.cast(x).name.ToLower
+        While x < movieCast.cast.Count
+            If movieCast.cast(x).name.ToLower = Homepage.clickedActorsName.ToLower Then
 
-            If credit2.cast(x).name.ToLower = Homepage.clickedActorsName.ToLower Then
-
-                actorID = credit2.cast(x).id
+                actorID = movieCast.cast(x).id
 
                 Dim actorsInfo = api.GetPersonInfo(actorID)
 

@@ -13,8 +13,6 @@ Public Class Backdrop_Selector
         api = New WatTmdb.V3.Tmdb("YOUR_TMDB_API_KEY", "en")
         ' The configuration lists the image sizes used to build each download URL below.
         sizes = api.GetConfiguration
-        Dim MoviePath As String = Directory.GetCurrentDirectory & "\Movie Contents\Backdrops"
-        Dim posterPath = MoviePath & "\" & Movie_Details.titleLabel.Text & ".jpg"
 
         fetchBackdrops()
     End Sub
@@ -22,21 +20,19 @@ Public Class Backdrop_Selector
     ''' Downloads every backdrop for the first search hit into Temp and lays them out as thumbnails.
     ''' </summary>
     Private Sub fetchBackdrops()
-        Dim newMoviePosterpath As String = Directory.GetCurrentDirectory & "\Movie Contents\Temp"
+        Dim myTempDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\Temp"
 
         ' File.Exists is false for a folder, so CreateDirectory always runs. It does nothing when
         ' the folder already exists.
-        If File.Exists(newMoviePosterpath) Then
+        If File.Exists(myTempDirectory) Then
         Else
-            IO.Directory.CreateDirectory(newMoviePosterpath)
+            IO.Directory.CreateDirectory(myTempDirectory)
         End If
 
 
         Dim client As New System.Net.WebClient
-        Dim downloadedFilePath As String
         Dim searchText As String
 
-        downloadedFilePath = newMoviePosterpath & "\" & Movie_Details.titleLabel.Text & ".jpg"
         searchText = Movie_Details.titleLabel.Text
 
         ''The "SearchMovie" method of the "TMDB" object 
@@ -80,7 +76,7 @@ Public Class Backdrop_Selector
                 Try
                     backdropPath = "http://cf2.imgobject.com/t/p/" + sizes.images.poster_sizes(sizeIndex) + tempDetails.backdrops(k).file_path
 
-                    client.DownloadFile(backdropPath, newMoviePosterpath + "\" + filename + "b" + k.ToString + ".jpg")
+                    client.DownloadFile(backdropPath, myTempDirectory + "\" + filename + "b" + k.ToString + ".jpg")
                     client.Dispose()
                 Catch ex As Exception
                     Continue For
@@ -97,16 +93,16 @@ Public Class Backdrop_Selector
 
             myPictureBox(k).SizeMode = PictureBoxSizeMode.StretchImage
 
-            Dim boxpath = newMoviePosterpath + "\" + filename + "b" + k.ToString + ".jpg"
+            Dim boxpath = myTempDirectory + "\" + filename + "b" + k.ToString + ".jpg"
             ' The image is read from a copy in memory, so no handle is left open on the temp file.
             If File.Exists(boxpath) Then
                 myPictureBox(k).Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(boxpath)))
 
                 ' All thumbnails share these handlers, and the sender tells which box was clicked.
-                AddHandler myPictureBox(k).Click, AddressOf poster_Clicked
+                AddHandler myPictureBox(k).Click, AddressOf backdrop_Clicked
             End If
-            AddHandler myPictureBox(k).MouseEnter, AddressOf poster_MouseEnter
-            AddHandler myPictureBox(k).MouseLeave, AddressOf poster_MouseLeave
+            AddHandler myPictureBox(k).MouseEnter, AddressOf backdrop_MouseEnter
+            AddHandler myPictureBox(k).MouseLeave, AddressOf backdrop_MouseLeave
             backdropPanel.Controls.Add(myPictureBox(k))
 
             ' Each thumbnail is 230 wide, so stepping 242 leaves a 12 pixel gap. The third box (k
@@ -122,20 +118,18 @@ Public Class Backdrop_Selector
     ''' <summary>
     ''' Copies the clicked thumbnail's file into Backdrops and shows it on the details panel.
     ''' </summary>
-    Private Sub poster_Clicked(sender As Object, e As EventArgs)
+    Private Sub backdrop_Clicked(sender As Object, e As EventArgs)
         Me.Cursor = Cursors.WaitCursor
         Dim tmpFilename
-        Dim newMoviePosterpath As String = Directory.GetCurrentDirectory & "\Movie Contents\Temp\"
-        ''Seems like a pretentious name for the temp folder in the application's current directory,
-        ''but I'm going with that.
+        Dim myTempDirectory As String = Directory.GetCurrentDirectory & "\Movie Contents\Temp\"
 
         Dim backdropsMovieContents = Directory.GetCurrentDirectory & "\Movie Contents\Backdrops\"
         'backdrop data SHOULD be set in the same place as all other movie contents. the backdrops folder inside the movie contents folder
-        Dim setCover As PictureBox = CType(sender, PictureBox)
+        Dim clickedBackdrop As PictureBox = CType(sender, PictureBox)
 
         Dim generalFunctions As New General_Functions
         'instance for calling the function removeSpecialCharacters
-        tmpFilename = generalFunctions.removeSpecialCharacters(Movie_Details.titleLabel.Text + setCover.Name.Substring(0, setCover.Name.LastIndexOf("b"c)))
+        tmpFilename = generalFunctions.removeSpecialCharacters(Movie_Details.titleLabel.Text + clickedBackdrop.Name.Substring(0, clickedBackdrop.Name.LastIndexOf("b"c)))
 
         ''I think this code will be the cleanest way of deleting found instances of the image
         ''apart from them overwriting, which they do.
@@ -152,11 +146,11 @@ Public Class Backdrop_Selector
             End Try
 
             ' Overwrite is on, so an existing backdrop with this name is replaced.
-            File.Copy(IO.Path.Combine(newMoviePosterpath, tmpFilename + setCover.Name + ".jpg"), IO.Path.Combine(backdropsMovieContents, tmpFilename + ".jpg"), True)
-            Dim h = backdropsMovieContents + tmpFilename + ".jpg"
+            File.Copy(IO.Path.Combine(myTempDirectory, tmpFilename + clickedBackdrop.Name + ".jpg"), IO.Path.Combine(backdropsMovieContents, tmpFilename + ".jpg"), True)
+            Dim imageName = backdropsMovieContents + tmpFilename + ".jpg"
 
             Try
-                Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(h)))
+                Movie_Details.movieDetailsPanel.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imageName)))
             Catch eximage As Exception
                 MessageBox.Show(eximage.Message, "Could not show the backdrop", MessageBoxButtons.OK)
             End Try
@@ -168,11 +162,11 @@ Public Class Backdrop_Selector
 
     End Sub
 
-    Private Sub poster_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub backdrop_MouseEnter(sender As Object, e As EventArgs)
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub poster_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub backdrop_MouseLeave(sender As Object, e As EventArgs)
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub browsePictureBox_MouseEnter(sender As Object, e As EventArgs) Handles browsePictureBox.MouseEnter

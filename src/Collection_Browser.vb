@@ -35,7 +35,7 @@ Public Class Collection_Browser
     End Function
 
     Public Sub showMovieList(dirs As String(), count As Integer)
-        Dim g As New General_Functions
+        Dim generalFunctions As New General_Functions
         SplitContainer1.Panel2.Controls.Clear()
         ReDim myPictureBox(count - 1)
         For i As Integer = 0 To count - 1
@@ -58,7 +58,7 @@ Public Class Collection_Browser
             myPictureBox(i).BorderStyle = BorderStyle.FixedSingle
             myPictureBox(i).Location = New Point(25 + (i Mod 8) * 100, 10 + (i \ 8) * 130)
             myPictureBox(i).Tag = dirs(i)
-            Dim poster As String = Directory.GetCurrentDirectory & "\Movie Contents\Posters\" & g.removeSpecialCharacters(name) & ".jpg"
+            Dim poster As String = Directory.GetCurrentDirectory & "\Movie Contents\Posters\" & generalFunctions.removeSpecialCharacters(name) & ".jpg"
             If File.Exists(poster) Then
                 Using fs As New FileStream(poster, FileMode.Open, FileAccess.Read)
                     myPictureBox(i).Image = Image.FromStream(fs)

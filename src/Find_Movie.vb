@@ -51,10 +51,10 @@ Public Class Find_Movie
 
         '############################################################################################
 
-        Dim j As Integer = 5
-        ' j is the x offset of the next poster and k its y offset. Only j advances, so results
-        ' form a single row, and posterPanel's AutoScroll lets that row scroll.
-        Dim k As Integer = 5
+        Dim xPosition As Integer = 5
+        ' xPosition is the x offset of the next poster and yPosition its y offset. Only xPosition
+        ' advances, so results form a single row, and posterPanel's AutoScroll lets that row scroll.
+        Dim yPosition As Integer = 5
 
         Dim searchText As String = findTextBox.Text
         If findTextBox.Text.Contains("2") Then searchText = searchText.Replace("2", "")
@@ -82,17 +82,14 @@ Public Class Find_Movie
             For i As Integer = 0 To search.results.Count - 1
 
                 Dim title = search.results(i).title
-                Dim releaseDate = search.results(i).release_date
                 Dim posterPath = search.results(i).poster_path
-                Dim rating = search.results(i).vote_average
 
                 Dim imageWebClient As New Net.WebClient()
 
                 Dim general As New General_Functions
                 ' The cleaned title is used as the poster file name, the control names and the
                 ' caption. Two results that clean to the same title share one poster file.
-                Dim replaceChars = general.removeSpecialCharacters(title)
-                title = replaceChars
+                title = general.removeSpecialCharacters(title)
 
                 ' The path is relative to the process's current directory, not the executable's
                 ' folder.
@@ -117,7 +114,7 @@ Public Class Find_Movie
                         myPictureBoxControl(i).Size = New Size(95, 133)
                         myPictureBoxControl(i).Name = title
                         myPictureBoxControl(i).BorderStyle = BorderStyle.FixedSingle
-                        myPictureBoxControl(i).Location = New Point(j, k)
+                        myPictureBoxControl(i).Location = New Point(xPosition, yPosition)
                         myPictureBoxControl(i).SizeMode = PictureBoxSizeMode.StretchImage
 
                         Try
@@ -136,7 +133,7 @@ Public Class Find_Movie
                         myMovieNameControl(i).BackColor = Color.FromArgb(10, 10, 10)
                         myMovieNameControl(i).ForeColor = SystemColors.ControlDark
                         ' 145 places the caption under the poster: 5 + 133 = 138, plus a 7 px gap.
-                        myMovieNameControl(i).Location = New Point(j, 145)
+                        myMovieNameControl(i).Location = New Point(xPosition, 145)
                         ' Multiline at 95 × 40 lets long titles wrap under the poster.
                         myMovieNameControl(i).Multiline = True
                         myMovieNameControl(i).BorderStyle = BorderStyle.None
@@ -171,7 +168,7 @@ Public Class Find_Movie
                         myPictureBoxControl(i).Size = New Size(95, 133)
                         myPictureBoxControl(i).Name = title
                         myPictureBoxControl(i).BorderStyle = BorderStyle.FixedSingle
-                        myPictureBoxControl(i).Location = New Point(j, k)
+                        myPictureBoxControl(i).Location = New Point(xPosition, yPosition)
                         myPictureBoxControl(i).SizeMode = PictureBoxSizeMode.StretchImage
 
                         Try
@@ -188,7 +185,7 @@ Public Class Find_Movie
                         myMovieNameControl(i).Name = title
                         myMovieNameControl(i).BackColor = Color.FromArgb(10, 10, 10)
                         myMovieNameControl(i).ForeColor = SystemColors.ControlDark
-                        myMovieNameControl(i).Location = New Point(j, 145)
+                        myMovieNameControl(i).Location = New Point(xPosition, 145)
                         myMovieNameControl(i).Multiline = True
                         myMovieNameControl(i).BorderStyle = BorderStyle.None
                         myMovieNameControl(i).Width = 95
@@ -210,7 +207,7 @@ Public Class Find_Movie
                         myPictureBoxControl(i).Size = New Size(95, 133)
                         myPictureBoxControl(i).Name = title
                         myPictureBoxControl(i).BorderStyle = BorderStyle.FixedSingle
-                        myPictureBoxControl(i).Location = New Point(j, k)
+                        myPictureBoxControl(i).Location = New Point(xPosition, yPosition)
                         myPictureBoxControl(i).SizeMode = PictureBoxSizeMode.StretchImage
 
                         Try
@@ -229,7 +226,7 @@ Public Class Find_Movie
                         myMovieNameControl(i).Name = title
                         myMovieNameControl(i).BackColor = Color.FromArgb(10, 10, 10)
                         myMovieNameControl(i).ForeColor = SystemColors.ControlDark
-                        myMovieNameControl(i).Location = New Point(j, 145)
+                        myMovieNameControl(i).Location = New Point(xPosition, 145)
                         myMovieNameControl(i).Multiline = True
                         myMovieNameControl(i).BorderStyle = BorderStyle.None
                         myMovieNameControl(i).Width = 95
@@ -245,7 +242,7 @@ Public Class Find_Movie
                 End While
                 ' Each slot takes 110 px: the 95 px poster plus a 15 px gap. For example, the
                 ' fourth result (i = 3) sits at x = 5 + 3 × 110 = 335.
-                j += 110
+                xPosition += 110
             Next
         Catch ex As Exception
             ' Any exception in the search or the loop ends it early. Controls already added for
@@ -285,13 +282,13 @@ Public Class Find_Movie
 
         ' If the last search returned nothing, the arrays are empty and the index below throws.
         ' The outer Try absorbs that, so the form still closes.
-        Dim pbWidth As Integer = myPictureBoxControl.Length
+        Dim pictureBoxCount As Integer = myPictureBoxControl.Length
         Dim i As Integer
 
         '################### Removing Old Controls ############################
         Try
             If myPictureBoxControl(0) IsNot Nothing Then
-                For i = 0 To pbWidth - 1
+                For i = 0 To pictureBoxCount - 1
                     If myPictureBoxControl(i) IsNot Nothing Then
                         Try
                             myPictureBoxControl(i).Dispose()

@@ -7,10 +7,7 @@ Public Class Poster_Selector
     Private myPictureBox(-1) As PictureBox
     Private Sub Poster_Selector_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         api = New WatTmdb.V3.Tmdb("YOUR_TMDB_API_KEY", "en")
-        sizes = (api.GetConfiguration())
-
-        Dim myPicturesDirectory As String = System.IO.Directory.GetCurrentDirectory & "\Movie Contents\Posters"
-        Dim savedPosterPath As String = myPicturesDirectory & "\" & Movie_Details.titleLabel.Text & ".jpg"
+        sizes = api.GetConfiguration()
 
         fetchPosters()
 
@@ -22,14 +19,12 @@ Public Class Poster_Selector
             System.IO.Directory.CreateDirectory(myTempDirectory)
         End If
         Dim id
-        Dim savePath As String
         Dim tempFileName As Object
         Dim movieSearchName As String
         Dim searchResults As Object
         Dim fetchedPosters As Object
         Dim client As New WebClient()
 
-        savePath = myTempDirectory & "\" & Movie_Details.titleLabel.Text & ".jpg"
         movieSearchName = Movie_Details.titleLabel.Text
         searchResults = api.SearchMovie(movieSearchName, 1)
         ' A title with no search hit has no posters to list.
@@ -46,8 +41,8 @@ Public Class Poster_Selector
         Dim x = 0
         Dim y = 10
 
-        Dim g As New General_Functions
-        tempFileName = g.removeSpecialCharacters(movieSearchName)
+        Dim generalFunctions As New General_Functions
+        tempFileName = generalFunctions.removeSpecialCharacters(movieSearchName)
         Dim i As Integer = 0
         If fetchedPosters.posters.count = 0 Then
             noPostersPictureBox.Visible = True
@@ -114,8 +109,8 @@ Public Class Poster_Selector
         Dim clickedPoster As PictureBox = DirectCast(sender, PictureBox)
         Dim tempFileName As Object
 
-        Dim g As New General_Functions
-        tempFileName = g.removeSpecialCharacters(Movie_Details.titleLabel.Text & clickedPoster.Name.Substring(0, clickedPoster.Name.Length - 2))
+        Dim generalFunctions As New General_Functions
+        tempFileName = generalFunctions.removeSpecialCharacters(Movie_Details.titleLabel.Text & clickedPoster.Name.Substring(0, clickedPoster.Name.Length - 2))
         ' The empty Catch blocks let each cleanup step fail on its own without stopping the copy
         ' below. The details' box is emptied, not its image disposed: a disposed image left there
         ' throws when the box is next painted, and a box with no image yet must not stop the copy.

@@ -19,8 +19,8 @@ Public Class Search_Movies
             Exit Sub
         End If
 
-        Dim one As Object
-        Dim movieList As String
+        Dim search As Object
+        Dim searchText As String
         Dim c As Integer
         Dim controlCreatorY As Integer
         Dim controlCreatorX As Integer
@@ -30,9 +30,8 @@ Public Class Search_Movies
         Dim posterPath As Object
         Dim movieRating As Object
         Dim client As WebClient
-        Dim f As General_Functions
+        Dim generalFunctions As General_Functions
         Dim a As Integer
-        Dim originalTile1 As Object
         Dim dir As String
         Try
             ' Disposal runs only when slot 0 holds a picture box. Each slot's four controls go
@@ -56,30 +55,29 @@ Public Class Search_Movies
 
         controlCreatorX = 25
         controlCreatorY = 10
-        movieList = searchTextBox.Text
+        searchText = searchTextBox.Text
         ' Only the first page of results is requested.
-        one = Homepage.api.SearchMovie(movieList, 1)
+        search = Homepage.api.SearchMovie(searchText, 1)
 
         ' Arrays are resized to the result count, so zero results leaves them empty and the loop
         ' below adds nothing. An exception from SearchMovie or here is not caught in this method
         ' and reaches the caller, and the search text is then left in place.
-        ReDim myPictureBoxControl(one.results.Count - 1)
-        ReDim myRatingControl(one.results.Count() - 1)
-        ReDim myMovieNameControl(one.results.Count() - 1)
-        ReDim yearControl(one.results.Count() - 1)
+        ReDim myPictureBoxControl(search.results.Count - 1)
+        ReDim myRatingControl(search.results.Count() - 1)
+        ReDim myMovieNameControl(search.results.Count() - 1)
+        ReDim yearControl(search.results.Count() - 1)
         Try
-            For resultsCounter = 0 To one.results.Count - 1
-                originalTitle = one.results(resultsCounter).title
-                releaseDate = one.results(resultsCounter).release_date
-                posterPath = one.results(resultsCounter).poster_path
-                movieRating = one.results(resultsCounter).vote_average
+            For resultsCounter = 0 To search.results.Count - 1
+                originalTitle = search.results(resultsCounter).title
+                releaseDate = search.results(resultsCounter).release_date
+                posterPath = search.results(resultsCounter).poster_path
+                movieRating = search.results(resultsCounter).vote_average
                 client = New WebClient
-                f = New General_Functions
+                generalFunctions = New General_Functions
                 ' The cleaned title is used as the poster file name, as the control Name and as
                 ' the shown text. Two results with the same cleaned title share one cached poster
                 ' file.
-                originalTile1 = f.removeSpecialCharacters(originalTitle)
-                originalTitle = originalTile1
+                originalTitle = generalFunctions.removeSpecialCharacters(originalTitle)
                 dir = Directory.GetCurrentDirectory + "\Movie Contents\Posters\"
                 If (System.IO.Directory.Exists(dir)) Then
                 Else
@@ -100,9 +98,9 @@ Public Class Search_Movies
                         myPictureBoxControl(resultsCounter).Location = New Point(controlCreatorX, controlCreatorY)
                         myPictureBoxControl(resultsCounter).SizeMode = PictureBoxSizeMode.StretchImage
                         Try
-                            Dim u3 As Object = dir & originalTitle & ".jpg"
-                            Using loadReviewImage = New FileStream(u3, FileMode.Open, FileAccess.Read)
-                                myPictureBoxControl(resultsCounter).Image = System.Drawing.Image.FromStream(loadReviewImage)
+                            Dim posterFile As Object = dir & originalTitle & ".jpg"
+                            Using posterStream = New FileStream(posterFile, FileMode.Open, FileAccess.Read)
+                                myPictureBoxControl(resultsCounter).Image = System.Drawing.Image.FromStream(posterStream)
                             End Using
                         Catch ex As Exception
 
@@ -150,10 +148,10 @@ Public Class Search_Movies
                             Try
                                 ' The URL uses the first listed poster size plus the result's
                                 ' poster_path.
-                                Dim u2 As Object = "http://cf2.imgobject.com/t/p/" + Homepage.sizes.images.poster_sizes(0) + posterPath
+                                Dim posterUrl As Object = "http://cf2.imgobject.com/t/p/" + Homepage.sizes.images.poster_sizes(0) + posterPath
                                 ' The download ends before the read below, so the new poster
                                 ' shows at once and is cached for later searches.
-                                client.DownloadFile(New Uri(u2), dir + originalTitle + ".jpg")
+                                client.DownloadFile(New Uri(posterUrl), dir + originalTitle + ".jpg")
                                 client.Dispose()
                             Catch ex As Exception
 
@@ -168,9 +166,9 @@ Public Class Search_Movies
                             myPictureBoxControl(resultsCounter).Location = New Point(controlCreatorX, controlCreatorY)
                             myPictureBoxControl(resultsCounter).SizeMode = PictureBoxSizeMode.StretchImage
                             Try
-                                Dim u1 As Object = dir & originalTitle & ".jpg"
-                                Using loadReviewImage = New FileStream(u1, FileMode.Open, FileAccess.Read)
-                                    myPictureBoxControl(resultsCounter).Image = System.Drawing.Image.FromStream(loadReviewImage)
+                                Dim posterFile As Object = dir & originalTitle & ".jpg"
+                                Using posterStream = New FileStream(posterFile, FileMode.Open, FileAccess.Read)
+                                    myPictureBoxControl(resultsCounter).Image = System.Drawing.Image.FromStream(posterStream)
                                 End Using
                             Catch ex As Exception
 
@@ -248,11 +246,9 @@ Public Class Search_Movies
     ''' the old one. previousForm tells the details form where to return.
     ''' </summary>
     Private Sub picClicked(ByVal sender As Object, ByVal e As MouseEventArgs)
-        Dim location As String
         Dim picTemp As PictureBox
         picTemp = DirectCast(sender, PictureBox)
-        location = picTemp.Name
-        Homepage.movieName = location
+        Homepage.movieName = picTemp.Name
         Try
             Movie_Details.Close()
         Catch ex As Exception

@@ -13,7 +13,7 @@ Public Class Trailer_Player
     ''' Plays the first YouTube trailer found for Movie_Details.trailerID.
     ''' </summary>
     Private Sub Trailer_Player_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim id As Object
+        Dim trailerCount As Object
 
         ' api is typed Object, so these calls are late-bound and a misspelt member fails only at
         ' run time.
@@ -22,17 +22,17 @@ Public Class Trailer_Player
         sizes = api.GetConfiguration()
 
 
-        Dim getit As Object
+        Dim trailers As Object
 
-        getit = api.GetMovieTrailers(Movie_Details.trailerID, "en")
+        trailers = api.GetMovieTrailers(Movie_Details.trailerID, "en")
 
 
-        id = getit.youtube.Count
+        trailerCount = trailers.youtube.Count
         Dim url As Object
         Try
             ' With no YouTube trailer, Item(0) throws; the Catch then says so, leaves the player
             ' empty and skips BringToFront.
-            url = "http://www.youtube.com/v/" + getit.youtube.Item(0).source
+            url = "http://www.youtube.com/v/" + trailers.youtube.Item(0).source
             AxShockwaveFlash1.Movie = url
             Me.BringToFront()
         Catch ex As Exception
