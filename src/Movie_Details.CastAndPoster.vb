@@ -59,7 +59,7 @@ Partial Public Class Movie_Details
             ' 23 px lower than the one before. For example, index 3 lands at y = 69.
             If castTextBox.Text = "" Then
 
-                Dim crewlabel As New LinkLabel
+                Dim actorLabel As New LinkLabel
                 Dim characterLabel As New LinkLabel
                 Dim actorPicturebox As New PictureBox
                 actorPicturebox.Height = 15
@@ -72,19 +72,19 @@ Partial Public Class Movie_Details
                 Catch ex As Exception
 
                 End Try
-                crewlabel.LinkBehavior = LinkBehavior.NeverUnderline
-                crewlabel.BackColor = Color.FromArgb(10, 10, 10)
-                crewlabel.LinkColor = SystemColors.ControlDark
-                crewlabel.VisitedLinkColor = SystemColors.ControlDark
-                crewlabel.ActiveLinkColor = SystemColors.Highlight
-                crewlabel.Text = cast.cast.Item(i).name
-                crewlabel.AutoSize = True
-                crewlabel.Location = New Point(xPosition + 20, yPosition)
-                crewlabel.Name = "crewLabel" & i
+                actorLabel.LinkBehavior = LinkBehavior.NeverUnderline
+                actorLabel.BackColor = Color.FromArgb(10, 10, 10)
+                actorLabel.LinkColor = SystemColors.ControlDark
+                actorLabel.VisitedLinkColor = SystemColors.ControlDark
+                actorLabel.ActiveLinkColor = SystemColors.Highlight
+                actorLabel.Text = cast.cast.Item(i).name
+                actorLabel.AutoSize = True
+                actorLabel.Location = New Point(xPosition + 20, yPosition)
+                actorLabel.Name = "crewLabel" & i
                 castTextBox.Controls.Add(actorPicturebox)
-                castTextBox.Controls.Add(crewlabel)
+                castTextBox.Controls.Add(actorLabel)
                 castTextBox.AppendText(" ")
-                AddHandler crewlabel.LinkClicked, AddressOf Link_Clicked
+                AddHandler actorLabel.LinkClicked, AddressOf Link_Clicked
 
                 characterLabel.LinkBehavior = LinkBehavior.NeverUnderline
                 characterLabel.BackColor = Color.FromArgb(10, 10, 10)
@@ -99,7 +99,7 @@ Partial Public Class Movie_Details
                 characterLabel.Name = "characterLabel" & i
                 characterTextBox.Controls.Add(characterLabel)
             Else
-                Dim crewlabel As New LinkLabel
+                Dim actorLabel As New LinkLabel
                 Dim characterLabel As New LinkLabel
                 Dim actorPicturebox As New PictureBox
                 actorPicturebox.SizeMode = PictureBoxSizeMode.StretchImage
@@ -115,18 +115,18 @@ Partial Public Class Movie_Details
 
                 End Try
 
-                crewlabel.LinkBehavior = LinkBehavior.NeverUnderline
-                crewlabel.BackColor = Color.FromArgb(10, 10, 10)
-                crewlabel.LinkColor = SystemColors.ControlDark
-                crewlabel.VisitedLinkColor = SystemColors.ControlDark
-                crewlabel.ActiveLinkColor = SystemColors.Highlight
-                crewlabel.Text = cast.cast.Item(i).name
-                crewlabel.AutoSize = True
-                crewlabel.Location = New Point(xPosition + 20, yPosition)
-                crewlabel.Name = "crewLabel" & i
+                actorLabel.LinkBehavior = LinkBehavior.NeverUnderline
+                actorLabel.BackColor = Color.FromArgb(10, 10, 10)
+                actorLabel.LinkColor = SystemColors.ControlDark
+                actorLabel.VisitedLinkColor = SystemColors.ControlDark
+                actorLabel.ActiveLinkColor = SystemColors.Highlight
+                actorLabel.Text = cast.cast.Item(i).name
+                actorLabel.AutoSize = True
+                actorLabel.Location = New Point(xPosition + 20, yPosition)
+                actorLabel.Name = "crewLabel" & i
                 castTextBox.Controls.Add(actorPicturebox)
-                castTextBox.Controls.Add(crewlabel)
-                AddHandler crewlabel.LinkClicked, AddressOf Link_Clicked
+                castTextBox.Controls.Add(actorLabel)
+                AddHandler actorLabel.LinkClicked, AddressOf Link_Clicked
 
                 characterLabel.LinkBehavior = LinkBehavior.NeverUnderline
                 characterLabel.BackColor = Color.FromArgb(10, 10, 10)

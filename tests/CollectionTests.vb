@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 2 to 5: the account picture, the settings, the collection browser and the transfer.
+''' The account picture, the settings, the collection browser and the transfer.
 ''' </summary>
 Public Class CollectionTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 6 to 14 and 16: the details screen from its starts, its dialogs, and the way back.
+''' The details screen from its starts, its dialogs, and the way back.
 ''' </summary>
 Public Class DetailsTests
     Private Shared ReadOnly api As Object = New WatTmdb.V3.Tmdb("test", "en")

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 15: editing a movie from its details, kept as metadata (Edit_Movie and Xml).
+''' Editing a movie from its details, kept as metadata (Edit_Movie and Xml).
 ''' </summary>
 Public Class EditMovieTests
 

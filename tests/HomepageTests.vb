@@ -1,7 +1,7 @@
 Public Class HomepageTests
 
     ''' <summary>
-    ''' Job 1: the home page fills its three rows from the service's now playing, upcoming and
+    ''' The home page fills its three rows from the service's now playing, upcoming and
     ''' popular lists, with posters where the films have one, and shows today's high.
     ''' </summary>
     <Fact>
